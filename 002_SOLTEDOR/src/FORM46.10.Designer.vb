@@ -1,0 +1,57 @@
+Partial Class Form46
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents YMinGraphBox As System.Windows.Forms.TextBox
+    Friend WithEvents Label82 As System.Windows.Forms.Label
+    Friend WithEvents YMaxGraphBox As System.Windows.Forms.TextBox
+    Friend WithEvents CopyPlotMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LKWINDsgnBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label73 As System.Windows.Forms.Label
+    Friend WithEvents DivisionsGraphBox As System.Windows.Forms.TextBox
+    Friend WithEvents StatisticsBox As System.Windows.Forms.TextBox
+    Friend WithEvents RDsgnLockBox As System.Windows.Forms.CheckBox
+    Friend WithEvents NDsgnLockBox As System.Windows.Forms.CheckBox
+    Friend WithEvents LKWINDsgnLockBox As System.Windows.Forms.CheckBox
+    Friend WithEvents BDsgnLockBox As System.Windows.Forms.CheckBox
+    Friend WithEvents FILTDsgnLockBox As System.Windows.Forms.CheckBox
+    Friend WithEvents ODsgnLockBox As System.Windows.Forms.CheckBox
+    Friend WithEvents AutoCALToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ValBox As System.Windows.Forms.TextBox
+    Friend WithEvents h01Box As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox12 As System.Windows.Forms.GroupBox
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents PartBox As System.Windows.Forms.TextBox
+    Friend WithEvents BB0B1 As System.Windows.Forms.TextBox
+    Friend WithEvents BB0B3 As System.Windows.Forms.TextBox
+    Friend WithEvents BB0B2 As System.Windows.Forms.TextBox
+    Friend WithEvents BB0B0 As System.Windows.Forms.TextBox
+    Friend WithEvents BB077 As System.Windows.Forms.TextBox
+    Friend WithEvents BB076 As System.Windows.Forms.TextBox
+    Friend WithEvents BB075 As System.Windows.Forms.TextBox
+    Friend WithEvents BB074 As System.Windows.Forms.TextBox
+    Friend WithEvents BB073 As System.Windows.Forms.TextBox
+    Friend WithEvents BB072 As System.Windows.Forms.TextBox
+    Friend WithEvents BB071 As System.Windows.Forms.TextBox
+    Friend WithEvents BB067 As System.Windows.Forms.TextBox
+    Friend WithEvents BB066 As System.Windows.Forms.TextBox
+    Friend WithEvents BB065 As System.Windows.Forms.TextBox
+    Friend WithEvents BB064 As System.Windows.Forms.TextBox
+    Friend WithEvents BB063 As System.Windows.Forms.TextBox
+    Friend WithEvents BB062 As System.Windows.Forms.TextBox
+    Friend WithEvents BB061 As System.Windows.Forms.TextBox
+    Friend WithEvents BB060 As System.Windows.Forms.TextBox
+    Friend WithEvents BB057 As System.Windows.Forms.TextBox
+    Friend WithEvents BB056 As System.Windows.Forms.TextBox
+    Friend WithEvents BB055 As System.Windows.Forms.TextBox
+    Friend WithEvents BB054 As System.Windows.Forms.TextBox
+    Friend WithEvents BB053 As System.Windows.Forms.TextBox
+    Friend WithEvents BB052 As System.Windows.Forms.TextBox
+    Friend WithEvents BB051 As System.Windows.Forms.TextBox
+    Friend WithEvents BB040 As System.Windows.Forms.TextBox
+    Friend WithEvents BB041 As System.Windows.Forms.TextBox
+    Friend WithEvents BB042 As System.Windows.Forms.TextBox
+    Friend WithEvents BB043 As System.Windows.Forms.TextBox
+    Friend WithEvents BB044 As System.Windows.Forms.TextBox
+    Friend WithEvents BB045 As System.Windows.Forms.TextBox
+End Class
