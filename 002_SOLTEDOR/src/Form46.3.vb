@@ -26,7 +26,7 @@ Partial Public Class Form46
 
     Public plot As New plotting.plotFuncs
 
-    Dim LmOD(6) As Double
+    Public LmOD(6) As Double
 
     Public settings As New settings.settingsClass
 

@@ -87,6 +87,15 @@ Partial Public Class Form46
         Call WrButtonStatusText()
     End Sub
 
+    Private Sub writeFromRegBox(ByVal startReg As Byte, ByVal endReg As Byte)                                                               'This subroutine writes the register box values to the part
+        Regs6946.AutoWrite = False
+        For ind As Byte = startReg To endReg
+            Regs6946(ind) = toDec(regBoxes(ind).Text, hexView)
+        Next
+        Call Regs6946.writeRegs(startReg, endReg, False, True)
+        Call updateRegBox(startReg, endReg, False)
+    End Sub
+
     Private Sub HexButton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HexButton.CheckedChanged                  'This subroutine updates the register boxes to the hex value
         If SuspendEvents Then Exit Sub
         ' Switching views fires CheckedChanged on both buttons. Comparing against hexView lets

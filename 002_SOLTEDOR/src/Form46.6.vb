@@ -307,7 +307,7 @@ Partial Public Class Form46
 
     Private Sub SaveFileDialog1_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog1.FileOk
 
-        settings.saveSettingsToFile(SaveFileDialog1, settings, Regs6946)
+        saveSettingsToFile(SaveFileDialog1, settings, Regs6946)
 
     End Sub
     ''' <summary>
@@ -317,7 +317,7 @@ Partial Public Class Form46
     Public Sub OpenFileDialog1_FileOk(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.ComponentModel.CancelEventArgs = Nothing, Optional ByVal fileNameStr As String = "")
 
         If fileNameStr <> "" Then OpenFileDialog1.FileName = fileNameStr    'used for command line file name
-        settings.loadSettingsFromFile(OpenFileDialog1, settings, Regs6946)
+        loadSettingsFromFile(OpenFileDialog1, settings, Regs6946)
 
         ' A loaded file may turn EnComm on; without a working DLL it is forced back off before any
         ' register access below.

@@ -3,11 +3,6 @@ Imports MSChart20Lib
 Partial Public Class Form46
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' 1/1000, used as a lower limit in kHz.
-    ''' </summary>
-    Public Const MILLI As Double = 1.0 / 1000
-
     Private Sub FvcoMinDsgnBox_Leave(Optional ByVal sender As Object = Nothing, Optional ByVal e As EventArgs = Nothing) Handles FvcoMinDsgnBox.Leave
         If SuspendEvents Then Exit Sub
         updateFvcoMinDsgnBox()
@@ -447,7 +442,7 @@ Partial Public Class Form46
         ' Selecting index 6 does not set a divider. It shows displayRFvsO and then puts the stored
         ' O back in the box, so settings.O and the frequencies keep their values.
         If (ODsgnBox.SelectedIndex = 6) Then
-            displayRFvsO()
+            displayRFvsO("", -1)
             updateODsngBox(True)
         Else
             updateODsngBox()

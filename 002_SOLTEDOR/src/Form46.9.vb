@@ -5,8 +5,6 @@ Partial Public Class Form46
 
 #Region "Declarations"
 
-    Public Const NANO As Double = 1 / 1000000000.0      ' 1/10^9
-    Public Const MILLI As Double = 1 / 1000.0           ' 1/10^3
 
 #End Region
 

@@ -1,4 +1,4 @@
-Module settings
+Public Module settings
     <Serializable()> Public Class settingsClass
         ''Variables
         Public VCOparams(My.Resources.MAXPART) As oscSettings
@@ -192,6 +192,31 @@ Module settings
                 MsgBox("Unable to open file for writing...")
             Finally
                 ' This runs whether or not Serialize failed, so the stream is closed either way.
+                If fs IsNot Nothing Then
+                    fs.Close()
+                End If
+            End Try
+        End If
+    End Sub
+
+    Public Sub loadSettingsFromFile(ByRef form As OpenFileDialog, ByRef settings As settingsClass, ByRef regs6946 As SOLTEDOR)
+        Dim bf As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
+        Dim fs As System.IO.Stream = Nothing
+
+        If form.FileName <> "" Then
+            Try
+                fs = form.OpenFile
+                If fs IsNot Nothing Then
+                    settings = CType(bf.Deserialize(fs), settingsClass)
+                    'update register array without writing the part
+                    For i = 0 To 11
+                        regs6946.AutoWrite = False
+                        regs6946(CByte(i)) = settings.Regs(i)
+                    Next
+                End If
+            Catch ex As Exception
+                MsgBox("Unable to open file for reading...")
+            Finally
                 If fs IsNot Nothing Then
                     fs.Close()
                 End If

@@ -1,4 +1,4 @@
-Module plotting
+Public Module plotting
 
     ' Common powers of 10
     Public Const PICO As Double = 0.000000000001
@@ -48,7 +48,7 @@ Module plotting
         Dim Nval As New complex
 
         funcs.genXVals(values, settings.GraphStart * KILO, settings.GraphStop * MEGA, settings.GraphPoints, settings.GraphLogX, 2)
-        funcs.genCP_LF_VCOFunc(Afunc, settings.ICPmA * MILLI, settings.RzOhms, settings.CiNF * NANO, settings.CpNF * NANO, settings.fVCO(part) * MEGA)
+        funcs.genCP_LF_VCOFunc(Afunc, settings.ICPmA * MILLI, settings.RzOhms, settings.CiNF * NANO, settings.CpNF * NANO, settings.CalcKvcoMHzV(part) * MEGA)
         funcs.genNdivComplex(Nval, settings.N)
         funcs.genOloopPoints(values, Afunc, Nval, settings.GraphPoints)
 
@@ -68,7 +68,7 @@ Module plotting
         Dim Nval As New complex
 
         funcs.genXVals(values, settings.GraphStart * KILO, settings.GraphStop * MEGA, settings.GraphPoints, settings.GraphLogX, 1)
-        funcs.genCP_LF_VCOFunc(Afunc, settings.ICPmA * MILLI, settings.RzOhms, settings.CiNF * NANO, settings.CpNF * NANO, settings.fVCO(part) * MEGA)
+        funcs.genCP_LF_VCOFunc(Afunc, settings.ICPmA * MILLI, settings.RzOhms, settings.CiNF * NANO, settings.CpNF * NANO, settings.CalcKvcoMHzV(part) * MEGA)
         funcs.genNdivComplex(Nval, settings.N)
         funcs.genCloopPoints(values, Afunc, Nval, settings.GraphPoints)
 
@@ -92,7 +92,7 @@ Module plotting
         Dim timeJit As Double
         Dim Fvco As Double
 
-        Fvco = settings.fVCO(part) * MEGA
+        Fvco = settings.CalcKvcoMHzV(part) * MEGA
         VCONormLm = settings.CalcVCOLm(part)
         ' Four series: reference noise in column 1 and VCO noise in 3. genNoiseCloopPoints adds
         ' reference noise at RF in 5 and the total in 7.

@@ -1,0 +1,67 @@
+Imports System.Reflection
+Imports System.Threading
+Imports System.Windows.Forms
+
+' Runs the program's code on a thread of its own, answering each message box it shows and
+' recording its text, as the user at the screen would.
+Public Module Ui
+
+    Public Function Answering(answer As DialogResult, action As Action) As List(Of String)
+        Dim texts As New List(Of String)
+        Dim failure As Exception = Nothing
+        Dim body As ThreadStart =
+            Sub()
+                Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
+                AddHandler timer.Tick,
+                    Sub()
+                        For Each box As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
+                            texts.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)))
+                            box.DialogResult = answer
+                        Next
+                    End Sub
+                timer.Start()
+                Try
+                    action()
+                Catch ex As Exception
+                    failure = ex
+                Finally
+                    timer.Dispose()
+                End Try
+            End Sub
+        Dim thread As New Thread(body)
+        thread.SetApartmentState(ApartmentState.STA)
+        thread.Start()
+        thread.Join()
+        If failure IsNot Nothing Then Throw New TargetInvocationException(failure.Message, failure)
+        Return texts
+    End Function
+
+    ' Creates the main window as the program's start does (its default instance), shows it and
+    ' hands it on; the window is closed afterwards.
+    Public Function WithMainWindow(answer As DialogResult, action As Action(Of Form46)) As List(Of String)
+        Return Answering(answer,
+            Sub()
+                Dim form As Form46 = Global.SOLTEDOR.My.MyProject.Forms.Form46
+                Try
+                    form.Show()
+                    Application.DoEvents()
+                    action(form)
+                Finally
+                    form.Close()
+                    Global.SOLTEDOR.My.MyProject.Forms.Form46 = Nothing
+                    Application.DoEvents()
+                End Try
+            End Sub)
+    End Function
+
+    ' Calls a handler or other private member of the form by name.
+    Public Function Run(target As Object, name As String, ParamArray args() As Object) As Object
+        Dim method As MethodInfo = target.GetType().GetMethods(BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).First(Function(m) m.Name = name AndAlso m.GetParameters().Length >= args.Length)
+        Dim all(method.GetParameters().Length - 1) As Object
+        For i As Integer = 0 To all.Length - 1
+            all(i) = If(i < args.Length, args(i), Type.Missing)
+        Next
+        Return method.Invoke(target, all)
+    End Function
+
+End Module

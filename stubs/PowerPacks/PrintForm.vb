@@ -1,0 +1,51 @@
+' Stands in for Microsoft.VisualBasic.PowerPacks.Printing.PrintForm: prints a picture of a form.
+Namespace Microsoft.VisualBasic.PowerPacks.Printing
+    Public Class PrintForm
+        Inherits Component
+
+        Public Enum PrintOption
+            FullWindow
+        End Enum
+
+        Public Property Form As Form
+        Public Property DocumentName As String
+        Public Property PrintAction As PrintAction
+        Public Property PrinterSettings As PrinterSettings
+        Public Property PrintFileName As String
+
+        Public Sub New(ByVal container As IContainer)
+            If container IsNot Nothing Then container.Add(Me)
+        End Sub
+
+        ' Draws the whole window, shrunk to fit within the margins if needed, on one page.
+        Public Sub Print(ByVal frm As Form, ByVal opt As PrintOption)
+            Dim bmp As New Bitmap(frm.Width, frm.Height)
+            frm.DrawToBitmap(bmp, New Rectangle(0, 0, frm.Width, frm.Height))
+            Using doc As New PrintDocument
+                doc.DocumentName = DocumentName
+                If PrinterSettings IsNot Nothing Then
+                    doc.PrinterSettings = PrinterSettings
+                    doc.DefaultPageSettings = PrinterSettings.DefaultPageSettings
+                End If
+                AddHandler doc.PrintPage, Sub(s As Object, e As PrintPageEventArgs)
+                                              Dim r As Rectangle = e.MarginBounds
+                                              Dim f As Double = Math.Min(1, Math.Min(r.Width / bmp.Width, r.Height / bmp.Height))
+                                              e.Graphics.DrawImage(bmp, r.X, r.Y, CSng(bmp.Width * f), CSng(bmp.Height * f))
+                                          End Sub
+                If PrintAction = PrintAction.PrintToPreview Then
+                    Using dlg As New PrintPreviewDialog
+                        dlg.Document = doc
+                        dlg.ShowDialog()
+                    End Using
+                Else
+                    If PrintAction = PrintAction.PrintToFile Then
+                        doc.PrinterSettings.PrintToFile = True
+                        doc.PrinterSettings.PrintFileName = PrintFileName
+                    End If
+                    doc.Print()
+                End If
+            End Using
+            bmp.Dispose()
+        End Sub
+    End Class
+End Namespace
