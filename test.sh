@@ -9,6 +9,6 @@ out=$(mktemp)
 tests=$(ls */tests/bin/Debug/net48/*.Tests.dll)
 MONO_IOMAP=all mono "$packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe" $tests -parallel none -noshadow | tee "$out"
 status=$?
-grep -o 'Total: [0-9]*, Errors: [0-9]*, Failed: [0-9]*, Skipped: [0-9]*' "$out" |
+grep -o 'Total: *[0-9]*, Errors: *[0-9]*, Failed: *[0-9]*, Skipped: *[0-9]*' "$out" |
     awk -F'[:, ]+' '{ p += $2 - $4 - $6 - $8; f += $4 + $6 } END { print p + 0 " passed, " f + 0 " failed" }'
 exit $status

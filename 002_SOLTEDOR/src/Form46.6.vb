@@ -314,7 +314,7 @@ Partial Public Class Form46
     ''' Also called directly with fileNameStr to load a file named on the command line; an empty
     ''' string keeps the name chosen in the dialog.
     ''' </summary>
-    Public Sub OpenFileDialog1_FileOk(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.ComponentModel.CancelEventArgs = Nothing, Optional ByVal fileNameStr As String = "")
+    Public Sub OpenFileDialog1_FileOk(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.ComponentModel.CancelEventArgs = Nothing, Optional ByVal fileNameStr As String = "") Handles OpenFileDialog1.FileOk
 
         If fileNameStr <> "" Then OpenFileDialog1.FileName = fileNameStr    'used for command line file name
         loadSettingsFromFile(OpenFileDialog1, settings, Regs6946)

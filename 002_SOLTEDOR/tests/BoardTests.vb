@@ -9,7 +9,7 @@ Public Class BoardTests
             Sub(form)
                 Assert.True(form.LOCKBox.Checked)
             End Sub)
-        Assert.Equal("A DC590 and OBDEREN694x were found!", texts(0))
+        Assert.Equal({"A DC590 and OBDEREN694x were found!"}, texts)
     End Sub
 
 End Class

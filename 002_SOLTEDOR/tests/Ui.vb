@@ -2,8 +2,8 @@ Imports System.Reflection
 Imports System.Threading
 Imports System.Windows.Forms
 
-' Runs the program's code on a thread of its own, answering each message box it shows and
-' recording its text, as the user at the screen would.
+' Runs the program's code on a thread of its own, answering each message box or other modal
+' window it shows and recording its text (a window's title), as the user at the screen would.
 Public Module Ui
 
     Public Function Answering(answer As DialogResult, action As Action) As List(Of String)
@@ -14,8 +14,9 @@ Public Module Ui
                 Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
                 AddHandler timer.Tick,
                     Sub()
-                        For Each box As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
-                            texts.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)))
+                        For Each box As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal AndAlso f.Visible).ToList()
+                            Dim message As FieldInfo = box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                            texts.Add(If(message Is Nothing, box.Text, CStr(message.GetValue(box))))
                             box.DialogResult = answer
                         Next
                     End Sub
@@ -36,11 +37,12 @@ Public Module Ui
         Return texts
     End Function
 
-    ' Creates the main window as the program's start does (its default instance), shows it and
-    ' hands it on; the window is closed afterwards.
-    Public Function WithMainWindow(answer As DialogResult, action As Action(Of Form46)) As List(Of String)
+    ' Creates the main window as the program's start does (its default instance) with the given
+    ' command line, shows it and hands it on; the window is closed afterwards.
+    Public Function WithMainWindow(answer As DialogResult, action As Action(Of Form46), ParamArray commandLine() As String) As List(Of String)
         Return Answering(answer,
             Sub()
+                GetType(ApplicationServices.ConsoleApplicationBase).GetProperty("InternalCommandLine", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(Global.SOLTEDOR.My.MyProject.Application, New ObjectModel.ReadOnlyCollection(Of String)(commandLine))
                 Dim form As Form46 = Global.SOLTEDOR.My.MyProject.Forms.Form46
                 Try
                     form.Show()

@@ -17,10 +17,13 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
             If container IsNot Nothing Then container.Add(Me)
         End Sub
 
-        ' Draws the whole window, shrunk to fit within the margins if needed, on one page.
+        ' Draws the whole window as the screen shows it (Mono's DrawToBitmap leaves out the child
+        ' controls), shrunk to fit within the margins if needed, on one page.
         Public Sub Print(ByVal frm As Form, ByVal opt As PrintOption)
             Dim bmp As New Bitmap(frm.Width, frm.Height)
-            frm.DrawToBitmap(bmp, New Rectangle(0, 0, frm.Width, frm.Height))
+            Using g As Graphics = Graphics.FromImage(bmp)
+                g.CopyFromScreen(frm.Location, Point.Empty, frm.Size)
+            End Using
             Using doc As New PrintDocument
                 doc.DocumentName = DocumentName
                 If PrinterSettings IsNot Nothing Then
