@@ -429,6 +429,7 @@ Partial Public Class Form46
             .Add(BB0B6)
             .Add(BB0B7)
         End With
+        For ind As Integer = 8 To 87 : AddHandler bitBoxes(ind).Click, AddressOf bitBox_Click : Next
 
         ' The page is taken off the tab control but the object remains and can be added back.
         MainTabControl.TabPages.Remove(HiddenTabPage)

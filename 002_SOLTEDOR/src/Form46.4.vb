@@ -96,6 +96,13 @@ Partial Public Class Form46
         Call updateRegBox(startReg, endReg, False)
     End Sub
 
+    Private Sub bitBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)                                                           'This subroutine toggles the clicked bit of the register box value and redraws that register's boxes
+        Dim reg As Byte = bitBoxes.IndexOf(sender) \ 8
+        Dim valDec As Integer = toDec(regBoxes(reg).Text, hexView) Xor (1 << (bitBoxes.IndexOf(sender) Mod 8))
+        If hexView Then regBoxes(reg).Text = Hex(valDec) Else regBoxes(reg).Text = Format(valDec, "")
+        Call updateBitBox(reg, valDec)
+    End Sub
+
     Private Sub HexButton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HexButton.CheckedChanged                  'This subroutine updates the register boxes to the hex value
         If SuspendEvents Then Exit Sub
         ' Switching views fires CheckedChanged on both buttons. Comparing against hexView lets

@@ -952,8 +952,10 @@ Public Class SOLTEDOR
         End Get
         Set(ByVal Value As Byte)
             If Value >= 0 And Value <= 15 Then
+                pOldVal = getBits(pRegs(3), 7, 4)
                 pRegs(3) = putBits(pRegs(3), Value, 7, 4)
                 If pAutoWrite = True Then pStat = writeRegs(3, 3)
+                If pOldVal <> Value Then pCalibrated = False
             End If
         End Set
     End Property

@@ -56,6 +56,17 @@ Public Module Ui
             End Sub)
     End Function
 
+    ' Sets the board stand-in's variables ("NAME=value") for the action and clears them afterwards;
+    ' the stand-in reads them at its next device count.
+    Public Sub WithBoard(action As Action, ParamArray vars() As String)
+        For Each v As String In vars : Environment.SetEnvironmentVariable(v.Split("="c)(0), v.Split("="c)(1)) : Next
+        Try
+            action()
+        Finally
+            For Each v As String In vars : Environment.SetEnvironmentVariable(v.Split("="c)(0), Nothing) : Next
+        End Try
+    End Sub
+
     ' Calls a handler or other private member of the form by name.
     Public Function Run(target As Object, name As String, ParamArray args() As Object) As Object
         Dim method As MethodInfo = target.GetType().GetMethods(BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).First(Function(m) m.Name = name AndAlso m.GetParameters().Length >= args.Length)

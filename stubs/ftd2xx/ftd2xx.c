@@ -7,6 +7,7 @@
      DC590_EE      the board's stored EE string, first field of the "I" reply (default SOLTEDOR)
      DC590_REG0    status register 0, read-only (default 0x04, LOK set)
      DC590_REG11   REV/PART register 11, read-only (default 0x01, part 1)
+     DC590_CABLE   0 = the ribbon cable to the chip is off: register reads get no reply (default 1)
    All boards share one register file and one reply queue; registers 1..10 and 32..37 start at 0.
    The state lives for the whole process, so values survive close and reopen. Handle = board+1. */
 #include <stdio.h>
@@ -14,7 +15,7 @@
 #include <string.h>
 #include <stdint.h>
 
-static int boards = 1;
+static int boards = 1, cable = 1;
 static const char *ee = "SOLTEDOR";
 static unsigned char reg[64];
 static char q[8192];
@@ -29,9 +30,10 @@ static int envint(const char *n, int d)
 __attribute__((constructor)) static void init(void)
 {
     boards = envint("DC590_BOARDS", 1);
-    if (getenv("DC590_EE")) ee = getenv("DC590_EE");
+    ee = getenv("DC590_EE") ? getenv("DC590_EE") : "SOLTEDOR";
     reg[0] = envint("DC590_REG0", 4);
     reg[11] = envint("DC590_REG11", 1);
+    cable = envint("DC590_CABLE", 1);
 }
 
 static int ok(int h) { return h > 0 && h <= boards; }
@@ -106,7 +108,7 @@ int FT_Write(int h, const char *b, int n, int *done)
             r = r == 11 ? 0 : (r + 1) & 63;
         } else if (c == 'R') {
             snprintf(t, sizeof t, "%02X", reg[r]);
-            put(t);
+            if (cable) put(t);
             r = r == 11 ? 0 : (r + 1) & 63;
         } else {  /* X ends the frame; anything else drops it, a new x starts over */
             r = -1;
