@@ -137,9 +137,13 @@ Partial Public Class Form46
     End Sub
 
 
-    Private Sub RegisterTabPag_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RegisterTabPage.Enter
+    ''' <summary>
+    ''' Runs when the tab is chosen: Mono raises the page's Enter also when the focus moves between
+    ''' its group boxes, and that read undid the values typed or toggled in the boxes before a write.
+    ''' </summary>
+    Private Sub RegisterTabPag_Enter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TabControlEventArgs) Handles MainTabControl.Selected
 
-        updateAllRegBoxes(True)
+        If e.TabPage Is RegisterTabPage Then updateAllRegBoxes(True)
 
     End Sub
 

@@ -57,22 +57,26 @@ Public Class BoardTests
     Public Sub RegisterTabReadsWritesAndTogglesBits()
         WithMainWindow(DialogResult.No,
             Sub(form)
+                ' A click takes the focus first, as the mouse does.
+                Dim click = Sub(c As Control)
+                                c.Focus()
+                                Run(c, "OnClick", EventArgs.Empty)
+                            End Sub
                 form.MainTabControl.SelectedTab = form.RegisterTabPage
-                Application.DoEvents()
-                form.TBR3.Text = "5A"
-                form.Wr03Button.PerformClick()
+                form.TBR3.Focus() : form.TBR3.Text = "5A"
+                click(form.Wr03Button)
                 form.TBR3.Text = "0"
-                form.Rd03Button.PerformClick()
+                click(form.Rd03Button)
                 Assert.Equal("5A", form.TBR3.Text)
-                form.TBR9.Text = "C8"
-                form.WrAllButton.PerformClick()
-                Run(form.BB090, "OnClick", EventArgs.Empty)
+                form.TBR9.Focus() : form.TBR9.Text = "C8"
+                click(form.WrAllButton)
+                click(form.BB090)
                 Assert.Equal("C9", form.TBR9.Text)
                 Assert.Equal(Drawing.Color.Ivory, form.BB090.BackColor)
-                form.Wr09Button.PerformClick()
-                form.DecButton.Checked = True
+                click(form.Wr09Button)
+                click(form.DecButton)
                 form.TBR9.Text = "0"
-                form.RdAllButton.PerformClick()
+                click(form.RdAllButton)
                 Assert.Equal({"4", "90", "201", "1"}, {form.TBR0.Text, form.TBR3.Text, form.TBR9.Text, form.TBRB.Text})
             End Sub)
     End Sub
