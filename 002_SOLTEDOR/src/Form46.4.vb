@@ -441,7 +441,7 @@ Partial Public Class Form46
     End Sub
 
     Private Sub updateFreqsVal()                                                                                                            'Thus sub updates the VCO/O frequency and the RF frequency after a change in the input frequency, a divider or the current RF/VCO target
-        Dim PARTnum As Short, BD As Integer, Fref As Double, Fpfd As Double, Fvco As Double, Ffb As Double, Frf As Double, unitString As String = "", normFont As Font = New Font(RefTextBox.Font, FontStyle.Regular), boldFont As Font = New Font(RefTextBox.Font, FontStyle.Regular), Ftabs As Double, RDiv As Integer, NDiv As Integer, ODiv As Integer
+        Dim PARTnum As Short, BD As Integer, Fref As Double, Fpfd As Double, Fvco As Double, Ffb As Double, Frf As Double, unitString As String = "", normFont As Font = New Font(RefTextBox.Font, FontStyle.Regular), boldFont As Font = New Font(RefTextBox.Font, FontStyle.Bold), Ftabs As Double, RDiv As Integer, NDiv As Integer, ODiv As Integer
         ' Frequencies come from the box text, not the registers. The R, N and O boxes go through
         ' Val, so they rely on the text already being decimal.
         Fref = parseDbl(Trim(RefTextBox.Text)) : RDiv = Val(Trim(RTextBox.Text)) : NDiv = Val(Trim(NTextBox.Text)) : ODiv = Val(Trim(OTextBox.Text))
@@ -477,7 +477,7 @@ Partial Public Class Form46
         If oobTest(Fpfd, Val(My.Resources.FpfdMin), Val(My.Resources.FpfdMax)) Then FpfdTextBox.ForeColor = Color.Red : FpfdTextBox.Font = boldFont Else FpfdTextBox.ForeColor = Color.Black : FpfdTextBox.Font = normFont
     End Sub
 
-    Private Sub BSTBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True)
+    Private Sub BSTBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles BSTBox.CheckedChanged
         If SuspendEvents Then Exit Sub
         ' VB True is -1, so negating Checked stores 1 for checked and 0 for unchecked. With
         ' writePart False only the held value changes and the comm box is not updated.
@@ -489,7 +489,7 @@ Partial Public Class Form46
         Regs6946.AutoRead = readPart : BSTBox.Checked = -Regs6946.BST
     End Sub
 
-    Private Sub FILTBox_SelectedIndexChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True)
+    Private Sub FILTBox_SelectedIndexChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles FILTBox.SelectedIndexChanged
         If SuspendEvents Then Exit Sub
         Regs6946.AutoWrite = writePart : Regs6946.FILT = Val(FILTBox.Text) : If writePart Then updateCommBox()
     End Sub
@@ -498,7 +498,7 @@ Partial Public Class Form46
         Regs6946.AutoRead = readPart : FILTBox.Text = Format(Regs6946.FILT, "")
     End Sub
 
-    Private Sub CPINVBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True)
+    Private Sub CPINVBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles CPINVBox.CheckedChanged
         If SuspendEvents Then Exit Sub
         Regs6946.AutoWrite = writePart : Regs6946.CPinv = -CPINVBox.Checked : If writePart Then Call RefreshStatButton_Click(Nothing, Nothing, True)
     End Sub
@@ -507,7 +507,7 @@ Partial Public Class Form46
         Regs6946.AutoRead = readPart : CPINVBox.Checked = -Regs6946.CPinv
     End Sub
 
-    Private Sub CPWIDEBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True)
+    Private Sub CPWIDEBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles CPWIDEBox.CheckedChanged
         If SuspendEvents Then Exit Sub
         Regs6946.AutoWrite = writePart : Regs6946.CPwide = -CPWIDEBox.Checked : If writePart Then Call RefreshStatButton_Click(Nothing, Nothing, True)
     End Sub
@@ -516,7 +516,7 @@ Partial Public Class Form46
         Regs6946.AutoRead = readPart : CPWIDEBox.Checked = -Regs6946.CPwide
     End Sub
 
-    Private Sub CPRSTBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True)
+    Private Sub CPRSTBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles CPRSTBox.CheckedChanged
         If SuspendEvents Then Exit Sub
         ' Unchecking clears this box's tooltip before the register changes.
         If Not CPRSTBox.Checked Then ToolTipCPActive.SetToolTip(CPRSTBox, "")
@@ -527,7 +527,7 @@ Partial Public Class Form46
         Regs6946.AutoRead = readPart : CPRSTBox.Checked = -Regs6946.CPrst : If Not CPRSTBox.Checked Then ToolTipCPActive.SetToolTip(CPRSTBox, "")
     End Sub
 
-    Private Sub CPUPBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True)
+    Private Sub CPUPBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles CPUPBox.CheckedChanged
         If SuspendEvents Then Exit Sub
         If Not CPUPBox.Checked Then ToolTipCPActive.SetToolTip(CPUPBox, "")
         Regs6946.AutoWrite = writePart : Regs6946.CPup = -CPUPBox.Checked : If writePart Then Call RefreshStatButton_Click(Nothing, Nothing, True)
@@ -537,7 +537,7 @@ Partial Public Class Form46
         Regs6946.AutoRead = readPart : CPUPBox.Checked = -Regs6946.CPup
     End Sub
 
-    Private Sub CPDNBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True)
+    Private Sub CPDNBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles CPDNBox.CheckedChanged
         If SuspendEvents Then Exit Sub
         If Not CPDNBox.Checked Then ToolTipCPActive.SetToolTip(CPDNBox, "")
         Regs6946.AutoWrite = writePart : Regs6946.CPdn = -CPDNBox.Checked : If writePart Then Call RefreshStatButton_Click(Nothing, Nothing, True)
@@ -547,7 +547,7 @@ Partial Public Class Form46
         Regs6946.AutoRead = readPart : CPDNBox.Checked = -Regs6946.CPdn
     End Sub
 
-    Private Sub CPBox_SelectedIndexChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True)
+    Private Sub CPBox_SelectedIndexChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles CPBox.SelectedIndexChanged
         If SuspendEvents Then Exit Sub
         Regs6946.AutoWrite = writePart : Regs6946.CP = getCPIndex(CPBox.Text) : If writePart Then Call RefreshStatButton_Click(Nothing, Nothing, True)
     End Sub

@@ -23,7 +23,7 @@ Partial Public Class Form46
     ''' The optional parameters let this be called directly as well as from the event. Passing
     ''' writePart False sets the register with AutoWrite off and skips the status refresh.
     ''' </summary>
-    Private Sub CPCHIBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True)
+    Private Sub CPCHIBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles CPCHIBox.CheckedChanged
         ' While SuspendEvents is True, the boxes are being filled from the part, so nothing is
         ' written back.
         If SuspendEvents Then Exit Sub
@@ -41,7 +41,7 @@ Partial Public Class Form46
         CPCHIBox.Checked = CBool(-Regs6946.CPchi)
     End Sub
 
-    Private Sub CPCLOBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True)
+    Private Sub CPCLOBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles CPCLOBox.CheckedChanged
         If SuspendEvents Then Exit Sub
         Regs6946.AutoWrite = writePart
         Regs6946.CPclo = CByte(-CPCLOBox.Checked)
@@ -53,7 +53,7 @@ Partial Public Class Form46
         CPCLOBox.Checked = CBool(-Regs6946.CPclo)
     End Sub
 
-    Private Sub CPMIDBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True)
+    Private Sub CPMIDBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles CPMIDBox.CheckedChanged
         If SuspendEvents Then Exit Sub
         ' The warning balloon is cleared as soon as the condition is removed. showCPToolTip only
         ' sets balloons again after a CAL.
@@ -69,7 +69,7 @@ Partial Public Class Form46
         If Not CPMIDBox.Checked Then ToolTipCPActive.SetToolTip(CPMIDBox, "")
     End Sub
 
-    Private Sub LKENBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True)
+    Private Sub LKENBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles LKENBox.CheckedChanged
         If SuspendEvents Then Exit Sub
         Regs6946.AutoWrite = writePart
         Regs6946.LKEN = CByte(-LKENBox.Checked)
@@ -81,7 +81,7 @@ Partial Public Class Form46
         LKENBox.Checked = CBool(-Regs6946.LKEN)
     End Sub
 
-    Private Sub LKWINBox_SelectedIndexChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True)
+    Private Sub LKWINBox_SelectedIndexChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles LKWINBox.SelectedIndexChanged
         If SuspendEvents Then Exit Sub
         Regs6946.AutoWrite = writePart
         Dim lkw As String = LKWINBox.Text
@@ -100,7 +100,7 @@ Partial Public Class Form46
         LKWINBox.Text = LKWINList(Regs6946.LKWIN)
     End Sub
 
-    Private Sub LKCTBox_SelectedIndexChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True)
+    Private Sub LKCTBox_SelectedIndexChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles LKCTBox.SelectedIndexChanged
         If SuspendEvents Then Exit Sub
         Regs6946.AutoWrite = writePart
         Dim lkc As String = LKCTBox.Text
@@ -139,7 +139,7 @@ Partial Public Class Form46
         TLOBox.Checked = CBool(-Regs6946.TLO)
     End Sub
 
-    Private Sub x5Box_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True)
+    Private Sub x5Box_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles x5Box.CheckedChanged
         If SuspendEvents Then Exit Sub
         Regs6946.AutoWrite = writePart
         Regs6946.x(5) = CByte(-x5Box.Checked)
@@ -156,7 +156,7 @@ Partial Public Class Form46
         x5Box.Checked = CBool(-Regs6946.x(5))
     End Sub
 
-    Private Sub x2Box_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True)
+    Private Sub x2Box_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles x2Box.CheckedChanged
         If SuspendEvents Then Exit Sub
         Regs6946.AutoWrite = writePart
         Regs6946.x(2) = CByte(-x2Box.Checked)
@@ -171,7 +171,7 @@ Partial Public Class Form46
         x2Box.Checked = CBool(-Regs6946.x(2))
     End Sub
 
-    Private Sub x1Box_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True)
+    Private Sub x1Box_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles x1Box.CheckedChanged
         If SuspendEvents Then Exit Sub
         Regs6946.AutoWrite = writePart
         Regs6946.x(1) = CByte(-x1Box.Checked)
@@ -186,7 +186,7 @@ Partial Public Class Form46
         x1Box.Checked = CBool(-Regs6946.x(1))
     End Sub
 
-    Private Sub x0Box_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True)
+    Private Sub x0Box_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles x0Box.CheckedChanged
         If SuspendEvents Then Exit Sub
         Regs6946.AutoWrite = writePart
         Regs6946.x(0) = CByte(-x0Box.Checked)
@@ -206,7 +206,7 @@ Partial Public Class Form46
         StatBox.Text = Format(Regs6946.STAT())
     End Sub
 
-    Private Sub PDALLBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True)
+    Private Sub PDALLBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles PDALLBox.CheckedChanged
         If SuspendEvents Then Exit Sub
         ' PDALL, PDPLL and PDVCO share the PowerGroupBox balloon. Unchecking any one of them
         ' clears it.
@@ -221,7 +221,7 @@ Partial Public Class Form46
         PDALLBox.Checked = CBool(-Regs6946.PDALL)
     End Sub
 
-    Private Sub PDPLLBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True)
+    Private Sub PDPLLBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles PDPLLBox.CheckedChanged
         If SuspendEvents Then Exit Sub
         If Not PDPLLBox.Checked Then ToolTipCPActive.SetToolTip(PowerGroupBox, "")
         Regs6946.AutoWrite = writePart
@@ -234,7 +234,7 @@ Partial Public Class Form46
         PDPLLBox.Checked = CBool(-Regs6946.PDPLL)
     End Sub
 
-    Private Sub PDVCOBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True)
+    Private Sub PDVCOBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles PDVCOBox.CheckedChanged
         If SuspendEvents Then Exit Sub
         If Not PDVCOBox.Checked Then ToolTipCPActive.SetToolTip(PowerGroupBox, "")
         Regs6946.AutoWrite = writePart
@@ -247,7 +247,7 @@ Partial Public Class Form46
         PDVCOBox.Checked = CBool(-Regs6946.PDVCO)
     End Sub
 
-    Private Sub PDOUTBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True)
+    Private Sub PDOUTBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles PDOUTBox.CheckedChanged
         If SuspendEvents Then Exit Sub
         If Not PDOUTBox.Checked Then ToolTipCPActive.SetToolTip(PDOUTBox, "")
         Regs6946.AutoWrite = writePart
@@ -260,7 +260,7 @@ Partial Public Class Form46
         PDOUTBox.Checked = CBool(-Regs6946.PDOUT)
     End Sub
 
-    Private Sub PDREFOBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True)
+    Private Sub PDREFOBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles PDREFOBox.CheckedChanged
         If SuspendEvents Then Exit Sub
         Regs6946.AutoWrite = writePart
         Regs6946.PDREFO = CByte(-PDREFOBox.Checked)
@@ -272,7 +272,7 @@ Partial Public Class Form46
         PDREFOBox.Checked = CBool(-Regs6946.PDREFO)
     End Sub
 
-    Private Sub PORBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True)
+    Private Sub PORBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles PORBox.CheckedChanged
         If SuspendEvents Then Exit Sub
         Regs6946.AutoWrite = writePart
         Regs6946.POR = CByte(-PORBox.Checked)
@@ -289,7 +289,7 @@ Partial Public Class Form46
         PORBox.Checked = CBool(-Regs6946.POR)
     End Sub
 
-    Private Sub OMUTEBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True)
+    Private Sub OMUTEBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles OMUTEBox.CheckedChanged
         If SuspendEvents Then Exit Sub
         If Not OMUTEBox.Checked Then ToolTipCPActive.SetToolTip(OMUTEBox, "")
         Regs6946.AutoWrite = writePart
@@ -302,7 +302,7 @@ Partial Public Class Form46
         OMUTEBox.Checked = CBool(-Regs6946.OMUTE)
     End Sub
 
-    Private Sub RFOBox_SelectedIndexChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True)
+    Private Sub RFOBox_SelectedIndexChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles RFOBox.SelectedIndexChanged
         If SuspendEvents Then Exit Sub
         Regs6946.AutoWrite = writePart
         ' Val takes the leading number and gives 0 for non-numeric text, and Int drops any
@@ -317,7 +317,7 @@ Partial Public Class Form46
         RFOBox.Text = Format(Regs6946.RFO)
     End Sub
 
-    Private Sub BDBox_SelectedIndexChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True)
+    Private Sub BDBox_SelectedIndexChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles BDBox.SelectedIndexChanged
         If SuspendEvents Then Exit Sub
         Regs6946.AutoWrite = writePart
         Regs6946.BD = getBDIndex(BDBox.Text)
@@ -353,7 +353,7 @@ Partial Public Class Form46
         End If
     End Sub
 
-    Private Sub CALBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True)
+    Private Sub CALBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles CALBox.CheckedChanged
         If SuspendEvents Then Exit Sub
         Dim oldSuspendEvents As Boolean = SuspendEvents
         ' CAL is treated as a one-shot action. Events stay suspended while it is written and then
@@ -363,13 +363,13 @@ Partial Public Class Form46
         With Regs6946
             If CALBox.Checked Then
                 .AutoRead = False 'Int6946reg disabled for group function
-                ' For REV below 2, ENABS and ENVCO are set to 255 with AutoWrite off. This happens
+                ' For REV below 2, ENABS and ENVCO are set to 1 with AutoWrite off. This happens
                 ' before AutoWrite is restored for the CAL assignment, so their order relative to
                 ' CAL must stay as is.
                 If .REV < 2 Then
                     .AutoWrite = False
-                    .ENABS = 255
-                    .ENVCO = 255
+                    .ENABS = 1
+                    .ENVCO = 1
                 End If
                 .AutoWrite = writePart
                 .CAL = 1
@@ -487,7 +487,7 @@ Partial Public Class Form46
         End If
     End Sub
 
-    Private Sub MABSBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True)
+    Private Sub MABSBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles MABSBox.CheckedChanged
         If SuspendEvents Then Exit Sub
         Regs6946.AutoWrite = writePart
         ' The negated Boolean is 1 or 0, the same as the CByte form used elsewhere, and is
@@ -501,7 +501,7 @@ Partial Public Class Form46
         MABSBox.Checked = CBool(-Regs6946.MABS)
     End Sub
 
-    Private Sub ALCENBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True)
+    Private Sub ALCENBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles ALCENBox.CheckedChanged
         If SuspendEvents Then Exit Sub
         Regs6946.AutoWrite = writePart
         Regs6946.ALCEN = CByte(-ALCENBox.Checked)
@@ -513,7 +513,7 @@ Partial Public Class Form46
         ALCENBox.Checked = CBool(-Regs6946.ALCEN)
     End Sub
 
-    Private Sub ALCULOKBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True)
+    Private Sub ALCULOKBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles ALCULOKBox.CheckedChanged
         If SuspendEvents Then Exit Sub
         Regs6946.AutoWrite = writePart
         Regs6946.ALCULOK = CByte(-ALCULOKBox.Checked)
@@ -525,7 +525,7 @@ Partial Public Class Form46
         ALCULOKBox.Checked = CBool(-Regs6946.ALCULOK)
     End Sub
 
-    Private Sub ALCABSBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True)
+    Private Sub ALCABSBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles ALCABSBox.CheckedChanged
         If SuspendEvents Then Exit Sub
         Regs6946.AutoWrite = writePart
         Regs6946.ALCABS = CByte(-ALCABSBox.Checked)
@@ -537,7 +537,7 @@ Partial Public Class Form46
         ALCABSBox.Checked = CBool(-Regs6946.ALCABS)
     End Sub
 
-    Private Sub ALCMONBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True)
+    Private Sub ALCMONBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles ALCMONBox.CheckedChanged
         If SuspendEvents Then Exit Sub
         Regs6946.AutoWrite = writePart
         Regs6946.ALCMON = CByte(-ALCMONBox.Checked)
@@ -559,7 +559,7 @@ Partial Public Class Form46
         ALCHIBox.Checked = CBool(-Regs6946.ALCHI)
     End Sub
 
-    Private Sub x4Box_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True)
+    Private Sub x4Box_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles x4Box.CheckedChanged
         If SuspendEvents Then Exit Sub
         Regs6946.AutoWrite = writePart
         Regs6946.x(4) = CByte(-x4Box.Checked)
@@ -574,7 +574,7 @@ Partial Public Class Form46
         x4Box.Checked = CBool(-Regs6946.x(4))
     End Sub
 
-    Private Sub x3Box_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True)
+    Private Sub x3Box_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles x3Box.CheckedChanged
         If SuspendEvents Then Exit Sub
         Regs6946.AutoWrite = writePart
         Regs6946.x(3) = CByte(-x3Box.Checked)

@@ -165,7 +165,7 @@ Partial Public Class Form46
     ''' The optional arguments let this run both as the button handler and from code; with readPart
     ''' False the status boxes are set from the register copy with no chip access.
     ''' </summary>
-    Private Sub RefreshStatButton_Click(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal readPart As Boolean = True)
+    Private Sub RefreshStatButton_Click(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal readPart As Boolean = True) Handles RefreshStatButton.Click
 
         ' Events stay suspended while the status boxes are set from code, so their change handlers
         ' return early instead of acting on values that came from the chip.
