@@ -396,7 +396,7 @@ Partial Public Class Form46
         If getSetting Then
             R = settings.R
         Else
-            R = toDec(RDsgnBox.Text)
+            R = toDec(RDsgnBox.Text, False)
             ' The value is clamped to the resource limits, and Int then truncates it to a whole
             ' divider. The load path shows the stored value without writing it back.
             R = CInt(Int(limit(R, Val(My.Resources.Rmin), Val(My.Resources.Rmax))))
@@ -428,7 +428,7 @@ Partial Public Class Form46
         If getSetting Then
             N = settings.N
         Else
-            N = toDec(NDsgnBox.Text)
+            N = toDec(NDsgnBox.Text, False)
             ' This is clamped between the Nmin and Nmax resources and then truncated. For example,
             ' 80.9 within range is stored as 80.
             N = CInt(Int(limit(N, Val(My.Resources.Nmin), Val(My.Resources.Nmax))))

@@ -487,7 +487,7 @@ Partial Public Class Form46
 #Region "Automatic Part Configuration"
 
 
-    Private Sub SuggestButton_Click(Optional sender As Object = Nothing, Optional e As EventArgs = Nothing, Optional doBW As Boolean = True)
+    Private Sub SuggestButton_Click(Optional sender As Object = Nothing, Optional e As EventArgs = Nothing, Optional doBW As Boolean = True) Handles SuggestButton.Click
         Dim Fref As Double
         Dim Freq As Double
         Dim Ferr As Double
@@ -610,7 +610,7 @@ Partial Public Class Form46
                             M = R
                         End If
                     Next
-                    R = M
+                    If lowerRerr < 1.0E+9 Then R = M
                     Ferr = lowerRerr
                     displayRError(Fref, Fpfd, Fstep, Ferr, D, R)
                     If R <= 0 Then
@@ -825,7 +825,7 @@ Partial Public Class Form46
             R = Int(Fref / Fpfd + 0.5)
             lowF = Fref / (R * O)
             ' A step that is a whole multiple of lowF, to within 1 Hz, counts as exact.
-            If Fstep Mod lowF < MAXSTEPERROR Then
+            If (Fstep + MAXSTEPERROR) Mod lowF < 2 * MAXSTEPERROR Then
                 FstepErr = 0.0
             Else
                 FstepErr = Abs(Fstep - lowF)

@@ -85,7 +85,7 @@ Partial Public Class Form46
             PartIdx = Regs6946.PART
             WantedBWHz = parseDbl(BWDsgnBox.Text) * KILO
             FpfdHz = settings(PartIdx) * MEGA
-            ' Rz = 2π·BW·N / (Icp·Fpfd). For BW 100 kHz, N 400, Icp 11.2 mA and Fpfd 10 MHz this
+            ' Rz = 2π·BW·N / (Icp·Kvco). For BW 100 kHz, N 400, Icp 11.2 mA and Kvco 10 MHz/V this
             ' gives about 2244 ohms. Dividing by 1.0001 puts the result just under the exact value
             ' before it is rounded.
             .RzOhms = TwoPi * WantedBWHz * .N / (.ICPmA * MILLI * FpfdHz) / 1.0001
@@ -176,6 +176,8 @@ Partial Public Class Form46
             .FILT = Regs6946.FILT
             .B = Regs6946.BD
             .CP = Regs6946.CP
+            .ICPmA = Val(CPList(.CP))
+            .Bcount = Int(Val(BDList(.B)))
             .LKWIN = Regs6946.LKWIN
             .FrefMHz = .FrefSysMHz
         End With

@@ -122,7 +122,7 @@ Public Module settings
         Public ReadOnly Property CalcBWkHz(ByVal part As Short) As Double
             Get
                 If N > 0 Then
-                    Return ICPmA * RzOhms * CalcKvcoMHzV(part) / (CalcFpfdMHz() * N * 2 * Math.PI)
+                    Return ICPmA * RzOhms * CalcKvcoMHzV(part) / (N * 2 * Math.PI)
                 Else
                     Return 0
                 End If
