@@ -24,7 +24,7 @@ Public Class PrintHelpTests
             End Sub)
         ' The preview window has no title.
         Assert.Equal({"Page Setup", "", "Print"}, texts.Skip(1))
-        For i As Integer = 1 To 50
+        For i As Integer = 1 To 150
             If CompletedPrintJobs() > jobs Then Exit For
             Threading.Thread.Sleep(200)
         Next
