@@ -35,28 +35,10 @@ Public Class InstallCleanTests
 
     ' Waits for a visible window of the process with the given title and sends it keys.
     Private Shared Sub Answer(title As String, ParamArray keys() As String)
-        Dim window As String = ""
-        For i As Integer = 1 To 100
-            window = Xdotool("search --onlyvisible --name ""^" & title & "$""").Trim()
-            If window <> "" Then Exit For
-            Threading.Thread.Sleep(200)
-        Next
+        Dim window As String = WaitForWindow(title)
         Assert.NotEqual("", window)
-        Threading.Thread.Sleep(300)
-        Xdotool("key --window " & window.Split(ChrW(10))(0) & " " & String.Join(" ", keys))
+        Xdotool("key --window " & window & " " & String.Join(" ", keys))
     End Sub
-
-    Private Shared Function Xdotool(args As String) As String
-        Dim info As New ProcessStartInfo("xdotool", args)
-        info.UseShellExecute = False
-        info.RedirectStandardOutput = True
-        info.RedirectStandardError = True
-        Using p As Process = Process.Start(info)
-            Dim output As String = p.StandardOutput.ReadToEnd()
-            p.WaitForExit()
-            Return output
-        End Using
-    End Function
 
     Private Shared Sub AssertExits(p As Process)
         Assert.True(p.WaitForExit(20000), "the program is still running")

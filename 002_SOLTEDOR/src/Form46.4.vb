@@ -97,8 +97,9 @@ Partial Public Class Form46
     End Sub
 
     Private Sub bitBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)                                                           'This subroutine toggles the clicked bit of the register box value and redraws that register's boxes
-        Dim reg As Byte = bitBoxes.IndexOf(sender) \ 8
-        Dim valDec As Integer = toDec(regBoxes(reg).Text, hexView) Xor (1 << (bitBoxes.IndexOf(sender) Mod 8))
+        Dim ind As Integer = bitBoxes.IndexOf(sender)
+        Dim reg As Byte = ind \ 8
+        Dim valDec As Integer = toDec(regBoxes(reg).Text, hexView) Xor (1 << (ind Mod 8))
         If hexView Then regBoxes(reg).Text = Hex(valDec) Else regBoxes(reg).Text = Format(valDec, "")
         Call updateBitBox(reg, valDec)
     End Sub

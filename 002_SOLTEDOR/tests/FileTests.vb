@@ -35,9 +35,7 @@ Public Class FileTests
                 form.Regs6946(5) = 0
                 Accept(form.OpenFileDialog1, file)
                 Assert.Equal(321, form.settings.N)
-                Dim part As New Global.SOLTEDOR.SOLTEDOR
-                part.readRegs(0, 11, False, False)
-                Assert.Equal(&H5A, CInt(part(5)))
+                Assert.Equal(&H5A, CInt(Held(5)))
             End Sub)
     End Sub
 

@@ -124,13 +124,3 @@ Public Class LoopDesignTests
     End Sub
 
 End Class
-
-Public Module Design
-
-    ' Types into a box of the Loop Design tab and presses Enter, as the user does.
-    Public Sub TypeIn(form As Form46, box As TextBox, text As String)
-        box.Text = text
-        Run(form, box.Name & "_KeyDown", box, New KeyEventArgs(Keys.Return))
-    End Sub
-
-End Module

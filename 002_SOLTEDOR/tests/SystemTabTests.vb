@@ -5,32 +5,13 @@ Imports Xunit
 ' Job S4, the System tab: each control writes its field to the board stand-in's registers.
 Public Class SystemTabTests
 
-    ' What the stand-in holds in a register, read through a SOLTEDOR of its own.
-    Friend Shared Function Held(reg As Byte) As Byte
-        Dim board As New SOLTEDOR
-        board.readRegs(0, 11)
-        Return board(reg)
-    End Function
-
-    ' Writes a register behind the window's back.
-    Friend Shared Sub Hold(reg As Byte, value As Byte)
-        Dim board As New SOLTEDOR With {.AutoWrite = True}
-        board(reg) = value
-    End Sub
-
-    ' Types into an entry box and presses Enter.
-    Friend Shared Sub Enter(form As Form46, box As TextBox, text As String)
-        box.Text = text
-        Run(form, box.Name & "_KeyDown", box, New KeyEventArgs(Keys.Enter))
-    End Sub
-
     ' Fref 100, R 10, N 300, O 2, BD 12: Fpfd 10, Fvco 3000, Frf 1500, Fcal 0.833 MHz.
     Friend Shared Sub ValidPlan(form As Form46)
         form.OTextBox.SelectedIndex = 1
         form.BDBox.SelectedIndex = 1
-        Enter(form, form.RefTextBox, "100")
-        Enter(form, form.RTextBox, "10")
-        Enter(form, form.NTextBox, "300")
+        TypeIn(form, form.RefTextBox, "100")
+        TypeIn(form, form.RTextBox, "10")
+        TypeIn(form, form.NTextBox, "300")
     End Sub
 
     <Fact>
@@ -66,7 +47,7 @@ Public Class SystemTabTests
                 For Each row In {(form.RTextBox, "12", True), (form.NTextBox, "345", True), (form.RTextBox, "13", False)}
                     If Not row.Item3 Then form.AutoCALToolStripMenuItem.PerformClick()
                     Hold(7, 0)
-                    Enter(form, row.Item1, row.Item2)
+                    TypeIn(form, row.Item1, row.Item2)
                     Assert.Equal(row.Item3, (Held(7) And 2) = 2)
                 Next
                 Assert.Equal(13, Held(4))
@@ -82,16 +63,16 @@ Public Class SystemTabTests
                 Dim shown = Function() String.Join(" ", {form.RefTextBox, form.FpfdTextBox, form.VCOTextBox, form.RFTextBox, form.FabsTextBox}.Select(Function(b) b.Text & If(b.ForeColor = Color.Red And b.Font.Bold, "!", "")))
                 ValidPlan(form)
                 Assert.Equal("100.000 10.0000 3000.000 1500.000 833.3333", shown())
-                Enter(form, form.NTextBox, "400")
+                TypeIn(form, form.NTextBox, "400")
                 Assert.Equal("100.000 10.0000 4000.000! 2000.000 833.3333", shown())
-                Enter(form, form.RTextBox, "1023")
+                TypeIn(form, form.RTextBox, "1023")
                 Assert.Equal("100.000 97.7517! 39.101! 19.550! 8.1460", shown())
-                Enter(form, form.RefTextBox, "5")
+                TypeIn(form, form.RefTextBox, "5")
                 form.BDBox.SelectedIndex = 0
-                Enter(form, form.RTextBox, "1")
-                Enter(form, form.NTextBox, "600")
+                TypeIn(form, form.RTextBox, "1")
+                TypeIn(form, form.NTextBox, "600")
                 Assert.Equal("5.000! 5.0000 3000.000 1500.000 625.0000", shown())
-                Enter(form, form.RefTextBox, "10")
+                TypeIn(form, form.RefTextBox, "10")
                 Assert.Equal("10.000 10.0000 6000.000! 3000.000 1.2500!", shown())
             End Sub)
     End Sub

@@ -48,18 +48,18 @@ Public Class TroubleshootTests
                 Ready(form)
                 Try
                     Environment.SetEnvironmentVariable("DC590_BOARDS", "0")
-                    SystemTabTests.Held(0)
+                    Held(0)
                     Assert.Equal("!DC590 not found. Check USB cable. Close QuikEval.||", Troubleshoot(form, "commBox3", "commBox4", "freqBox1"))
                 Finally
                     Environment.SetEnvironmentVariable("DC590_BOARDS", Nothing)
-                    SystemTabTests.Held(0)
+                    Held(0)
                 End Try
-                SystemTabTests.Enter(form, form.RefTextBox, "5")
+                TypeIn(form, form.RefTextBox, "5")
                 Assert.Equal("!Fref out of range.||", Troubleshoot(form, "freqBox1", "freqBox2", "pdBox1"))
-                SystemTabTests.Enter(form, form.RefTextBox, "100")
-                SystemTabTests.Enter(form, form.NTextBox, "400")
+                TypeIn(form, form.RefTextBox, "100")
+                TypeIn(form, form.NTextBox, "400")
                 Assert.Equal("!Fvco out of range. Change N divider.|", Troubleshoot(form, "freqBox2", "pdBox1"))
-                SystemTabTests.Enter(form, form.NTextBox, "300")
+                TypeIn(form, form.NTextBox, "300")
                 Dim shown As String = ""
                 For Each box In {form.PDVCOBox, form.PDOUTBox, form.PDPLLBox, form.PDALLBox}
                     box.Checked = True

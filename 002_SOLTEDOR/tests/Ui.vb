@@ -67,6 +67,25 @@ Public Module Ui
         End Try
     End Sub
 
+    ' Types into an entry box and presses Enter, as the user does.
+    Public Sub TypeIn(form As Form46, box As TextBox, text As String)
+        box.Text = text
+        Run(form, box.Name & "_KeyDown", box, New KeyEventArgs(Keys.Enter))
+    End Sub
+
+    ' What the board stand-in holds in a register, read through a SOLTEDOR of its own.
+    Public Function Held(reg As Byte) As Byte
+        Dim board As New SOLTEDOR
+        board.readRegs(0, 11)
+        Return board(reg)
+    End Function
+
+    ' Writes a register of the board stand-in behind the window's back.
+    Public Sub Hold(reg As Byte, value As Byte)
+        Dim board As New SOLTEDOR With {.AutoWrite = True}
+        board(reg) = value
+    End Sub
+
     ' Calls a handler or other private member of the form by name.
     Public Function Run(target As Object, name As String, ParamArray args() As Object) As Object
         Dim method As MethodInfo = target.GetType().GetMethods(BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).First(Function(m) m.Name = name AndAlso m.GetParameters().Length >= args.Length)
