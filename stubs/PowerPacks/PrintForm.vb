@@ -18,11 +18,12 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
         End Sub
 
         ' Draws the whole window as the screen shows it (Mono's DrawToBitmap leaves out the child
-        ' controls), shrunk to fit within the margins if needed, on one page.
+        ' controls; a part off the screen stays blank), shrunk to fit within the margins if needed, on one page.
         Public Sub Print(ByVal frm As Form, ByVal opt As PrintOption)
             Dim bmp As New Bitmap(frm.Width, frm.Height)
+            Dim shown As Rectangle = Rectangle.Intersect(frm.Bounds, Screen.FromControl(frm).Bounds)
             Using g As Graphics = Graphics.FromImage(bmp)
-                g.CopyFromScreen(frm.Location, Point.Empty, frm.Size)
+                g.CopyFromScreen(shown.Location, New Point(shown.X - frm.Left, shown.Y - frm.Top), shown.Size)
             End Using
             Using doc As New PrintDocument
                 doc.DocumentName = DocumentName
