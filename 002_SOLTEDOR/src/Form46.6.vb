@@ -138,8 +138,9 @@ Partial Public Class Form46
 
 
     ''' <summary>
-    ''' Runs when the tab is chosen: Mono raises the page's Enter also when the focus moves between
-    ''' its group boxes, and that read undid the values typed or toggled in the boxes before a write.
+    ''' Runs when the tab is chosen, as do the System and Loop tabs' reads (theirs once the page
+    ''' shows): Mono raises a page's Enter also when the focus moves between its group boxes, and
+    ''' that read undid the values typed or toggled in the boxes before a write.
     ''' </summary>
     Private Sub RegisterTabPag_Enter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TabControlEventArgs) Handles MainTabControl.Selected
 
@@ -147,8 +148,9 @@ Partial Public Class Form46
 
     End Sub
 
-    Private Sub SystemTabPage_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SystemTabPage.Enter
+    Private Sub SystemTabPage_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MainTabControl.SelectedIndexChanged, MyBase.Shown
 
+        If MainTabControl.SelectedTab IsNot SystemTabPage Then Exit Sub
         updateAllSysBoxes(True)     'read chip now
 
         ' ActiveForm called through Form46 is the shared Form.ActiveForm; it is Nothing when no
@@ -159,9 +161,9 @@ Partial Public Class Form46
     End Sub
 
 
-    Private Sub LoopTabPage_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoopTabPage.Enter
+    Private Sub LoopTabPage_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MainTabControl.SelectedIndexChanged
 
-        updateAllLoopBoxes(True)    'Read register map now
+        If MainTabControl.SelectedTab Is LoopTabPage Then updateAllLoopBoxes(True)    'Read register map now
 
     End Sub
 

@@ -47,6 +47,7 @@ Public Class BoardTests
                 form.MainTabControl.SelectedTab = form.LoopTabPage
                 Application.DoEvents()
                 Assert.Equal(form.settings.VCOparams(0).FreqMinMHz, Val(form.FvcoMinDsgnBox.Text))
+                Assert.False(form.BDsgnBox.Visible Or form.FcalCalcBox.Visible)
                 form.MainTabControl.SelectedTab = form.RegisterTabPage
                 Application.DoEvents()
                 Assert.Equal("0", form.TBRB.Text)

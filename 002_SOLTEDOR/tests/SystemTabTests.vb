@@ -110,6 +110,19 @@ Public Class SystemTabTests
                 Hold(8, 0)
                 form.WrAllSysButton.PerformClick()
                 Assert.Equal(&H18, Held(8) And &H18)
+                ' Set with communication off, the focus moving from group to group, then written.
+                form.DisableToolStripMenuItem.PerformClick()
+                form.CPINVBox.Focus() : form.CPINVBox.Checked = True
+                form.PDOUTBox.Focus() : form.PDOUTBox.Checked = True
+                form.FILTBox.Focus() : form.FILTBox.SelectedIndex = 1
+                form.EnableToolStripMenuItem.PerformClick()
+                form.WrAllSysButton.Focus() : form.WrAllSysButton.PerformClick()
+                Assert.Equal({&H10, &H20, &H10}, {Held(2) And &H10, Held(8) And &H20, Held(10) And &H10})
+                ' Choosing the tab again reads the part.
+                Hold(2, 0)
+                form.MainTabControl.SelectedTab = form.RegisterTabPage
+                form.MainTabControl.SelectedTab = form.SystemTabPage
+                Assert.False(form.PDOUTBox.Checked)
             End Sub)
     End Sub
 
