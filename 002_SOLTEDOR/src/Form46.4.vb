@@ -90,7 +90,7 @@ Partial Public Class Form46
     Private Sub writeFromRegBox(ByVal startReg As Byte, ByVal endReg As Byte)                                                               'This subroutine writes the register box values to the part
         Regs6946.AutoWrite = False
         For ind As Byte = startReg To endReg
-            Regs6946(ind) = toDec(regBoxes(ind).Text, hexView)
+            Regs6946(ind) = limit(toDec(regBoxes(ind).Text, hexView), 0, 255)
         Next
         Call Regs6946.writeRegs(startReg, endReg, False, True)
         Call updateRegBox(startReg, endReg, False)
@@ -99,7 +99,7 @@ Partial Public Class Form46
     Private Sub bitBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)                                                           'This subroutine toggles the clicked bit of the register box value and redraws that register's boxes
         Dim ind As Integer = bitBoxes.IndexOf(sender)
         Dim reg As Byte = ind \ 8
-        Dim valDec As Integer = toDec(regBoxes(reg).Text, hexView) Xor (1 << (ind Mod 8))
+        Dim valDec As Integer = limit(toDec(regBoxes(reg).Text, hexView), 0, 255) Xor (1 << (ind Mod 8))
         If hexView Then regBoxes(reg).Text = Hex(valDec) Else regBoxes(reg).Text = Format(valDec, "")
         Call updateBitBox(reg, valDec)
     End Sub

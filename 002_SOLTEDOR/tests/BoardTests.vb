@@ -75,10 +75,16 @@ Public Class BoardTests
                 Assert.Equal("C9", form.TBR9.Text)
                 Assert.Equal(Drawing.Color.Ivory, form.BB090.BackColor)
                 click(form.Wr09Button)
+                ' A value above a byte is kept to 255, written or toggled.
+                form.TBR5.Text = "1FF"
+                click(form.Wr05Button)
+                form.TBR5.Text = "1FF"
+                click(form.BB050)
+                Assert.Equal("FE", form.TBR5.Text)
                 click(form.DecButton)
                 form.TBR9.Text = "0"
                 click(form.RdAllButton)
-                Assert.Equal({"4", "90", "201", "1"}, {form.TBR0.Text, form.TBR3.Text, form.TBR9.Text, form.TBRB.Text})
+                Assert.Equal({"4", "90", "255", "201", "1"}, {form.TBR0.Text, form.TBR3.Text, form.TBR5.Text, form.TBR9.Text, form.TBRB.Text})
             End Sub)
     End Sub
 
