@@ -365,11 +365,12 @@ Partial Public Class Form46
 
     Private Sub PrintOptionsMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintOptionsMenuItem.Click
 
-        ' PrintForm1 settings change only when the dialog returns OK; the printer and margins are
-        ' copied from PrintDocument1.
+        ' PrintForm1 settings change only when the dialog returns OK; the printer, margins and
+        ' orientation are copied from PrintDocument1.
         If PageSetupDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             PrintForm1.PrinterSettings = PrintDocument1.PrinterSettings
             PrintForm1.PrinterSettings.DefaultPageSettings.Margins = PrintDocument1.DefaultPageSettings.Margins
+            PrintForm1.PrinterSettings.DefaultPageSettings.Landscape = PrintDocument1.DefaultPageSettings.Landscape
         End If
 
     End Sub
