@@ -496,8 +496,8 @@ Partial Public Class Form46
                 ' entry 2 reads "16", then B is 2 and Bcount is 16.
                 settings.Bcount = CShort(Int(Val(BDList(settings.B))))
             End If
-            Me.ResumeLayout()
         End If
+        Me.ResumeLayout()
     End Sub
 
     Private Sub FILTDsgnBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FILTDsgnBox.SelectedIndexChanged
@@ -607,8 +607,8 @@ Partial Public Class Form46
             Else
                 settings.B_Lock = BDsgnLockBox.Checked
             End If
-            Me.ResumeLayout()
         End If
+        Me.ResumeLayout()
     End Sub
 
 

@@ -162,11 +162,11 @@ Partial Public Class Form46
         FpfdKHz = settings.CalcFpfdMHz * KILO
         ' Requires Fpfd to be at least 10.05 times the loop bandwidth. For example, Fpfd 100 MHz =
         ' 100000 kHz with BW 10000 kHz gives a ratio of 10, which warns and suggests less than
-        ' 10000 kHz. A BW of 0 gives an infinite or NaN ratio, which passes.
+        ' 9950.25 kHz. A BW of 0 gives an infinite or NaN ratio, which passes.
         If FpfdKHz / BWkHz < 10.05 Then
             tempStr = "    Calculated Loop Bandwidth Too High!!!" & _
                             StrDup(2, vbCrLf) & "Lower Loop Bandwidth to less than " & _
-                            Format(FpfdKHz / 10.0, "####0.00' kHz'")
+                            Format(FpfdKHz / 10.05, "####0.00' kHz'")
             MsgBox(tempStr)
             Return False
         End If
@@ -595,15 +595,15 @@ Partial Public Class Form46
                     ' O has been set or looked for, Fpfd hasn't
                     ' and no-one's looked for R yet
                     If OList.Count = 0 Then OList.Add(D)
-                    M = Int(My.Resources.Rmax)
+                    M = Int(My.Resources.Rmax) + 1
                     lowerRerr = 1.0E+9
                     ' OList is empty when O is locked; it then holds only D.
                     For Each O In OList
                         ' Nothing as Fpfd selects the divisor search in findR.
                         R = findR(Fref, Nothing, Fstep, Ferr, O)
                         ' A candidate is taken only if its R is in range and smaller than the best
-                        ' so far, so a lower error with a larger R is passed over. M starts at
-                        ' Rmax.
+                        ' so far, so a lower error with a larger R is passed over. M starts just
+                        ' above Rmax.
                         If Ferr <= lowerRerr And R > 0 And R < M Then
                             lowerRerr = Ferr
                             D = O

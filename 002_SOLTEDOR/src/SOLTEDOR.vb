@@ -631,7 +631,7 @@ Public Class SOLTEDOR
         ' The reply is kept in the shared field recString, which pollLok also overwrites.
         iStat = read590(ftHandle1, sendString, recString, iReadBytes)
 
-        iStat = close590(ftHandle1)      'close the port
+        close590(ftHandle1)      'close the port
         If iStat <> FT_OK Or iReadBytes <> numRegs Then	'acquisition error
             If showDialog = True Then MsgBox(" COM Error reading from part." + StrDup(2, vbCrLf) + "Is the ribbon cable connected?")
             Return -3

@@ -138,6 +138,7 @@ Public Module settings
                         ' Part 0 takes its noise reference frequency as the geometric mean of its
                         ' frequency range.
                         VCO0Freq = Math.Sqrt(VCOparams(part).FreqMinMHz * VCOparams(part).FreqMaxMHz)
+                        If Not VCO0Freq > 0 Then Throw New ArithmeticException()
                     Catch ex As Exception
                         VCO0Freq = CalcFvcoMHz()
                     End Try

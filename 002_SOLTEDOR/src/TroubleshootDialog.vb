@@ -461,8 +461,8 @@ Memset:
             msgstr(1, 1) = "VCO not calibrated. Set CAL bit."
             msgstr(2, 0) = "OK. B Divider in proper range."
             msgstr(2, 1) = "Set B Count to ensure Count >= (Fpfd / " & Format(Form46.FBTARGETMHZ(part), "#.00") & "MHz)."
-            msgstr(3, 0) = "OK. ALCEN, ALCCAL, or ALCULOK bit set."
-            msgstr(3, 1) = "Set at least one of ALCEN, ALCCAL, or ALCULOK bits."
+            msgstr(3, 0) = "OK. ALCEN, ALCABS, or ALCULOK bit set."
+            msgstr(3, 1) = "Set at least one of ALCEN, ALCABS, or ALCULOK bits."
             With Form46.Regs6946
                 ' Auto CAL is taken from the form settings, not from a register field.
                 If Not fillText(msgstr, vcoBoxes, 0, Form46.settings.AutoCAL) Then

@@ -195,6 +195,7 @@ Public Module plotting
             With plotChart.CreateGraphics
                 xDPI = .DpiX
                 ydpi = .DpiY
+                .Dispose()
             End With
             ' Ratios against 96 DPI; at 120 DPI the factor is 0.8.
             widthConst = 96 / xDPI
@@ -255,7 +256,7 @@ Public Module plotting
                 ' Y Axis Config
                 With .Axis(MSChart20Lib.VtChAxisId.VtChAxisIdY)
                     .AxisScale.type = MSChart20Lib.VtChScaleType.VtChScaleTypeLinear
-                    .CategoryScale.Auto = settings.GraphYAuto
+                    .ValueScale.Auto = settings.GraphYAuto
                     If Not settings.GraphYAuto Then
                         .ValueScale.Maximum = settings.GraphYMax
                         .ValueScale.Minimum = settings.GraphYMin

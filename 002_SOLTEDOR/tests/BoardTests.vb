@@ -48,6 +48,10 @@ Public Class BoardTests
                 Application.DoEvents()
                 Assert.Equal(form.settings.VCOparams(0).FreqMinMHz, Val(form.FvcoMinDsgnBox.Text))
                 Assert.False(form.BDsgnBox.Visible Or form.FcalCalcBox.Visible)
+                ' Hiding the B row leaves the window's layout working: the status strip follows a resize.
+                form.Height += 50
+                Application.DoEvents()
+                Assert.Equal(form.ClientSize.Height, form.StatusStrip1.Bottom)
                 form.MainTabControl.SelectedTab = form.RegisterTabPage
                 Application.DoEvents()
                 Assert.Equal("0", form.TBRB.Text)

@@ -74,6 +74,7 @@ Public Class LoopDesignTests
     <InlineData("R", "25 300 2 1 0 0", 100, 5, 1500, "25 750 2 0 0 1", "Fstep Error = 3000.000 kHz")>
     <InlineData("N", "10 480 2 1 0 0", 40, 5, 1200, "8 480 2 0 1 1", Nothing)>
     <InlineData("RN", "20 600 2 1 0 0", 100, 5, 1000, "20 600 3 0 0 1", Nothing)>
+    <InlineData("", "10 300 2 1 0 0", 102.3, 0.1, 1800, "1023 36000 2", Nothing)>
     <InlineData("BFL", "10 300 2 5 2 3", 100, 5, 1500, "10 300 2 5 2 3", Nothing)>
     <InlineData("", "10 300 2 1 0 0", 100, 5, 4000, "10 300 2", "Solution for VCO frequency and O divider not found.")>
     <InlineData("", "10 300 2 1 0 0", 100, 0.001, 1500, "10 300 2", "Solution for R not found (R = 50000 not allowed).")>
@@ -120,7 +121,7 @@ Public Class LoopDesignTests
                 f.LoopDesignButton.PerformClick()
             End Sub)
         Assert.Single(texts, Function(t) t.Contains("Too High"))
-        Assert.EndsWith("Lower Loop Bandwidth to less than 1000.00 kHz", texts.Last())
+        Assert.EndsWith("Lower Loop Bandwidth to less than 995.02 kHz", texts.Last())
     End Sub
 
 End Class

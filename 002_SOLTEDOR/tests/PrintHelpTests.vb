@@ -55,6 +55,8 @@ Public Class PrintHelpTests
         Dim window As Bitmap = Nothing
         Dim texts = WithMainWindow(DialogResult.OK,
             Sub(form)
+                ' New windows open further down and right each time; this one is kept on the screen.
+                form.Location = Point.Empty
                 form.PrintDocument1.DefaultPageSettings.Landscape = True
                 form.PrintOptionsMenuItem.PerformClick()
                 Assert.Same(form.PrintDocument1.PrinterSettings, form.PrintForm1.PrinterSettings)

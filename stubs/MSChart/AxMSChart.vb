@@ -126,9 +126,9 @@ Namespace AxMSChart20Lib
                 Nice(x0, x1, xLo, xHi, xDiv)
             End If
             With ax.ValueScale
-                If ax.CategoryScale.Auto OrElse .Maximum <= .Minimum Then
+                If .Auto OrElse .Maximum <= .Minimum Then
                     Nice(y0, y1, yLo, yHi, yDiv)
-                    .Minimum = yLo : .Maximum = yHi : .MajorDivision = CShort(yDiv)
+                    .Minimum = yLo : .Maximum = yHi : .MajorDivision = CShort(yDiv) : .Auto = True
                 Else
                     yLo = .Minimum : yHi = .Maximum : yDiv = Math.Max(1, CInt(.MajorDivision))
                 End If

@@ -36,8 +36,26 @@ Namespace MSChart20Lib
     Public Class CategoryScale
         Public Auto As Boolean = True
     End Class
+    ' Setting a limit turns automatic scaling off until Auto is set again.
     Public Class ValueScale
-        Public Minimum As Double, Maximum As Double = 100, MajorDivision As Short = 10
+        Public Auto As Boolean = True, MajorDivision As Short = 10
+        Private pMinimum As Double, pMaximum As Double = 100
+        Public Property Minimum As Double
+            Get
+                Return pMinimum
+            End Get
+            Set(ByVal value As Double)
+                pMinimum = value : Auto = False
+            End Set
+        End Property
+        Public Property Maximum As Double
+            Get
+                Return pMaximum
+            End Get
+            Set(ByVal value As Double)
+                pMaximum = value : Auto = False
+            End Set
+        End Property
     End Class
     Public Class Intersection
         Public Auto As Boolean = True, Point As Double
