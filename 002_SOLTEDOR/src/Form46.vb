@@ -11,6 +11,7 @@ Imports Microsoft.Win32
 Partial Public Class Form46
     Inherits System.Windows.Forms.Form
 
+#Region "Windows Form Designer generated code "
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
@@ -88,6 +89,7 @@ Partial Public Class Form46
     Friend WithEvents TabsLabel As System.Windows.Forms.Label
     Friend WithEvents TabsLabel2 As System.Windows.Forms.Label
     Friend WithEvents TabsTextBox As System.Windows.Forms.TextBox
+#End Region
 
     ''' <summary>
     ''' Long is a 64-bit signed integer here, so bit tests with And on it work across 64 bits, not
