@@ -1,6 +1,5 @@
 Imports System.Math
 Imports System.ComponentModel
-Imports Microsoft.VisualBasic.PowerPacks.Printing.Compatibility.VB6
 Imports System.Drawing.Printing
 
 Partial Public Class Form46

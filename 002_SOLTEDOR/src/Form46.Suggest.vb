@@ -491,13 +491,10 @@ Partial Public Class Form46
         Dim Fref As Double
         Dim Freq As Double
         Dim Ferr As Double
-        Dim Rerr As Double
-        Dim N As Integer
         Dim R As Integer
         Dim M As Integer
         Dim lowerRerr As Double
 
-        Dim Fvco As Double
         Dim Fpfd As Double
         Dim Frf As Double
         Dim Fstep As Double
@@ -708,7 +705,6 @@ Partial Public Class Form46
     Private Sub displayRFvsO(ByRef title As String, ByVal part As Short)
         Dim FmaxMHz As Double
         Dim FminMHz As Double
-        Dim FrefKHz As Double
         Dim FrfMinMHz As Double
         Dim FrfMaxMHz As Double
 
@@ -768,11 +764,8 @@ Partial Public Class Form46
         Dim lowerError As Double
         Dim lowerR As Integer
 
-        Dim FrefKHz As Double
         Dim R As Integer
-        Dim FpfdMHz As Double
         Dim lowF As Double
-        Dim err As Double
         Dim i As Integer
         Dim RList As New List(Of Integer)
         ' find R given Frfstep

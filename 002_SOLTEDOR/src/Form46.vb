@@ -2,8 +2,6 @@ Imports System.ComponentModel
 Imports System.Math
 Imports Microsoft.VisualBasic.PowerPacks
 Imports System.Data.Odbc
-Imports MSDATASRC
-Imports MFCCPCMNLib
 Imports Microsoft.Win32
 
 
