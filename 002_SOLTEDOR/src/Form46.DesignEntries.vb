@@ -443,14 +443,14 @@ Partial Public Class Form46
         ' O back in the box, so settings.O and the frequencies keep their values.
         If (ODsgnBox.SelectedIndex = 6) Then
             displayRFvsO("", -1)
-            updateODsngBox(True)
+            updateODsgnBox(True)
         Else
-            updateODsngBox()
+            updateODsgnBox()
             updateCalcFreqs()
         End If
     End Sub
 
-    Private Sub updateODsngBox(Optional ByVal getSetting As Boolean = False)
+    Private Sub updateODsgnBox(Optional ByVal getSetting As Boolean = False)
         Dim o As Integer
         If getSetting Then
             o = settings.O
@@ -465,11 +465,11 @@ Partial Public Class Form46
     End Sub
 
     Private Sub BDsgnBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BDsgnBox.SelectedIndexChanged
-        updateBDsngBox()
+        updateBDsgnBox()
         updateCalcFreqs()
     End Sub
 
-    Private Sub updateBDsngBox(Optional ByVal getSetting As Boolean = False)
+    Private Sub updateBDsgnBox(Optional ByVal getSetting As Boolean = False)
         Regs6946.AutoRead = False
         Me.SuspendLayout()
         ' Part 0 has no B setting. Its box and label are hidden, and B is neither loaded nor
@@ -501,10 +501,10 @@ Partial Public Class Form46
     End Sub
 
     Private Sub FILTDsgnBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FILTDsgnBox.SelectedIndexChanged
-        updateFILTDsngBox()
+        updateFILTDsgnBox()
     End Sub
 
-    Private Sub updateFILTDsngBox(Optional ByVal getSetting As Boolean = False)
+    Private Sub updateFILTDsgnBox(Optional ByVal getSetting As Boolean = False)
         If getSetting Then
             FILTDsgnBox.SelectedIndex = settings.FILT
         Else
@@ -513,10 +513,10 @@ Partial Public Class Form46
     End Sub
 
     Private Sub LKWINDsgnBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LKWINDsgnBox.SelectedIndexChanged
-        updateLKWINDsngBox()
+        updateLKWINDsgnBox()
     End Sub
 
-    Private Sub updateLKWINDsngBox(Optional ByVal getSetting As Boolean = False)
+    Private Sub updateLKWINDsgnBox(Optional ByVal getSetting As Boolean = False)
         If getSetting Then
             LKWINDsgnBox.SelectedIndex = settings.LKWIN
         Else
@@ -618,10 +618,10 @@ Partial Public Class Form46
     Private Sub stuffPartParams()
         updateRDsgnBox(True)
         updateNDsgnBox(True)
-        updateBDsngBox(True)
-        updateODsngBox(True)
-        updateFILTDsngBox(True)
-        updateLKWINDsngBox(True)
+        updateBDsgnBox(True)
+        updateODsgnBox(True)
+        updateFILTDsgnBox(True)
+        updateLKWINDsgnBox(True)
 
         updateRDsgnLockBox(True)
         updateNDsgnLockBox(True)
@@ -641,7 +641,7 @@ Partial Public Class Form46
 
     Private Sub IcpDsgnBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IcpDsgnBox.SelectedIndexChanged
         If SuspendEvents Then Exit Sub
-        updateIcpDsngBox()
+        updateIcpDsgnBox()
         updateBWFreq()
         checkBWFreq()
     End Sub
@@ -649,7 +649,7 @@ Partial Public Class Form46
     ''' The load path sets only SelectedIndex. ICPmA is recomputed only when the user picks a value,
     ''' or when the handler runs with SuspendEvents false.
     ''' </summary>
-    Private Sub updateIcpDsngBox(Optional ByVal getSetting As Boolean = False)
+    Private Sub updateIcpDsgnBox(Optional ByVal getSetting As Boolean = False)
         If getSetting Then
             IcpDsgnBox.SelectedIndex = settings.CP
         Else
@@ -742,7 +742,7 @@ Partial Public Class Form46
     ''' Loads the charge pump and loop filter boxes from settings.
     ''' </summary>
     Private Sub stuffLFParams()
-        updateIcpDsngBox(True)
+        updateIcpDsgnBox(True)
         updateRzDsgnBox(True)
         updateCiDsgnBox(True)
         updateCpDsgnBox(True)

@@ -141,13 +141,13 @@ Partial Public Class Form46
     ''' shows): Mono raises a page's Enter also when the focus moves between its group boxes, and
     ''' that read undid the values typed or toggled in the boxes before a write.
     ''' </summary>
-    Private Sub RegisterTabPag_Enter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TabControlEventArgs) Handles MainTabControl.Selected
+    Private Sub RegisterTabPage_Selected(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TabControlEventArgs) Handles MainTabControl.Selected
 
         If e.TabPage Is RegisterTabPage Then updateAllRegBoxes(True)
 
     End Sub
 
-    Private Sub SystemTabPage_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MainTabControl.SelectedIndexChanged, MyBase.Shown
+    Private Sub SystemTabPage_Selected(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MainTabControl.SelectedIndexChanged, MyBase.Shown
 
         If MainTabControl.SelectedTab IsNot SystemTabPage Then Exit Sub
         updateAllSysBoxes(True)     'read chip now
@@ -160,7 +160,7 @@ Partial Public Class Form46
     End Sub
 
 
-    Private Sub LoopTabPage_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MainTabControl.SelectedIndexChanged
+    Private Sub LoopTabPage_Selected(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MainTabControl.SelectedIndexChanged
 
         If MainTabControl.SelectedTab Is LoopTabPage Then updateAllLoopBoxes(True)    'Read register map now
 
@@ -296,7 +296,7 @@ Partial Public Class Form46
 
     ''' <summary>
     ''' Only the tab now shown is refreshed, and the chip is not read. The other tabs refresh when
-    ''' entered, through their Enter handlers, which do read the chip.
+    ''' chosen, through their Selected handlers, which do read the chip.
     ''' </summary>
     Private Sub updatePartChange()
         Select Case MainTabControl.SelectedIndex
@@ -589,18 +589,17 @@ Partial Public Class Form46
     End Sub
     Private Sub updateFstepDsgnBox(Optional ByVal getSettings As Boolean = False)
 
-        ' The local named Val hides the Val function, so the limit call must use Conversion.Val.
-        Dim Val As Double
+        Dim Fval As Double
 
         With FstepDsgnBox
             If getSettings Then
-                Val = settings.FstepMHz
+                Fval = settings.FstepMHz
             Else
-                Val = parseDbl(Trim(.Text))
-                Val = limit(Val, MILLI, Conversion.Val(My.Resources.FpfdMax))
+                Fval = parseDbl(Trim(.Text))
+                Fval = limit(Fval, MILLI, Val(My.Resources.FpfdMax))
             End If
-            .Text = stringRound(Val, 4, True, True)
-            settings.FstepMHz = Val
+            .Text = stringRound(Fval, 4, True, True)
+            settings.FstepMHz = Fval
         End With
 
     End Sub
@@ -661,17 +660,17 @@ Partial Public Class Form46
 
     Private Sub updateBWDsgnBox(Optional ByVal getSettings As Boolean = False)
 
-        Dim Val As Double
+        Dim BWval As Double
         With BWDsgnBox
             If getSettings Then
-                Val = settings.BWgoalKHz
+                BWval = settings.BWgoalKHz
             Else
-                Val = parseDbl(Trim(.Text))
+                BWval = parseDbl(Trim(.Text))
                 ' The bounds are MILLI and 100 times FpfdMax.
-                Val = limit(Val, MILLI, Conversion.Val(My.Resources.FpfdMax) * 100)
+                BWval = limit(BWval, MILLI, Val(My.Resources.FpfdMax) * 100)
             End If
-            .Text = stringRound(Val, 4, False, True)
-            settings.BWgoalKHz = Val
+            .Text = stringRound(BWval, 4, False, True)
+            settings.BWgoalKHz = BWval
         End With
 
     End Sub
@@ -719,11 +718,11 @@ Partial Public Class Form46
     ''' other parts hold a percent gain and are read-only.
     ''' </summary>
     Private Sub updateKvcoMinDsgnBox(Optional ByVal part As Short = -1)
-        Dim Val As Double
+        Dim Kval As Double
 
         With KvcoMinDsgnBox
             If part > -1 Then
-                Val = settings.VCOparams(part).KvcoMin
+                Kval = settings.VCOparams(part).KvcoMin
                 If part = 0 Then
                     KvcoMinLabel.Text = "MHz/V"          'absolute gain
                     KvcoMinDsgnBox.ReadOnly = False
@@ -732,25 +731,25 @@ Partial Public Class Form46
                     KvcoMinDsgnBox.ReadOnly = True
                 End If
             Else
-                Val = parseDbl(Trim(.Text))
-                Val = limit(Val, 0.0001, 9999.9)
+                Kval = parseDbl(Trim(.Text))
+                Kval = limit(Kval, 0.0001, 9999.9)
                 Regs6946.AutoRead = False
                 part = Regs6946.PART
                 ' A value above KvcoMax is refused and the stored minimum restored, so this box
                 ' never stores a KvcoMin above KvcoMax.
-                If Val > settings.VCOparams(part).KvcoMax Then
+                If Kval > settings.VCOparams(part).KvcoMax Then
                     MsgBox("Factor must be less than Kvco Max", MsgBoxStyle.OkOnly, Nothing)
-                    Val = settings.VCOparams(part).KvcoMin
+                    Kval = settings.VCOparams(part).KvcoMin
                 End If
             End If
 
             ' Values below MILLI are passed to stringRound with 6 instead of 5.
-            If Val >= MILLI Then
-                .Text = stringRound(Val, 5, False, True)
+            If Kval >= MILLI Then
+                .Text = stringRound(Kval, 5, False, True)
             Else
-                .Text = stringRound(Val, 6, False, True)
+                .Text = stringRound(Kval, 6, False, True)
             End If
-            settings.VCOparams(part).KvcoMin = Val
+            settings.VCOparams(part).KvcoMin = Kval
 
         End With
 
@@ -780,10 +779,10 @@ Partial Public Class Form46
 
     Private Sub updateKvcoMaxDsgnBox(Optional ByVal part As Short = -1)
 
-        Dim Val As Double
+        Dim Kval As Double
         With KvcoMaxDsgnBox
             If part > -1 Then
-                Val = settings.VCOparams(part).KvcoMax
+                Kval = settings.VCOparams(part).KvcoMax
                 If part = 0 Then
                     KvcoMaxLabel.Text = "MHz/V"  'absolute gain
                     .ReadOnly = False
@@ -792,24 +791,24 @@ Partial Public Class Form46
                     KvcoMaxLabel.Text = "%Hz/V"
                 End If
             Else
-                Val = parseDbl(Trim(.Text))
-                Val = limit(Val, 0.0001, 9999.9)
+                Kval = parseDbl(Trim(.Text))
+                Kval = limit(Kval, 0.0001, 9999.9)
                 Regs6946.AutoRead = False
                 part = Regs6946.PART
                 ' Mirror of the KvcoMin check: a value under KvcoMin is refused and the stored
                 ' maximum kept.
-                If Val < settings.VCOparams(part).KvcoMin Then
+                If Kval < settings.VCOparams(part).KvcoMin Then
                     MsgBox("Factor must be greater than Kvco Min", MsgBoxStyle.OkOnly, Nothing)
-                    Val = settings.VCOparams(part).KvcoMax
+                    Kval = settings.VCOparams(part).KvcoMax
                 End If
             End If
 
-            If Val >= MILLI Then
-                .Text = stringRound(Val, 5, False, True)
+            If Kval >= MILLI Then
+                .Text = stringRound(Kval, 5, False, True)
             Else
-                .Text = stringRound(Val, 6, False, True)
+                .Text = stringRound(Kval, 6, False, True)
             End If
-            settings.VCOparams(part).KvcoMax = Val
+            settings.VCOparams(part).KvcoMax = Kval
 
         End With
     End Sub
@@ -832,29 +831,29 @@ Partial Public Class Form46
     End Sub
     Private Sub updateFvcoMaxDsgnBox(Optional ByVal part As Short = -1)
 
-        Dim Val As Double
+        Dim Fval As Double
         With FvcoMaxDsgnBox
             If part > -1 Then
-                Val = settings.VCOparams(part).FreqMaxMHz
+                Fval = settings.VCOparams(part).FreqMaxMHz
                 If part > 0 Then   'percent gain: This variable not used in calcs
                     .ReadOnly = True
                 Else
                     .ReadOnly = False
                 End If
             Else
-                Val = parseDbl(Trim(.Text))
-                Val = limit(Val, Conversion.Val(My.Resources.FvcoMin), Conversion.Val(My.Resources.FvcoMax))
+                Fval = parseDbl(Trim(.Text))
+                Fval = limit(Fval, Val(My.Resources.FvcoMin), Val(My.Resources.FvcoMax))
                 Regs6946.AutoRead = False
                 part = Regs6946.PART
                 ' The value is already clamped to FvcoMin..FvcoMax; one under FreqMinMHz is also
                 ' refused and the stored maximum kept.
-                If Val < settings.VCOparams(part).FreqMinMHz Then
+                If Fval < settings.VCOparams(part).FreqMinMHz Then
                     MsgBox("Frequency must be greater than Fvco Min", MsgBoxStyle.OkOnly, Nothing)
-                    Val = settings.VCOparams(part).FreqMaxMHz
+                    Fval = settings.VCOparams(part).FreqMaxMHz
                 End If
             End If
-            .Text = stringRound(Val, 5, False, True)
-            settings.VCOparams(part).FreqMaxMHz = Val
+            .Text = stringRound(Fval, 5, False, True)
+            settings.VCOparams(part).FreqMaxMHz = Fval
 
         End With
     End Sub
