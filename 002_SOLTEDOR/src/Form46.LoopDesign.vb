@@ -71,7 +71,7 @@ Partial Public Class Form46
 
         ToolStripStatusText.Text = "Designing Loop Filter..."
 
-        Dim WantedBWHz As Double, BWResult As Double, FpfdHz As Double
+        Dim WantedBWHz As Double, BWResult As Double, KvcoHzV As Double
         Dim PartIdx As Short
         Dim TwoPi As Double = 2 * PI
 
@@ -84,11 +84,11 @@ Partial Public Class Form46
             Regs6946.AutoRead = False
             PartIdx = Regs6946.PART
             WantedBWHz = parseDbl(BWDsgnBox.Text) * KILO
-            FpfdHz = settings(PartIdx) * MEGA
+            KvcoHzV = settings(PartIdx) * MEGA
             ' Rz = 2π·BW·N / (Icp·Kvco). For BW 100 kHz, N 400, Icp 11.2 mA and Kvco 10 MHz/V this
             ' gives about 2244 ohms. Dividing by 1.0001 puts the result just under the exact value
             ' before it is rounded.
-            .RzOhms = TwoPi * WantedBWHz * .N / (.ICPmA * MILLI * FpfdHz) / 1.0001
+            .RzOhms = TwoPi * WantedBWHz * .N / (.ICPmA * MILLI * KvcoHzV) / 1.0001
             stringRound(.RzOhms, 3, False, True) ' round to appropriate number of significant digits
             If .RzOhms > 0 Then
                 ' NANO in the denominator gives the result in nF. Ci/Cp always equals LoopFact

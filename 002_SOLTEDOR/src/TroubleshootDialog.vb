@@ -148,11 +148,11 @@ Public Class TroubleshootDialog
         'comm Box 3: "Connect DC590, start new OBDEREN6945 project, press Write All."
         'comm Box 4: "Insure LED on DC590 in nearly continuously on."
         Dim msgStr(4, 1) As String
-        Dim commCheck1 As Boolean = False
+        Dim commOK As Boolean = False
         Dim mpart As String
         Dim rtn As Int32
         Dim doubleCheck As Boolean
-        Dim [char] As Byte
+        Dim reg0 As Byte
         With Form46.Regs6946
             msgStr(0, 0) = "OK. DC590 drivers found."
             msgStr(0, 1) = "DC590 drivers not found. Install QuickEval and connect DC590."
@@ -199,13 +199,13 @@ Public Class TroubleshootDialog
             .AutoRead = False
             ' This byte is the first register from the readRegs(0, 11) call above, used as the
             ' reference value for the other eleven.
-            [char] = Form46.Regs6946(0)
+            reg0 = Form46.Regs6946(0)
             ' Twelve registers that all read 0xFF or all read 0x00 count as an unpowered board.
             ' Any other value in register 0, or any register differing from register 0, counts as
             ' powered.
-            If [char] = &HFF Or [char] = &H0 Then
+            If reg0 = &HFF Or reg0 = &H0 Then
                 For i As Byte = 1 To 11
-                    If Form46.Regs6946(i) <> [char] Then
+                    If Form46.Regs6946(i) <> reg0 Then
                         doubleCheck = True
                         Exit For
                     End If
@@ -217,10 +217,10 @@ Public Class TroubleshootDialog
             If Not fillText(msgStr, commBoxes, 4, doubleCheck) Then
                 GoTo Memset
             End If
-            commCheck1 = True
+            commOK = True
         End With
 Memset:
-        Return commCheck1
+        Return commOK
     End Function
     Private Function freqPlanCheck() As Boolean
         'freq Box 1: "Fref is in range (Fref given in global settings). Clock generator or crystal oscillator outputting correct Fref.
@@ -439,7 +439,7 @@ Memset:
         Dim msgstr(3, 2) As String
         Dim vcoOK As Boolean = True
         Dim BD As Byte
-        Dim Fpd As Double
+        Dim Fref As Double
         Dim part As Int16
         Dim RDval As Int16
         Dim match As Boolean
@@ -476,13 +476,13 @@ Memset:
                 If Form46.oobTest(BD, 0, 11) Then
                     match = False
                 Else
-                    Fpd = Form46.parseDbl(Trim(Form46.RefTextBox.Text))
+                    Fref = Form46.parseDbl(Trim(Form46.RefTextBox.Text))
                     RDval = CShort(.RD)
                     ' The ratio is Fpfd / FBTARGETMHZ(part). It must not exceed the BDList entry
                     ' for the current B code. freqPlanCheck has already rejected R = 0 before this
                     ' runs. For example, Fref 100, R 2 and FBTARGETMHZ 0.5 give 100, which passes
                     ' only if that entry is at least 100.
-                    match = CBool(Fpd / RDval / Form46.FBTARGETMHZ(part) <= Val(Form46.BDList(BD)))
+                    match = CBool(Fref / RDval / Form46.FBTARGETMHZ(part) <= Val(Form46.BDList(BD)))
                 End If
                 If Not fillText(msgstr, vcoBoxes, 2, match) Then
                     vcoOK = False

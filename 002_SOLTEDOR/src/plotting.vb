@@ -90,9 +90,9 @@ Public Module plotting
         Dim VNsum As Double
         Dim phiN As Double
         Dim timeJit As Double
-        Dim Fvco As Double
+        Dim Kvco As Double
 
-        Fvco = settings.CalcKvcoMHzV(part) * MEGA
+        Kvco = settings.CalcKvcoMHzV(part) * MEGA
         VCONormLm = settings.CalcVCOLm(part)
         ' Four series: reference noise in column 1 and VCO noise in 3. genNoiseCloopPoints adds
         ' reference noise at RF in 5 and the total in 7.
@@ -100,8 +100,8 @@ Public Module plotting
         funcs.genYNoise(values, settings.REFparams.LmDBc, settings.REFparams.LmOffsetKHz * KILO, settings.REFparams.Freq1fKHz * KILO, settings.REFparams.LmFloorDBc, settings.GraphPoints)
         funcs.genYNoise(values, VCONormLm, settings.VCOparams(part).LmOffsetKHz * KILO, settings.VCOparams(part).Freq1fKHz * KILO, settings.VCOparams(part).LmFloorDBc, settings.GraphPoints, 2)
 
-        funcs.genCP_LF_VCOFunc(Afunc, settings.ICPmA * MILLI, settings.RzOhms, settings.CiNF * NANO, settings.CpNF * NANO, Fvco)
-        funcs.genInoiseLFzVCOFunc(iNoise, settings.RzOhms, settings.CiNF * NANO, settings.CpNF * NANO, Fvco)
+        funcs.genCP_LF_VCOFunc(Afunc, settings.ICPmA * MILLI, settings.RzOhms, settings.CiNF * NANO, settings.CpNF * NANO, Kvco)
+        funcs.genInoiseLFzVCOFunc(iNoise, settings.RzOhms, settings.CiNF * NANO, settings.CpNF * NANO, Kvco)
         funcs.genNdivComplex(Nval, settings.N)
         funcs.genNoiseCloopPoints(values, iNoise, Afunc, Nval, settings.O, settings.R, settings.CalcFpfdMHz * MEGA, settings.GraphPoints, VNsum)
 
@@ -136,14 +136,14 @@ Public Module plotting
         Dim values(1, 1) As Object
         Dim phaseFlatness As Double
         Dim VCONormLm As Double
-        Dim FvcoHz As Double
+        Dim FpfdHz As Double
         Dim LmNormVCO As Double
         Dim refDiv As Double
 
         ' Setup constant values
         VCONormLm = settings.CalcVCOLm(part)
-        FvcoHz = settings.CalcFpfdMHz * MEGA
-        LmNormVCO = My.Forms.Form46.LmNorm + funcs.dB10(FvcoHz)
+        FpfdHz = settings.CalcFpfdMHz * MEGA
+        LmNormVCO = My.Forms.Form46.LmNorm + funcs.dB10(FpfdHz)
         refDiv = funcs.dB10(settings.R)
         ' For example, N = 100 gives 40 − 2.2 = 37.8 dB, added to the reference curve before the
         ' comparison.
