@@ -196,8 +196,8 @@ Public Class SOLTEDOR
     ''' <summary>
     ''' The 300 ms sleep gives the board time to come back after a reset before it is used again.
     ''' </summary>
-    Private Function reset590(ByVal ftHandlei As Integer) As Integer
-        reset590 = FT_ResetDevice(ftHandlei)
+    Private Function reset590(ByVal ftHandle As Integer) As Integer
+        reset590 = FT_ResetDevice(ftHandle)
         System.Threading.Thread.Sleep(300)
     End Function
 
@@ -251,12 +251,12 @@ Public Class SOLTEDOR
     ''' can be fewer or more bytes than asked for. On return, recBytes holds the number actually
     ''' read.
     ''' </summary>
-    Private Function read590(ByVal ftHandlei As Integer, ByRef sendString As String, ByRef recString As String, ByRef recBytes As Integer, Optional ByVal sleepTime As Integer = 1) As Integer
+    Private Function read590(ByVal ftHandle As Integer, ByRef sendString As String, ByRef recString As String, ByRef recBytes As Integer, Optional ByVal sleepTime As Integer = 1) As Integer
         Dim iStat As Integer, iWriteBytes As Integer
         Dim numBytes As Integer, ii As Integer
         numBytes = sendString.Length
         If numBytes > 0 Then
-            iStat = FT_Write(ftHandlei, sendString, numBytes, iWriteBytes)
+            iStat = FT_Write(ftHandle, sendString, numBytes, iWriteBytes)
         Else
             ' With an empty send string, iStat is still 0 (FT_OK), so the function goes straight
             ' to reading what is left in the queue.
@@ -265,7 +265,7 @@ Public Class SOLTEDOR
         If iStat = FT_OK And iWriteBytes = numBytes Then   'write OK
             For ii = 1 To 25
                 System.Threading.Thread.Sleep(sleepTime)
-                iStat = FT_GetQueueStatus(ftHandlei, iWriteBytes)
+                iStat = FT_GetQueueStatus(ftHandle, iWriteBytes)
                 If iStat <> FT_OK Then
                     iWriteBytes = 0
                     Exit For
@@ -284,7 +284,7 @@ Public Class SOLTEDOR
                 numBytes = iWriteBytes
                 System.Threading.Thread.Sleep(sleepTime)  'give time to finish receiving
                 recString = Space(numBytes + 1)
-                iStat = FT_Read(ftHandlei, recString, numBytes, iWriteBytes)
+                iStat = FT_Read(ftHandle, recString, numBytes, iWriteBytes)
                 recBytes = iWriteBytes
             Else
                 recString = ""
@@ -422,8 +422,7 @@ Public Class SOLTEDOR
     ''' </summary>
     Private Function open590(Optional ByVal showDialog As Boolean = True) As Integer
         Dim iStat As Integer        'hold driver return
-        Dim ftHandle1 As Integer
-        Dim ftHandle2 As Integer
+        Dim ftHandle As Integer
         Dim iWriteBytes As Integer  'hold number of bytes written
         If pEnComm = False Then Return 0
         ' The first use searches for boards automatically, so callers do not need to call find590
@@ -438,31 +437,30 @@ Public Class SOLTEDOR
             Return -1
         End If
 
-        iStat = openSN(p590Info(p590Pointer).SN, ftHandle1)
+        iStat = openSN(p590Info(p590Pointer).SN, ftHandle)
         If Not iStat = FT_OK Then		'open
-            If ftHandle1 <> 0 Then close590(ftHandle1) 'close the handle
+            If ftHandle <> 0 Then close590(ftHandle)   'close the handle
             ' A failed open triggers one rescan and one retry, in case boards were plugged in or
             ' out since the last search.
             find590()
             If p590Devices <> 0 Then
-                iStat = openSN(p590Info(p590Pointer).SN, ftHandle1)
+                iStat = openSN(p590Info(p590Pointer).SN, ftHandle)
             End If
             If Not iStat = FT_OK Then
                 If showDialog = True Then
                     If MsgBox("Can't open DC590." + StrDup(2, vbCrLf) + "Disable Communication?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then pEnComm = False
                 End If
-                If ftHandle1 <> 0 Then FT_Close(ftHandle1) 'close the handle
+                If ftHandle <> 0 Then FT_Close(ftHandle)   'close the handle
                 Return -2
             End If
         End If
-        ftHandle2 = ftHandle1
         ' "MSX" is sent after every open. If it is not written in full, the port is closed and -1
         ' is returned.
-        iStat = FT_Write(ftHandle2, "MSX", 3, iWriteBytes)
+        iStat = FT_Write(ftHandle, "MSX", 3, iWriteBytes)
         If iWriteBytes = 3 Then
-            Return ftHandle2        'return handle
+            Return ftHandle         'return handle
         Else		'wrong number of bytes written
-            iStat = FT_Close(ftHandle2)      'close the port
+            iStat = FT_Close(ftHandle)       'close the port
             If showDialog = True Then MsgBox("COM Error initializing 590.")
         End If
         Return -1
@@ -483,8 +481,8 @@ Public Class SOLTEDOR
         Dim numBytes As Integer     'hold number of bytes
         Dim curReg As Byte
         Dim numRegs As Byte         'number of registers to write in sequential mode
-        Dim wrapFlag1 As Boolean    'for wraparound sequential write
-        Dim uplhReg As Byte         'either endReg or last register addr (depending on wrapFlag1)
+        Dim wrapFlag As Boolean     'for wraparound sequential write
+        Dim wrapReg As Byte         'either endReg or last register addr (depending on wrapFlag)
         Dim calWrite As Boolean     'holds whether CAL bit has been written
 
         writeRegs = 0
@@ -505,7 +503,7 @@ Public Class SOLTEDOR
             singleShot = True
             numRegs = endReg - startReg + 1
         ElseIf endReg < startReg Then 'wraparound sequential write
-            wrapFlag1 = True
+            wrapFlag = True
             ' In a wrap, the write goes from startReg to ROLLREG and then from 0 to endReg.
             ' Example: start 9 and end 2 gives (11 - 9) + 1 + 2 + 1 = 6 registers: 9, 10, 11, 0,
             ' 1, 2.
@@ -526,14 +524,14 @@ Public Class SOLTEDOR
             sendString = ""
             numBytes = 0
         End If
-        If wrapFlag1 Then uplhReg = ROLLREG Else uplhReg = endReg
-        For curReg = startReg To uplhReg 'increment through registers, putting value in send string
+        If wrapFlag Then wrapReg = ROLLREG Else wrapReg = endReg
+        For curReg = startReg To wrapReg 'increment through registers, putting value in send string
             numBytes = numBytes + buildWrString(sendString, curReg, singleShot)
             ' The CAL bit is noted when register 7 is part of the range, but pCalibrated is set
             ' only after a complete write.
             If curReg = 7 And getBits(pRegs(7), 1, 1) = 1 Then calWrite = True
         Next curReg
-        If wrapFlag1 Then
+        If wrapFlag Then
             For curReg = 0 To endReg
                 numBytes = numBytes + buildWrString(sendString, curReg, singleShot)
                 If curReg = 7 And getBits(pRegs(7), 1, 1) = 1 Then calWrite = True
@@ -579,15 +577,15 @@ Public Class SOLTEDOR
     End Function
 
     Public Function readRegs(ByVal startReg As Byte, ByVal endReg As Byte, Optional ByVal singleShot As Boolean = False, Optional ByVal showDialog As Boolean = True) As Integer
-        Dim ftHandle1 As Integer
+        Dim ftHandle As Integer
         Dim iStat As Integer        'hold driver return
         Dim numBytes As Integer     'hold number of bytes
         Dim iReadBytes As Integer   'hold number of bytes read
         Dim sendString As String    'string to send to DC590
         Dim curReg As Byte
         Dim numRegs As Integer      'number of registers to read in sequential mode
-        Dim wrapFlag1 As Boolean    'for wraparound sequential read
-        Dim wrapReg As Integer      'either endReg or last register addr (depending on wrapFlag1)
+        Dim wrapFlag As Boolean     'for wraparound sequential read
+        Dim wrapReg As Integer      'either endReg or last register addr (depending on wrapFlag)
 
         readRegs = 0
         If pEnComm = False Then Exit Function
@@ -601,12 +599,12 @@ Public Class SOLTEDOR
             singleShot = True
             numRegs = endReg - startReg + 1
         ElseIf endReg < startReg Then 'wraparound sequential read
-            wrapFlag1 = True
+            wrapFlag = True
             numRegs = (ROLLREG - startReg) + 1 + endReg + 1
         Else            'standard sequential read
             numRegs = endReg - startReg + 1
         End If
-        If wrapFlag1 Then wrapReg = ROLLREG Else wrapReg = endReg
+        If wrapFlag Then wrapReg = ROLLREG Else wrapReg = endReg
         If singleShot = False Then
             ' Sequential mode needs only one frame. The device reads numRegs registers in a row
             ' from startReg, wrapping as the registers do.
@@ -615,23 +613,23 @@ Public Class SOLTEDOR
             For curReg = startReg To wrapReg	'get random access, one register at a time
                 numBytes = numBytes + buildRdString(sendString, curReg, 1)
             Next
-            If wrapFlag1 Then
+            If wrapFlag Then
                 For curReg = 0 To endReg      'get remaining registers if wraparound mode
                     numBytes = numBytes + buildRdString(sendString, curReg, 1)
                 Next curReg
             End If
         End If
-        ftHandle1 = open590(showDialog) 'open DC590
-        If ftHandle1 <= 0 Then Return -1
+        ftHandle = open590(showDialog)  'open DC590
+        If ftHandle <= 0 Then Return -1
         ' Every register comes back as two hex characters, so 3 registers need exactly 6
         ' characters. Any other count is treated as an error.
         numRegs = numRegs * 2	 'receiving 2 bytes per register
         iReadBytes = numRegs
         sendString = sendString + Chr(13) 'final <Enter>
         ' The reply is kept in the shared field recString, which pollLok also overwrites.
-        iStat = read590(ftHandle1, sendString, recString, iReadBytes)
+        iStat = read590(ftHandle, sendString, recString, iReadBytes)
 
-        close590(ftHandle1)      'close the port
+        close590(ftHandle)       'close the port
         If iStat <> FT_OK Or iReadBytes <> numRegs Then	'acquisition error
             If showDialog = True Then MsgBox(" COM Error reading from part." + StrDup(2, vbCrLf) + "Is the ribbon cable connected?")
             Return -3
@@ -643,7 +641,7 @@ Public Class SOLTEDOR
             pRegs(curReg) = Val("&H" + Mid(recString, numBytes * 2 + 1, 2))
             numBytes = numBytes + 1
         Next curReg
-        If wrapFlag1 Then
+        If wrapFlag Then
             For curReg = 0 To endReg		'increment through registers, reading two bytes for each
                 pRegs(curReg) = Val("&H" + Mid(recString, numBytes * 2 + 1, 2))
                 numBytes = numBytes + 1
