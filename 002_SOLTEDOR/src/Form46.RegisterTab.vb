@@ -33,22 +33,22 @@ Partial Public Class Form46
         Dim bitMask As Byte = 1
         ' Reserved bits are only marked when not is46; with is46 every bit box keeps black text.
         If Not is46 Then
-            For bit_Renamed As Byte = 0 To 7                                                                                                    'Set all of the bit boxes related to the register as enabled ('rsvd' = False) (Enabled bit boxes are set with reserved bits set to disabled below)
-                rsvd(bit_Renamed) = False
+            For bit As Byte = 0 To 7                                                                                                            'Set all of the bit boxes related to the register as enabled ('rsvd' = False) (Enabled bit boxes are set with reserved bits set to disabled below)
+                rsvd(bit) = False
             Next
             Select Case reg                                                                                                                     'Find the reserved bits related to the register and set the associated bit box to diabled ('rsvd' = True)
                 Case 0, 1 : rsvd(4) = True : rsvd(3) = True
                 Case 2 : rsvd(2) = True : rsvd(5) = True
                 Case 3 : rsvd(7) = True : rsvd(6) = True : rsvd(5) = True : rsvd(4) = True
                 ' Bits 1 to 7 of register 7 are hidden and only bit 0 stays visible.
-                Case 7 : For bit_Renamed As Byte = 1 To 7 : rsvd(bit_Renamed) = True : Next : rsvd(0) = False                                   'Register 7 is a special case when in OBDEREN-6945 mode
+                Case 7 : For bit As Byte = 1 To 7 : rsvd(bit) = True : Next : rsvd(0) = False                                                   'Register 7 is a special case when in OBDEREN-6945 mode
                 Case Else
             End Select
         End If
-        For bit_Renamed As Byte = 0 To 7
+        For bit As Byte = 0 To 7
             ' Bit boxes are laid out eight per register with bit 0 first, e.g. register 3 bit 2 is
             ' box 26.
-            bitIndex = 8 * reg + bit_Renamed                                                                                                    'Find the bit box index
+            bitIndex = 8 * reg + bit                                                                                                            'Find the bit box index
             updateBox = bitBoxes(bitIndex)                                                                                                      'Find the correct bit box based on bitIndex above
             ' byteVal is shifted right once per pass while bitMask stays 1, so the And yields only
             ' 0 or 1 and Case Else is never reached.
@@ -59,7 +59,7 @@ Partial Public Class Form46
             End Select
             ' Not binds tighter than And, so this reads (Not is46) And rsvd. Matching ForeColor to
             ' BackColor hides the text, so this must follow the BackColor assignment above.
-            If Not is46 And rsvd(bit_Renamed) Then updateBox.ForeColor = updateBox.BackColor Else updateBox.ForeColor = textColor             'Hide text in reserved bits setting text color equal to box color
+            If Not is46 And rsvd(bit) Then updateBox.ForeColor = updateBox.BackColor Else updateBox.ForeColor = textColor                     'Hide text in reserved bits setting text color equal to box color
             updateBox = Nothing
             byteVal = byteVal >> 1
         Next
@@ -280,23 +280,23 @@ Partial Public Class Form46
     End Function
 
     Public Function stringRound(ByRef number As Decimal, ByRef displayDigits As Short, Optional ByRef fracRound As Boolean = True, Optional ByRef returnNum As Boolean = True) As String               'This function is used to round a decimal number and return a string with the correct formatting.
-        Dim preDigits As Short, NoFracDigits As Double, rndFracStr As Decimal, fracDigits As Short                                          'If 'fracRound' is true, only the decimal numbers to the right of the decimal point will be constrained to 'displayDigits'.  The number will not be rounded to reduce the displayed digits before the decimal point (i.e. 1234.5 with 2 display digits will be displayed as 1234.50).  If 'fracRound' is false, 'displayDigits' counts the digits on both sides of the decimal point and the fraction is dropped once the digits before it meet the requirement (i.e. 12.345 with 4 display digits is displayed as 12.35, 1234.5 with 2 display digits as 1235).  The formatted string is returned
+        Dim preDigits As Short, absNumber As Double, rounded As Decimal, fracDigits As Short                                                'If 'fracRound' is true, only the decimal numbers to the right of the decimal point will be constrained to 'displayDigits'.  The number will not be rounded to reduce the displayed digits before the decimal point (i.e. 1234.5 with 2 display digits will be displayed as 1234.50).  If 'fracRound' is false, 'displayDigits' counts the digits on both sides of the decimal point and the fraction is dropped once the digits before it meet the requirement (i.e. 12.345 with 4 display digits is displayed as 12.35, 1234.5 with 2 display digits as 1235).  The formatted string is returned
         If fracRound Then                                                                                                                   'If 'returnNum' is false, then the number variable will not be updated to the rounded value, the formatted string will be returned but 'number' may return with extra, hidden digits.  If 'returnNum' is true, the 'number' variable will return with the rounded value (only after a return value is assigned to it)
             fracDigits = displayDigits
         Else
-            NoFracDigits = Math.Abs(number)
+            absNumber = Math.Abs(number)
             ' Values below 10, including 0, take preDigits 0 and keep displayDigits - 1 fraction
             ' digits, which also keeps Log10 away from 0. For example 3.14159 with 4 digits gives
             ' 3.142, while 12.345 gives preDigits floor(log10 12.345 + 1) = 2, so 2 fraction
             ' digits and 12.35. displayDigits must be at least 1 here, or fracDigits goes negative
             ' and Math.Round throws.
-            If NoFracDigits < 10.0# Then preDigits = 0 : fracDigits = displayDigits - 1 Else preDigits = Math.Floor(Math.Log10(NoFracDigits) + 1) : If preDigits >= displayDigits Then fracDigits = 0 Else fracDigits = displayDigits - preDigits
+            If absNumber < 10.0# Then preDigits = 0 : fracDigits = displayDigits - 1 Else preDigits = Math.Floor(Math.Log10(absNumber) + 1) : If preDigits >= displayDigits Then fracDigits = 0 Else fracDigits = displayDigits - preDigits
         End If
         ' AwayFromZero rounds 2.5 to 3, not to the banker's 2.
-        rndFracStr = Math.Round(number, fracDigits, MidpointRounding.AwayFromZero)
-        If returnNum Then number = rndFracStr
+        rounded = Math.Round(number, fracDigits, MidpointRounding.AwayFromZero)
+        If returnNum Then number = rounded
         ' fracDigits 3 builds the pattern "#0.000", so trailing zeros are always shown.
-        If fracDigits > 0 Then Return Format(rndFracStr, "#0." & StrDup(fracDigits, "0")) Else Return Format(rndFracStr, "#0")
+        If fracDigits > 0 Then Return Format(rounded, "#0." & StrDup(fracDigits, "0")) Else Return Format(rounded, "#0")
     End Function
 
     Public Function oobTest(ByVal number As Double, ByVal lowVal As Double, ByVal highVal As Double) As Boolean                                           'This function returns true if the value is out of band

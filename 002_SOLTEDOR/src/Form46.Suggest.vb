@@ -492,16 +492,16 @@ Partial Public Class Form46
         Dim Freq As Double
         Dim Ferr As Double
         Dim R As Integer
-        Dim M As Integer
+        Dim minR As Integer
         Dim lowerRerr As Double
 
         Dim Fpfd As Double
         Dim Frf As Double
         Dim Fstep As Double
-        Dim D As Byte
+        Dim Oval As Byte
         Dim B As Integer
         Dim S As Short
-        Dim S2 As Integer
+        Dim Nval As Integer
         Dim O As Byte
         Dim part As Byte
         Dim solutionNotFound As Boolean
@@ -524,28 +524,28 @@ Partial Public Class Form46
         Fpfd = 0.0
         Fstep = settings.FstepMHz
 
-        D = settings.O
-        S2 = settings.N
+        Oval = settings.O
+        Nval = settings.N
         R = settings.R
         B = settings.B
 
         ToolStripStatusText.Text = "Suggesting Part Parameters..."
 
-        ' A locked O is kept only while Frf*O falls in the part's VCO range. D = 0 marks failure
+        ' A locked O is kept only while Frf*O falls in the part's VCO range. Oval = 0 marks failure
         ' for the test below.
         If settings.O_Lock Then
-            If oobTest(Frf * D, FminMHz, FmaxMHz) Then
-                D = 0
+            If oobTest(Frf * Oval, FminMHz, FmaxMHz) Then
+                Oval = 0
             End If
         Else
-            D = findO(Frf, FminMHz, FmaxMHz, 1, OList)
+            Oval = findO(Frf, FminMHz, FmaxMHz, 1, OList)
         End If
 
         O = 0
-        If D = 0 Then
+        If Oval = 0 Then
             displayRFvsO("Solution for VCO frequency and O divider not found.", part)
             ' Restores the stored O so the settings written at the end hold a usable divider.
-            D = settings.O
+            Oval = settings.O
             solutionNotFound = True
         End If
 
@@ -553,11 +553,11 @@ Partial Public Class Form46
             ' With N locked, Fpfd follows from Fvco = Frf*O and Fpfd = Fvco/N. For example, Frf
             ' 1000 MHz, O 2 and N 200 give Fpfd 10 MHz.
             If settings.N_Lock And Not settings.R_Lock Then
-                ' Fpfd is known here but need to set Frf to get R and S2
-                Fpfd = Frf * D / S2
+                ' Fpfd is known here but need to set Frf to get R and Nval
+                Fpfd = Frf * Oval / Nval
                 Freq = Fpfd
-                R = findR(Fref, Fpfd, Fstep, Ferr, D)
-                displayRError(Fref, Fpfd, Fstep, Ferr, D, R)
+                R = findR(Fref, Fpfd, Fstep, Ferr, Oval)
+                displayRError(Fref, Fpfd, Fstep, Ferr, Oval, R)
                 If R <= 0 Then
                     solutionNotFound = True
                     R = settings.R
@@ -572,44 +572,44 @@ Partial Public Class Form46
                     ' Freq holds the smallest frequency error so far. Because of <=, a tie goes to
                     ' the later O in OList.
                     For Each O In OList
-                        Ferr = Abs(Fpfd * S2 / O - Frf)
+                        Ferr = Abs(Fpfd * Nval / O - Frf)
                         If Ferr <= Freq Then
                             Freq = Ferr
-                            D = O
+                            Oval = O
                         End If
                     Next
                 End If
-                R = findR(Fref, Fpfd, Fstep, Ferr, D)
-                displayRError(Fref, Fpfd, Fstep, Ferr, D, R)
+                R = findR(Fref, Fpfd, Fstep, Ferr, Oval)
+                displayRError(Fref, Fpfd, Fstep, Ferr, Oval, R)
             Else
                 If settings.R_Lock Then
                     Fpfd = Fref / settings.R
-                    R = findR(Fref, Fpfd, Fstep, Ferr, D)
-                    displayRError(Fref, Fpfd, Fstep, Ferr, D, R)
+                    R = findR(Fref, Fpfd, Fstep, Ferr, Oval)
+                    displayRError(Fref, Fpfd, Fstep, Ferr, Oval, R)
                     ' Here findR only feeds the error message; the locked R is kept.
                     R = settings.R
                 Else
                     ' O has been set or looked for, Fpfd hasn't
                     ' and no-one's looked for R yet
-                    If OList.Count = 0 Then OList.Add(D)
-                    M = Int(My.Resources.Rmax) + 1
+                    If OList.Count = 0 Then OList.Add(Oval)
+                    minR = Int(My.Resources.Rmax) + 1
                     lowerRerr = 1.0E+9
-                    ' OList is empty when O is locked; it then holds only D.
+                    ' OList is empty when O is locked; it then holds only Oval.
                     For Each O In OList
                         ' Nothing as Fpfd selects the divisor search in findR.
                         R = findR(Fref, Nothing, Fstep, Ferr, O)
                         ' A candidate is taken only if its R is in range and smaller than the best
-                        ' so far, so a lower error with a larger R is passed over. M starts just
+                        ' so far, so a lower error with a larger R is passed over. minR starts just
                         ' above Rmax.
-                        If Ferr <= lowerRerr And R > 0 And R < M Then
+                        If Ferr <= lowerRerr And R > 0 And R < minR Then
                             lowerRerr = Ferr
-                            D = O
-                            M = R
+                            Oval = O
+                            minR = R
                         End If
                     Next
-                    If lowerRerr < 1.0E+9 Then R = M
+                    If lowerRerr < 1.0E+9 Then R = minR
                     Ferr = lowerRerr
-                    displayRError(Fref, Fpfd, Fstep, Ferr, D, R)
+                    displayRError(Fref, Fpfd, Fstep, Ferr, Oval, R)
                     If R <= 0 Then
                         solutionNotFound = True
                         R = settings.R
@@ -619,12 +619,12 @@ Partial Public Class Form46
                 Fpfd = Fref / R
                 If Not settings.N_Lock Then
                     ' get N for given O and R
-                    S2 = findN(Frf, Fpfd, D)
+                    Nval = findN(Frf, Fpfd, Oval)
                     ' findN returns -1 when no N fits. The stored N is then kept and the solution
                     ' marked as not found.
-                    If S2 = -1 Then
+                    If Nval = -1 Then
                         solutionNotFound = True
-                        S2 = settings.N
+                        Nval = settings.N
                     End If
                 End If
             End If
@@ -676,9 +676,9 @@ Partial Public Class Form46
                     .LKWIN = 3
                 End If
             End If
-            .O = D
+            .O = Oval
             .R = R
-            .N = S2
+            .N = Nval
             If part <> 0 Then
                 .B = B
             End If
