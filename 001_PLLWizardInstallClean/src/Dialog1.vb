@@ -64,8 +64,6 @@ Public Class Dialog1
             End
         End If
 
-        args = Nothing
-
         ' Delete FTD2XX.DLL if present
         Try
             ' A failed delete is ignored so the rest of the cleanup still runs.
@@ -81,7 +79,7 @@ Public Class Dialog1
         Dim setfilepathname As String
         Dim ix As Integer
         For ix = 0 To 7
-            setfilepathname = My.Computer.FileSystem.CombinePath(setFilesPath, CType(setFiles(ix), String))
+            setfilepathname = My.Computer.FileSystem.CombinePath(setFilesPath, setFiles(ix))
             If My.Computer.FileSystem.FileExists(setfilepathname) = True Then
                 ' Offer the use the chance to keep files
                 If deletingSetFiles = False Then
@@ -109,8 +107,8 @@ Public Class Dialog1
         Dim fileDateThreshold As DateTime = New DateTime(2011, 7, 1)
 
         ' Create the FileInfo objects and get the file info
-        Dim fiAx As FileInfo = My.Computer.FileSystem.GetFileInfo(CType(pathNameAx, String))
-        Dim fiInterop As FileInfo = My.Computer.FileSystem.GetFileInfo(CType(pathNameInterop, String))
+        Dim fiAx As FileInfo = My.Computer.FileSystem.GetFileInfo(pathNameAx)
+        Dim fiInterop As FileInfo = My.Computer.FileSystem.GetFileInfo(pathNameInterop)
 
         Dim fileTime As DateTime
 
@@ -141,21 +139,18 @@ Public Class Dialog1
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
 
-        Dim fso As Microsoft.VisualBasic.MyServices.FileSystemProxy = My.Computer.FileSystem
-
         ' remove the Ax and Interop dlls
         If badAx = True Then
-            fso.DeleteFile(pathNameAx)
+            My.Computer.FileSystem.DeleteFile(pathNameAx)
         End If
         If badInterop = True Then
-            fso.DeleteFile(pathNameInterop)
+            My.Computer.FileSystem.DeleteFile(pathNameInterop)
         End If
 
         ' Show the instructions
         Me.Hide()
         ' Dialog2 reads ProductCode from this default instance of Dialog1.
         Dialog2.Show()
-        fso = Nothing
     End Sub
 
 End Class
