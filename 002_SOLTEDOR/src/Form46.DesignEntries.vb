@@ -399,7 +399,7 @@ Partial Public Class Form46
             R = toDec(RDsgnBox.Text, False)
             ' The value is clamped to the resource limits, and Int then truncates it to a whole
             ' divider. The load path shows the stored value without writing it back.
-            R = CInt(Int(limit(R, Val(My.Resources.Rmin), Val(My.Resources.Rmax))))
+            R = Int(limit(R, Val(My.Resources.Rmin), Val(My.Resources.Rmax)))
             settings.R = R
         End If
         ' "###0" still prints a single 0 for zero.
@@ -431,7 +431,7 @@ Partial Public Class Form46
             N = toDec(NDsgnBox.Text, False)
             ' This is clamped between the Nmin and Nmax resources and then truncated. For example,
             ' 80.9 within range is stored as 80.
-            N = CInt(Int(limit(N, Val(My.Resources.Nmin), Val(My.Resources.Nmax))))
+            N = Int(limit(N, Val(My.Resources.Nmin), Val(My.Resources.Nmax)))
             settings.N = N
         End If
         NDsgnBox.Text = Format(N, "#####0")
@@ -456,10 +456,10 @@ Partial Public Class Form46
             o = settings.O
         Else
             ' Val reads only the leading number of the text. The result is clamped to 1..6 so that
-            ' CByte cannot overflow.
-            o = CInt(Int(Val(Trim(ODsgnBox.Text))))
-            o = CInt(Int(limit(o, 1, 6)))
-            settings.O = CByte(o)
+            ' storing it in the Byte settings.O cannot overflow.
+            o = Int(Val(Trim(ODsgnBox.Text)))
+            o = Int(limit(o, 1, 6))
+            settings.O = o
         End If
         ODsgnBox.Text = Format(o, "0")
     End Sub
@@ -491,10 +491,10 @@ Partial Public Class Form46
                 ' Bcount again and recalculates frequencies.
                 BDsgnBox.SelectedIndex = settings.B
             Else
-                settings.B = CByte(BDsgnBox.SelectedIndex)
+                settings.B = BDsgnBox.SelectedIndex
                 ' Bcount comes from the text of the selected BDList entry, not from the index. If
                 ' entry 2 reads "16", then B is 2 and Bcount is 16.
-                settings.Bcount = CShort(Int(Val(BDList(settings.B))))
+                settings.Bcount = Int(Val(BDList(settings.B)))
             End If
         End If
         Me.ResumeLayout()
@@ -508,7 +508,7 @@ Partial Public Class Form46
         If getSetting Then
             FILTDsgnBox.SelectedIndex = settings.FILT
         Else
-            settings.FILT = CByte(FILTDsgnBox.SelectedIndex)
+            settings.FILT = FILTDsgnBox.SelectedIndex
         End If
     End Sub
 
@@ -520,7 +520,7 @@ Partial Public Class Form46
         If getSetting Then
             LKWINDsgnBox.SelectedIndex = settings.LKWIN
         Else
-            settings.LKWIN = CByte(LKWINDsgnBox.SelectedIndex)
+            settings.LKWIN = LKWINDsgnBox.SelectedIndex
         End If
     End Sub
 
@@ -599,7 +599,6 @@ Partial Public Class Form46
         Else
             If (BDsgnLockBox.Visible = False) Then
                 BDsgnLockBox.Visible = True
-                BDsgnLockBox.Visible = True
             End If
 
             If getSetting Then
@@ -634,8 +633,7 @@ Partial Public Class Form46
     Private Sub updateKvcoCalcBox()
         With Regs6946
             .AutoRead = False
-            Dim tKvco As Double = settings(.PART)
-            KvcoCalcBox.Text = stringRound(tKvco, 4)
+            KvcoCalcBox.Text = stringRound(settings(.PART), 4)
         End With
     End Sub
 
@@ -653,7 +651,7 @@ Partial Public Class Form46
         If getSetting Then
             IcpDsgnBox.SelectedIndex = settings.CP
         Else
-            settings.CP = CByte(IcpDsgnBox.SelectedIndex)
+            settings.CP = IcpDsgnBox.SelectedIndex
             ' The current is read from the CPList text at the chosen index, so a "2.5" entry gives
             ' ICPmA = 2.5. CPList must hold at least as many entries as the combo box.
             settings.ICPmA = Val(CPList(settings.CP))

@@ -505,7 +505,7 @@ Partial Public Class Form46
         'get x and y data values of selected point from data grid
 
         PlotChart.DataGrid.GetData(thisDataPoint, 1, thisDataX, dataCol)       '1 is the x-axis row
-        PlotChart.DataGrid.GetData(thisDataPoint, CShort(thisSeries), thisDataY, dataCol)
+        PlotChart.DataGrid.GetData(thisDataPoint, thisSeries, thisDataY, dataCol)
         ' Format "######0.0" gives one decimal, so 123.456 shows as 123.5; the final text is "(x,
         ' y)" or "(x, y, phase)".
         valStr = "(" & Format(thisDataX, "######0.0") & ", " & Format(thisDataY, "######0.0")

@@ -60,7 +60,6 @@ Partial Public Class Form46
             ' Not binds tighter than And, so this reads (Not is46) And rsvd. Matching ForeColor to
             ' BackColor hides the text, so this must follow the BackColor assignment above.
             If Not is46 And rsvd(bit) Then updateBox.ForeColor = updateBox.BackColor Else updateBox.ForeColor = textColor                     'Hide text in reserved bits setting text color equal to box color
-            updateBox = Nothing
             byteVal = byteVal >> 1
         Next
     End Sub
@@ -234,7 +233,6 @@ Partial Public Class Form46
     Private Sub RdButtonStatusText()
         Dim StatusString As String
         If Regs6946.EnComm Then StatusString = "Part Read.  Values Updated..." Else StatusString = "Part not Read.  Communication Disabled..."
-        ToolStripStatusText.Text = StatusString
     End Sub
 
     Private Function toDec(ByRef hexval As String, Optional ByVal isHex As Boolean = True) As Integer                                                   'This function converts the indicated hex string to decimal.  Returns a long type integer by default (4 bytes)
@@ -317,16 +315,15 @@ Partial Public Class Form46
     End Sub
 
     Private Sub updateRefTextBox(Optional ByVal readBox As Boolean = True)                                                                  'This sub updates the reference frequency (which is stored within a variable vs. a part register
-        Dim RefFreqMHz As Double, refBox As TextBox = RefTextBox
+        Dim RefFreqMHz As Double
         ' The Else branch covers both statements after it, so clamping runs only when the box is
         ' read. The lower clamp is 1.0, not FrefMin, so a value between 1.0 and FrefMin is kept
         ' and only shown in red below.
         If Not readBox Then RefFreqMHz = settings.FrefSysMHz Else RefFreqMHz = parseDbl(Trim(RefTextBox.Text)) : RefFreqMHz = limit(RefFreqMHz, 1.0#, Val(My.Resources.FrefMax))
         ' The same ByRef rounding applies here: RefFreqMHz is cut to 3 decimals before it is
         ' stored, so settings.FrefSysMHz always matches the displayed text.
-        refBox.Text = stringRound(RefFreqMHz, 3) : settings.FrefSysMHz = RefFreqMHz
-        If RefFreqMHz < Val(My.Resources.FrefMin) Then refBox.ForeColor = Color.Red : refBox.Font = New Font(refBox.Font, FontStyle.Bold) Else refBox.ForeColor = Color.Black : refBox.Font = New Font(refBox.Font, FontStyle.Regular)
-        refBox = Nothing
+        RefTextBox.Text = stringRound(RefFreqMHz, 3) : settings.FrefSysMHz = RefFreqMHz
+        If RefFreqMHz < Val(My.Resources.FrefMin) Then RefTextBox.ForeColor = Color.Red : RefTextBox.Font = New Font(RefTextBox.Font, FontStyle.Bold) Else RefTextBox.ForeColor = Color.Black : RefTextBox.Font = New Font(RefTextBox.Font, FontStyle.Regular)
     End Sub
 
 
@@ -477,11 +474,11 @@ Partial Public Class Form46
             BD = Val(Trim(BDBox.Text))
             ' For example Fpfd 50 and BD 100 give Ftabs 0.5 and Frf 14 / 0.5 = 28, shown as 28.00.
             If BD = 0 Or Fpfd <= 0.0# Then Ftabs = 0.0# : Frf = 0.0# : TabsTextBox.Text = "NA" Else Ftabs = Fpfd / BD : Frf = 14.0 / Ftabs : TabsTextBox.Text = stringRound(Frf, 4, False)
-            FabsTextBox.Text = selectUnits(CDec(Ftabs), 4, unitString) : FabsLabel2.Text = unitString
+            FabsTextBox.Text = selectUnits(Ftabs, 4, unitString) : FabsLabel2.Text = unitString
             ' The limit is inclusive. With BD 0, Ftabs is 0, so the boxes stay black next to "NA".
             If Ftabs <= FBTARGETMHZ(PARTnum) Then FabsTextBox.ForeColor = Color.Black : FabsTextBox.Font = normFont : TabsTextBox.ForeColor = Color.Black : TabsTextBox.Font = normFont Else FabsTextBox.ForeColor = Color.Red : FabsTextBox.Font = boldFont : TabsTextBox.ForeColor = Color.Red : TabsTextBox.Font = boldFont
         End If
-        FpfdTextBox.Text = selectUnits(CDec(Fpfd), 4, unitString) : FpfdLabel.Text = unitString
+        FpfdTextBox.Text = selectUnits(Fpfd, 4, unitString) : FpfdLabel.Text = unitString
         If oobTest(Fpfd, Val(My.Resources.FpfdMin), Val(My.Resources.FpfdMax)) Then FpfdTextBox.ForeColor = Color.Red : FpfdTextBox.Font = boldFont Else FpfdTextBox.ForeColor = Color.Black : FpfdTextBox.Font = normFont
     End Sub
 

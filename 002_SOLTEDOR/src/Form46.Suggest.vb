@@ -639,7 +639,7 @@ Partial Public Class Form46
                 ' for a count of at least 100.
                 Freq = Fpfd / FBTARGETMHZ(part)
                 For S = 0 To 11
-                    If CInt(Val(BDList(S))) >= Freq Then Exit For
+                    If Val(BDList(S)) >= Freq Then Exit For
                 Next
                 ' When no entry is large enough, the loop leaves S at 12. It is held at the last
                 ' index, so BDList needs at least 12 entries.
@@ -760,7 +760,6 @@ Partial Public Class Form46
                            ByRef Fstep As Double, ByRef FstepErr As Double,
                            ByRef O As Byte) As Integer
         Const MinError As Double = MICRO
-        Dim MAXSTEPERROR As Double
         Dim lowerError As Double
         Dim lowerR As Integer
 
@@ -783,7 +782,6 @@ Partial Public Class Form46
         ' Repeat until an exact solution is obtained (zero Fstep error) 
         '    or until the lowest R divider is equal to the new R
 
-        MAXSTEPERROR = MinError
         lowerError = 1.0E+9
         lowerR = 0
 
@@ -800,13 +798,12 @@ Partial Public Class Form46
                 FstepErr = Abs(Fstep - lowF)
                 ' MinError is one millionth of a MHz, i.e. 1 Hz. The first divisor within it ends
                 ' the search.
-                If FstepErr < MAXSTEPERROR Then
+                If FstepErr < MinError Then
                     ' solution found where one R divider works for all Fpfd
                     lowerR = R
                     lowerError = 0.0
                     Exit For
                 End If
-                FstepErr = Math.Abs(Fstep - lowF)
                 If FstepErr < lowerError Then
                     lowerError = FstepErr
                     lowerR = R
@@ -818,7 +815,7 @@ Partial Public Class Form46
             R = Int(Fref / Fpfd + 0.5)
             lowF = Fref / (R * O)
             ' A step that is a whole multiple of lowF, to within 1 Hz, counts as exact.
-            If (Fstep + MAXSTEPERROR) Mod lowF < 2 * MAXSTEPERROR Then
+            If (Fstep + MinError) Mod lowF < 2 * MinError Then
                 FstepErr = 0.0
             Else
                 FstepErr = Abs(Fstep - lowF)

@@ -31,26 +31,26 @@ Partial Public Class Form46
         ' CALBox. It is therefore set on each call before the register is assigned.
         Regs6946.AutoWrite = writePart
         ' A checked box is True, which is -1 in VB, so negating gives 1 and unchecked gives 0. The
-        ' update routines reverse this with CBool(-x), where 1 gives True and 0 gives False.
-        Regs6946.CPchi = CByte(-CPCHIBox.Checked)
+        ' update routines reverse this with -x, where 1 gives True and 0 gives False.
+        Regs6946.CPchi = -CPCHIBox.Checked
         If writePart Then RefreshStatButton_Click(Nothing, Nothing, True)
     End Sub
 
     Private Sub updateCPCHIBox(ByVal readPart As Boolean)
         Regs6946.AutoRead = readPart
-        CPCHIBox.Checked = CBool(-Regs6946.CPchi)
+        CPCHIBox.Checked = -Regs6946.CPchi
     End Sub
 
     Private Sub CPCLOBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles CPCLOBox.CheckedChanged
         If SuspendEvents Then Exit Sub
         Regs6946.AutoWrite = writePart
-        Regs6946.CPclo = CByte(-CPCLOBox.Checked)
+        Regs6946.CPclo = -CPCLOBox.Checked
         If writePart Then RefreshStatButton_Click(Nothing, Nothing, True)
     End Sub
 
     Private Sub updateCPCLOBox(ByVal readPart As Boolean)
         Regs6946.AutoRead = readPart
-        CPCLOBox.Checked = CBool(-Regs6946.CPclo)
+        CPCLOBox.Checked = -Regs6946.CPclo
     End Sub
 
     Private Sub CPMIDBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles CPMIDBox.CheckedChanged
@@ -59,26 +59,26 @@ Partial Public Class Form46
         ' sets balloons again after a CAL.
         If Not CPMIDBox.Checked Then ToolTipCPActive.SetToolTip(CPMIDBox, "")
         Regs6946.AutoWrite = writePart
-        Regs6946.CPmid = CByte(-CPMIDBox.Checked)
+        Regs6946.CPmid = -CPMIDBox.Checked
         If writePart Then RefreshStatButton_Click(Nothing, Nothing, True)
     End Sub
 
     Private Sub updateCPMIDBox(ByVal readPart As Boolean)
         Regs6946.AutoRead = readPart
-        CPMIDBox.Checked = CBool(-Regs6946.CPmid)
+        CPMIDBox.Checked = -Regs6946.CPmid
         If Not CPMIDBox.Checked Then ToolTipCPActive.SetToolTip(CPMIDBox, "")
     End Sub
 
     Private Sub LKENBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles LKENBox.CheckedChanged
         If SuspendEvents Then Exit Sub
         Regs6946.AutoWrite = writePart
-        Regs6946.LKEN = CByte(-LKENBox.Checked)
+        Regs6946.LKEN = -LKENBox.Checked
         If writePart Then RefreshStatButton_Click(Nothing, Nothing, True)
     End Sub
 
     Private Sub updateLKENBox(ByVal readPart As Boolean)
         Regs6946.AutoRead = readPart
-        LKENBox.Checked = CBool(-Regs6946.LKEN)
+        LKENBox.Checked = -Regs6946.LKEN
     End Sub
 
     Private Sub LKWINBox_SelectedIndexChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles LKWINBox.SelectedIndexChanged
@@ -121,28 +121,28 @@ Partial Public Class Form46
 
     Private Sub updateUNLOCKBox(ByVal readPart As Boolean)
         Regs6946.AutoRead = readPart
-        UNLOCKBox.Checked = CBool(-Regs6946.UNLOK)
+        UNLOCKBox.Checked = -Regs6946.UNLOK
     End Sub
 
     Private Sub updateLOCKBox(ByVal readPart As Boolean)
         Regs6946.AutoRead = readPart
-        LOCKBox.Checked = CBool(-Regs6946.LOK)
+        LOCKBox.Checked = -Regs6946.LOK
     End Sub
 
     Private Sub updateTHIBox(ByVal readPart As Boolean)
         Regs6946.AutoRead = readPart
-        THIBox.Checked = CBool(-Regs6946.THI)
+        THIBox.Checked = -Regs6946.THI
     End Sub
 
     Private Sub updateTLOBox(ByVal readPart As Boolean)
         Regs6946.AutoRead = readPart
-        TLOBox.Checked = CBool(-Regs6946.TLO)
+        TLOBox.Checked = -Regs6946.TLO
     End Sub
 
     Private Sub x5Box_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles x5Box.CheckedChanged
         If SuspendEvents Then Exit Sub
         Regs6946.AutoWrite = writePart
-        Regs6946.x(5) = CByte(-x5Box.Checked)
+        Regs6946.x(5) = -x5Box.Checked
         If writePart Then
             ' Changing an x bit refreshes the status text from the cached registers (readPart
             ' False) instead of reading status from the part.
@@ -153,13 +153,13 @@ Partial Public Class Form46
 
     Private Sub updatex5Box(ByVal readPart As Boolean)
         Regs6946.AutoRead = readPart
-        x5Box.Checked = CBool(-Regs6946.x(5))
+        x5Box.Checked = -Regs6946.x(5)
     End Sub
 
     Private Sub x2Box_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles x2Box.CheckedChanged
         If SuspendEvents Then Exit Sub
         Regs6946.AutoWrite = writePart
-        Regs6946.x(2) = CByte(-x2Box.Checked)
+        Regs6946.x(2) = -x2Box.Checked
         If writePart Then
             updateStatBox(False)
             updateCommBox()
@@ -168,13 +168,13 @@ Partial Public Class Form46
 
     Private Sub updatex2Box(ByVal readPart As Boolean)
         Regs6946.AutoRead = readPart
-        x2Box.Checked = CBool(-Regs6946.x(2))
+        x2Box.Checked = -Regs6946.x(2)
     End Sub
 
     Private Sub x1Box_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles x1Box.CheckedChanged
         If SuspendEvents Then Exit Sub
         Regs6946.AutoWrite = writePart
-        Regs6946.x(1) = CByte(-x1Box.Checked)
+        Regs6946.x(1) = -x1Box.Checked
         If writePart Then
             updateStatBox(False)
             updateCommBox()
@@ -183,13 +183,13 @@ Partial Public Class Form46
 
     Private Sub updatex1Box(ByVal readPart As Boolean)
         Regs6946.AutoRead = readPart
-        x1Box.Checked = CBool(-Regs6946.x(1))
+        x1Box.Checked = -Regs6946.x(1)
     End Sub
 
     Private Sub x0Box_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles x0Box.CheckedChanged
         If SuspendEvents Then Exit Sub
         Regs6946.AutoWrite = writePart
-        Regs6946.x(0) = CByte(-x0Box.Checked)
+        Regs6946.x(0) = -x0Box.Checked
         If writePart Then
             updateStatBox(False)
             updateCommBox()
@@ -198,7 +198,7 @@ Partial Public Class Form46
 
     Private Sub updatex0Box(ByVal readPart As Boolean)
         Regs6946.AutoRead = readPart
-        x0Box.Checked = CBool(-Regs6946.x(0))
+        x0Box.Checked = -Regs6946.x(0)
     End Sub
 
     Private Sub updateStatBox(ByVal readPart As Boolean)
@@ -212,70 +212,70 @@ Partial Public Class Form46
         ' clears it.
         If Not PDALLBox.Checked Then ToolTipCPActive.SetToolTip(PowerGroupBox, "")
         Regs6946.AutoWrite = writePart
-        Regs6946.PDALL = CByte(-PDALLBox.Checked)
+        Regs6946.PDALL = -PDALLBox.Checked
         If writePart Then RefreshStatButton_Click(Nothing, Nothing, True)
     End Sub
 
     Private Sub updatePDALLBox(ByVal readPart As Boolean)
         Regs6946.AutoRead = readPart
-        PDALLBox.Checked = CBool(-Regs6946.PDALL)
+        PDALLBox.Checked = -Regs6946.PDALL
     End Sub
 
     Private Sub PDPLLBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles PDPLLBox.CheckedChanged
         If SuspendEvents Then Exit Sub
         If Not PDPLLBox.Checked Then ToolTipCPActive.SetToolTip(PowerGroupBox, "")
         Regs6946.AutoWrite = writePart
-        Regs6946.PDPLL = CByte(-PDPLLBox.Checked)
+        Regs6946.PDPLL = -PDPLLBox.Checked
         If writePart Then RefreshStatButton_Click(Nothing, Nothing, True)
     End Sub
 
     Private Sub updatePDPLLBox(ByVal readPart As Boolean)
         Regs6946.AutoRead = readPart
-        PDPLLBox.Checked = CBool(-Regs6946.PDPLL)
+        PDPLLBox.Checked = -Regs6946.PDPLL
     End Sub
 
     Private Sub PDVCOBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles PDVCOBox.CheckedChanged
         If SuspendEvents Then Exit Sub
         If Not PDVCOBox.Checked Then ToolTipCPActive.SetToolTip(PowerGroupBox, "")
         Regs6946.AutoWrite = writePart
-        Regs6946.PDVCO = CByte(-PDVCOBox.Checked)
+        Regs6946.PDVCO = -PDVCOBox.Checked
         If writePart Then RefreshStatButton_Click(Nothing, Nothing, True)
     End Sub
 
     Private Sub updatePDVCOBox(ByVal readPart As Boolean)
         Regs6946.AutoRead = readPart
-        PDVCOBox.Checked = CBool(-Regs6946.PDVCO)
+        PDVCOBox.Checked = -Regs6946.PDVCO
     End Sub
 
     Private Sub PDOUTBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles PDOUTBox.CheckedChanged
         If SuspendEvents Then Exit Sub
         If Not PDOUTBox.Checked Then ToolTipCPActive.SetToolTip(PDOUTBox, "")
         Regs6946.AutoWrite = writePart
-        Regs6946.PDOUT = CByte(-PDOUTBox.Checked)
+        Regs6946.PDOUT = -PDOUTBox.Checked
         If writePart Then RefreshStatButton_Click(Nothing, Nothing, True)
     End Sub
 
     Private Sub updatePDOUTBox(ByVal readPart As Boolean)
         Regs6946.AutoRead = readPart
-        PDOUTBox.Checked = CBool(-Regs6946.PDOUT)
+        PDOUTBox.Checked = -Regs6946.PDOUT
     End Sub
 
     Private Sub PDREFOBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles PDREFOBox.CheckedChanged
         If SuspendEvents Then Exit Sub
         Regs6946.AutoWrite = writePart
-        Regs6946.PDREFO = CByte(-PDREFOBox.Checked)
+        Regs6946.PDREFO = -PDREFOBox.Checked
         If writePart Then updateCommBox()
     End Sub
 
     Private Sub updatePDREFOBox(ByVal readPart As Boolean)
         Regs6946.AutoRead = readPart
-        PDREFOBox.Checked = CBool(-Regs6946.PDREFO)
+        PDREFOBox.Checked = -Regs6946.PDREFO
     End Sub
 
     Private Sub PORBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles PORBox.CheckedChanged
         If SuspendEvents Then Exit Sub
         Regs6946.AutoWrite = writePart
-        Regs6946.POR = CByte(-PORBox.Checked)
+        Regs6946.POR = -PORBox.Checked
         If writePart Then
             ' After a POR write the whole register set is read back, not just the status. This
             ' keeps every box in step with the part after the write.
@@ -286,20 +286,20 @@ Partial Public Class Form46
 
     Private Sub updatePORBox(ByVal readPart As Boolean)
         Regs6946.AutoRead = readPart
-        PORBox.Checked = CBool(-Regs6946.POR)
+        PORBox.Checked = -Regs6946.POR
     End Sub
 
     Private Sub OMUTEBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles OMUTEBox.CheckedChanged
         If SuspendEvents Then Exit Sub
         If Not OMUTEBox.Checked Then ToolTipCPActive.SetToolTip(OMUTEBox, "")
         Regs6946.AutoWrite = writePart
-        Regs6946.OMUTE = CByte(-OMUTEBox.Checked)
+        Regs6946.OMUTE = -OMUTEBox.Checked
         If writePart Then updateCommBox()
     End Sub
 
     Private Sub updateOMUTEBox(ByVal readPart As Boolean)
         Regs6946.AutoRead = readPart
-        OMUTEBox.Checked = CBool(-Regs6946.OMUTE)
+        OMUTEBox.Checked = -Regs6946.OMUTE
     End Sub
 
     Private Sub RFOBox_SelectedIndexChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles RFOBox.SelectedIndexChanged
@@ -394,7 +394,7 @@ Partial Public Class Form46
 
     Private Sub updateCALBox(ByVal readPart As Boolean)
         Regs6946.AutoRead = readPart
-        CALBox.Checked = CBool(-Regs6946.CAL)
+        CALBox.Checked = -Regs6946.CAL
     End Sub
 
     Private Sub showCPToolTip(Optional ByVal readPart As Boolean = False)
@@ -403,23 +403,23 @@ Partial Public Class Form46
         Regs6946.AutoRead = readPart
         Dim p1, p2 As Boolean
         '#1 CP related
-        Dim CPRST As Boolean = CBool(-Regs6946.CPrst)
-        Dim CPMID As Boolean = CBool(-Regs6946.CPmid)
-        Dim CPUP As Boolean = CBool(-Regs6946.CPup)
-        Dim CPDN As Boolean = CBool(-Regs6946.CPdn)
+        Dim CPRST As Boolean = -Regs6946.CPrst
+        Dim CPMID As Boolean = -Regs6946.CPmid
+        Dim CPUP As Boolean = -Regs6946.CPup
+        Dim CPDN As Boolean = -Regs6946.CPdn
         '#2 Powerdown related
-        Dim PDALL As Boolean = CBool(-Regs6946.PDALL)
-        Dim PDPLL As Boolean = CBool(-Regs6946.PDPLL)
+        Dim PDALL As Boolean = -Regs6946.PDALL
+        Dim PDPLL As Boolean = -Regs6946.PDPLL
         Dim PDVCO As Boolean
         ' PDVCO counts toward the power alert only when is46 is set. On other parts its bit is
         ' ignored.
         If is46 Then
-            PDVCO = CBool(-Regs6946.PDVCO)
+            PDVCO = -Regs6946.PDVCO
         Else
             PDVCO = False
         End If
-        Dim PDOUT As Boolean = CBool(-Regs6946.PDOUT)
-        Dim OMUTE As Boolean = CBool(-Regs6946.OMUTE)
+        Dim PDOUT As Boolean = -Regs6946.PDOUT
+        Dim OMUTE As Boolean = -Regs6946.OMUTE
 
         p1 = CPMID Or CPRST Or CPUP Or CPDN
         p2 = PDALL Or PDPLL Or PDVCO Or PDOUT Or OMUTE
@@ -490,79 +490,77 @@ Partial Public Class Form46
     Private Sub MABSBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles MABSBox.CheckedChanged
         If SuspendEvents Then Exit Sub
         Regs6946.AutoWrite = writePart
-        ' The negated Boolean is 1 or 0, the same as the CByte form used elsewhere, and is
-        ' converted on assignment.
         Regs6946.MABS = -MABSBox.Checked
         If writePart Then updateCommBox()
     End Sub
 
     Private Sub updateMABSBox(ByVal readPart As Boolean)
         Regs6946.AutoRead = readPart
-        MABSBox.Checked = CBool(-Regs6946.MABS)
+        MABSBox.Checked = -Regs6946.MABS
     End Sub
 
     Private Sub ALCENBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles ALCENBox.CheckedChanged
         If SuspendEvents Then Exit Sub
         Regs6946.AutoWrite = writePart
-        Regs6946.ALCEN = CByte(-ALCENBox.Checked)
+        Regs6946.ALCEN = -ALCENBox.Checked
         If writePart Then RefreshStatButton_Click(Nothing, Nothing, True)
     End Sub
 
     Private Sub updateALCENBox(ByVal readPart As Boolean)
         Regs6946.AutoRead = readPart
-        ALCENBox.Checked = CBool(-Regs6946.ALCEN)
+        ALCENBox.Checked = -Regs6946.ALCEN
     End Sub
 
     Private Sub ALCULOKBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles ALCULOKBox.CheckedChanged
         If SuspendEvents Then Exit Sub
         Regs6946.AutoWrite = writePart
-        Regs6946.ALCULOK = CByte(-ALCULOKBox.Checked)
+        Regs6946.ALCULOK = -ALCULOKBox.Checked
         If writePart Then RefreshStatButton_Click(Nothing, Nothing, True)
     End Sub
 
     Private Sub updateALCULOKBox(ByVal readPart As Boolean)
         Regs6946.AutoRead = readPart
-        ALCULOKBox.Checked = CBool(-Regs6946.ALCULOK)
+        ALCULOKBox.Checked = -Regs6946.ALCULOK
     End Sub
 
     Private Sub ALCABSBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles ALCABSBox.CheckedChanged
         If SuspendEvents Then Exit Sub
         Regs6946.AutoWrite = writePart
-        Regs6946.ALCABS = CByte(-ALCABSBox.Checked)
+        Regs6946.ALCABS = -ALCABSBox.Checked
         If writePart Then RefreshStatButton_Click(Nothing, Nothing, True)
     End Sub
 
     Private Sub updateALCABSBox(ByVal readPart As Boolean)
         Regs6946.AutoRead = readPart
-        ALCABSBox.Checked = CBool(-Regs6946.ALCABS)
+        ALCABSBox.Checked = -Regs6946.ALCABS
     End Sub
 
     Private Sub ALCMONBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles ALCMONBox.CheckedChanged
         If SuspendEvents Then Exit Sub
         Regs6946.AutoWrite = writePart
-        Regs6946.ALCMON = CByte(-ALCMONBox.Checked)
+        Regs6946.ALCMON = -ALCMONBox.Checked
         If writePart Then RefreshStatButton_Click(Nothing, Nothing, True)
     End Sub
 
     Private Sub updateALCMONBox(ByVal readPart As Boolean)
         Regs6946.AutoRead = readPart
-        ALCMONBox.Checked = CBool(-Regs6946.ALCMON)
+        ALCMONBox.Checked = -Regs6946.ALCMON
     End Sub
 
     Private Sub updateALCLOBox(ByVal readPart As Boolean)
         Regs6946.AutoRead = readPart
-        ALCLOBox.Checked = CBool(-Regs6946.ALCLO)
+        ALCLOBox.Checked = -Regs6946.ALCLO
     End Sub
 
     Private Sub updateALCHIBox(ByVal readPart As Boolean)
         Regs6946.AutoRead = readPart
-        ALCHIBox.Checked = CBool(-Regs6946.ALCHI)
+        ALCHIBox.Checked = -Regs6946.ALCHI
     End Sub
 
     Private Sub x4Box_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles x4Box.CheckedChanged
         If SuspendEvents Then Exit Sub
         Regs6946.AutoWrite = writePart
-        Regs6946.x(4) = CByte(-x4Box.Checked)
+        Regs6946.x(4) = -x4Box.Checked
         If writePart Then
             updateStatBox(False)
             updateCommBox()
@@ -571,13 +569,13 @@ Partial Public Class Form46
 
     Private Sub updatex4Box(ByVal readPart As Boolean)
         Regs6946.AutoRead = readPart
-        x4Box.Checked = CBool(-Regs6946.x(4))
+        x4Box.Checked = -Regs6946.x(4)
     End Sub
 
     Private Sub x3Box_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles x3Box.CheckedChanged
         If SuspendEvents Then Exit Sub
         Regs6946.AutoWrite = writePart
-        Regs6946.x(3) = CByte(-x3Box.Checked)
+        Regs6946.x(3) = -x3Box.Checked
         If writePart Then
             updateStatBox(False)
             updateCommBox()
@@ -586,16 +584,16 @@ Partial Public Class Form46
 
     Private Sub updatex3Box(ByVal readPart As Boolean)
         Regs6946.AutoRead = readPart
-        x3Box.Checked = CBool(-Regs6946.x(3))
+        x3Box.Checked = -Regs6946.x(3)
     End Sub
 
     Private Sub updatePartBox(ByVal readPart As Boolean)
         Dim device, index As Short
         Regs6946.AutoRead = readPart
-        index = CShort(Regs6946.PART)
+        index = Regs6946.PART
         ' The upper bound is inclusive, so MAXPART + 1 menu entries are walked. Val of the
         ' resource text gives 0 if it is not numeric, which leaves only entry 0.
-        For device = 0 To CShort(Int(Val(My.Resources.MAXPART)))
+        For device = 0 To Int(Val(My.Resources.MAXPART))
             partMenuBoxes(device).Checked = (device = index)
         Next
         ' is46 is set for any PART index above 0, not just one part. It controls the AutoCAL menu
@@ -639,22 +637,22 @@ Partial Public Class Form46
     Private Sub DC590MenuItem0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DC590MenuItem0.Click
         ' addr590 chooses which found controller, 0 to 3, is used. updateDC590Box only shows
         ' entries below count590.
-        Regs6946.addr590 = CByte(0)
+        Regs6946.addr590 = 0
         updateDC590Box()
     End Sub
 
     Private Sub DC590MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DC590MenuItem1.Click
-        Regs6946.addr590 = CByte(1)
+        Regs6946.addr590 = 1
         updateDC590Box()
     End Sub
 
     Private Sub DC590MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DC590MenuItem2.Click
-        Regs6946.addr590 = CByte(2)
+        Regs6946.addr590 = 2
         updateDC590Box()
     End Sub
 
     Private Sub DC590MenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DC590MenuItem3.Click
-        Regs6946.addr590 = CByte(3)
+        Regs6946.addr590 = 3
         updateDC590Box()
     End Sub
 

@@ -180,7 +180,7 @@ Public Class TroubleshootDialog
                 .find590()
                 mpart = .EE590(.addr590)
                 'test if the buffer really holds 6945 or 6946 data
-                doubleCheck = CBool(VB.Left(mpart, Len("OBDEREN6945")) = "OBDEREN6945" Or VB.Left(mpart, Len("OBDEREN6945")) = "SOLTEDOR")
+                doubleCheck = VB.Left(mpart, Len("OBDEREN6945")) = "OBDEREN6945" Or VB.Left(mpart, Len("OBDEREN6945")) = "SOLTEDOR"
                 ' A name mismatch is recorded as -3 so it is reported as a missing board rather
                 ' than a missing DC590.
                 If Not doubleCheck Then
@@ -189,10 +189,10 @@ Public Class TroubleshootDialog
             End If
             ' This box fails only when readRegs returns -1 or -2. A -3 from the part-name test
             ' above fails the next box instead, and any other nonzero return passes both.
-            If Not fillText(msgStr, commBoxes, 2, CBool(rtn <> -1 And rtn <> -2)) Then
+            If Not fillText(msgStr, commBoxes, 2, rtn <> -1 And rtn <> -2) Then
                 GoTo Memset
             End If
-            If Not fillText(msgStr, commBoxes, 3, CBool(rtn <> -3)) Then
+            If Not fillText(msgStr, commBoxes, 3, rtn <> -3) Then
                 GoTo Memset
             End If
             doubleCheck = False
@@ -401,11 +401,11 @@ Memset:
             msgStr(1, 0) = "OK. RF output at maximum power."
             msgStr(1, 1) = "Set RFO to 3 for maximum output power."
             .AutoRead = False
-            If Not fillText(msgStr, rfBoxes, 0, CBool(.OMUTE = 0)) Then
+            If Not fillText(msgStr, rfBoxes, 0, .OMUTE = 0) Then
                 rfOK = False
             End If
             ' Only an RFO value of exactly 3 passes.
-            If Not fillText(msgStr, rfBoxes, 1, CBool(.RFO = 3)) Then
+            If Not fillText(msgStr, rfBoxes, 1, .RFO = 3) Then
                 rfOK = False
             End If
         End With
@@ -421,12 +421,12 @@ Memset:
         msgstr(1, 0) = "OK. Loop is locked."
         msgstr(1, 1) = "Loop not locked. Check Fref power and TUNE voltage."
         msgstr(1, 2) = "Unknown. Set LKEN bit."
-        If Not fillText(msgstr, lockBoxes, 0, CBool(Form46.Regs6946.LKEN = 1)) Then
+        If Not fillText(msgstr, lockBoxes, 0, Form46.Regs6946.LKEN = 1) Then
             lockOK = False
             ' With the lock detector off, LOK is not read and the lock box shows Unknown instead
             ' of a pass or fail.
             fillText(msgstr, lockBoxes, 1, False, 2)
-        ElseIf Not fillText(msgstr, lockBoxes, 1, CBool(Form46.Regs6946.LOK = 1)) Then
+        ElseIf Not fillText(msgstr, lockBoxes, 1, Form46.Regs6946.LOK = 1) Then
             lockOK = False
         End If
         Return lockOK
@@ -471,23 +471,23 @@ Memset:
                 If Not fillText(msgstr, vcoBoxes, 1, .Calibrated) Then
                     vcoOK = False
                 End If
-                BD = CByte(Int(CShort(.BD)))
+                BD = .BD
                 ' A B code outside 0 to 11 fails before BDList is indexed with it.
                 If Form46.oobTest(BD, 0, 11) Then
                     match = False
                 Else
                     Fref = Form46.parseDbl(Trim(Form46.RefTextBox.Text))
-                    RDval = CShort(.RD)
+                    RDval = .RD
                     ' The ratio is Fpfd / FBTARGETMHZ(part). It must not exceed the BDList entry
                     ' for the current B code. freqPlanCheck has already rejected R = 0 before this
                     ' runs. For example, Fref 100, R 2 and FBTARGETMHZ 0.5 give 100, which passes
                     ' only if that entry is at least 100.
-                    match = CBool(Fref / RDval / Form46.FBTARGETMHZ(part) <= Val(Form46.BDList(BD)))
+                    match = Fref / RDval / Form46.FBTARGETMHZ(part) <= Val(Form46.BDList(BD))
                 End If
                 If Not fillText(msgstr, vcoBoxes, 2, match) Then
                     vcoOK = False
                 End If
-                match = CBool(.ALCEN = 1 Or .ALCULOK = 1 Or .ALCABS = 1)
+                match = .ALCEN = 1 Or .ALCULOK = 1 Or .ALCABS = 1
                 If Not fillText(msgstr, vcoBoxes, 3, match) Then
                     vcoOK = False
                 End If

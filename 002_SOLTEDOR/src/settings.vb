@@ -131,7 +131,6 @@ Public Module settings
 
         Public Function CalcVCOLm(ByVal part As Short) As Double
             Dim VCO0Freq As Double
-            Dim tmp As Double
             Select Case part
                 Case 0
                     Try
@@ -147,8 +146,7 @@ Public Module settings
             End Select
             ' Phase noise is shifted by 20*log10 of the frequency ratio, so doubling Fvco over the
             ' reference adds about 6.02 dB.
-            tmp = 20 * Math.Log10(CalcFvcoMHz() / VCO0Freq)
-            Return VCOparams(part).LmDBc + tmp
+            Return VCOparams(part).LmDBc + 20 * Math.Log10(CalcFvcoMHz() / VCO0Freq)
         End Function
 
     End Class
@@ -176,7 +174,7 @@ Public Module settings
         'update register array
         For i = 0 To 11
             regs6946.AutoRead = False
-            settings.Regs(i) = regs6946(CByte(i))
+            settings.Regs(i) = regs6946(i)
         Next
 
         ' Registers are copied into settings even when no file name is chosen, and an empty name
@@ -212,7 +210,7 @@ Public Module settings
                     'update register array without writing the part
                     For i = 0 To 11
                         regs6946.AutoWrite = False
-                        regs6946(CByte(i)) = settings.Regs(i)
+                        regs6946(i) = settings.Regs(i)
                     Next
                 End If
             Catch ex As Exception
