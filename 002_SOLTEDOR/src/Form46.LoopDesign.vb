@@ -3,11 +3,6 @@ Imports System.Math             ' Access Math Library
 Partial Public Class Form46
     Inherits System.Windows.Forms.Form
 
-#Region "Declarations"
-
-
-#End Region
-
 #Region "Loop Design"
 
     Private Function findN(ByRef Ftarg As Double, ByRef Fpfd As Double, ByRef O As Byte) As Integer

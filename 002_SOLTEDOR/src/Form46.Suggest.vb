@@ -1,26 +1,8 @@
-#Region "Imports"
-
 Imports System.Math
-
-
-#End Region ' Imports
 
 Partial Public Class Form46
 
     Inherits Form
-
-#Region "Public Variables and Constants"
-
-    ' Permissible loop divider counts:
-
-    ' FILT codes and frequency ranges:
-
-    ' FPFD codes and frequency ranges:
-    ' recommended feedback divider values for various band start frequencies:
-
-#End Region ' Public Variables and Constants
-
-#Region "Public Methods"
 
 #Region "State updates"
 
@@ -127,7 +109,7 @@ Partial Public Class Form46
         ' labelStr returns the unit.
         If freqMHz < 1.0 Then
             labelStr = "kHz"
-            F = 1000I
+            F = KILO
 
         Else
             labelStr = "MHz"
@@ -885,11 +867,5 @@ Partial Public Class Form46
     End Sub
 
 #End Region ' Automatic Part Configuration
-
-#End Region ' Public Methods
-
-#Region "Form-scope Variables and Constants"
-
-#End Region ' Form-scope Variables and Constants
 
 End Class
