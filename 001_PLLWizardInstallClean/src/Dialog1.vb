@@ -83,8 +83,6 @@ Public Class Dialog1
             If My.Computer.FileSystem.FileExists(setfilepathname) = True Then
                 ' Offer the use the chance to keep files
                 If deletingSetFiles = False Then
-                    ' The user is asked only at the first set file found. That reply then applies
-                    ' to every later file.
                     reply = MsgBox("Delete originally included .pllset files?", MsgBoxStyle.YesNo)
                     deletingSetFiles = True
                 End If
@@ -102,8 +100,6 @@ Public Class Dialog1
             End If
         Next
 
-        ' A chart DLL last written before 1 July 2011 counts as stale. For example, a file dated
-        ' 30 June 2011 is flagged and one dated 1 July 2011 is not.
         Dim fileDateThreshold As DateTime = New DateTime(2011, 7, 1)
 
         ' Create the FileInfo objects and get the file info
