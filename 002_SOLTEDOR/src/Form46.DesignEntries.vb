@@ -8,9 +8,6 @@ Partial Public Class Form46
         updateFvcoMinDsgnBox()
     End Sub
 
-    ''' <summary>
-    ''' Updates the Fvco min setting when fvco min is changed.
-    ''' </summary>
     Private Sub updateFvcoMinDsgnBox(Optional ByVal part As Short = -1)
         Dim freq As Double
         With FvcoMinDsgnBox
@@ -402,7 +399,6 @@ Partial Public Class Form46
             R = Int(limit(R, Val(My.Resources.Rmin), Val(My.Resources.Rmax)))
             settings.R = R
         End If
-        ' "###0" still prints a single 0 for zero.
         RDsgnBox.Text = Format(R, "###0")
     End Sub
 
@@ -429,8 +425,6 @@ Partial Public Class Form46
             N = settings.N
         Else
             N = toDec(NDsgnBox.Text, False)
-            ' This is clamped between the Nmin and Nmax resources and then truncated. For example,
-            ' 80.9 within range is stored as 80.
             N = Int(limit(N, Val(My.Resources.Nmin), Val(My.Resources.Nmax)))
             settings.N = N
         End If
@@ -611,9 +605,6 @@ Partial Public Class Form46
     End Sub
 
 
-    ''' <summary>
-    ''' Restores the divider, band, filter and lock-window selections and their locks from settings.
-    ''' </summary>
     Private Sub stuffPartParams()
         updateRDsgnBox(True)
         updateNDsgnBox(True)
@@ -678,7 +669,6 @@ Partial Public Class Form46
                 tmp = settings.RzOhms
             Else
                 tmp = parseDbl(Trim(.Text))
-                ' Rz is held between 1 and 10000 and shown to three decimals.
                 tmp = limit(tmp, 1, 10000)
             End If
             .Text = stringRound(tmp, 3)
@@ -703,7 +693,6 @@ Partial Public Class Form46
                 tmp = settings.CiNF
             Else
                 tmp = parseDbl(Trim(.Text))
-                ' Ci is held between 1 and 100000.
                 tmp = limit(tmp, 1, 100000)
             End If
             .Text = stringRound(tmp, 3)
@@ -728,7 +717,6 @@ Partial Public Class Form46
                 tmp = settings.CpNF
             Else
                 tmp = parseDbl(Trim(.Text))
-                ' Cp is held between 0.1 and 10000.
                 tmp = limit(tmp, 0.1, 10000)
             End If
             .Text = stringRound(tmp, 3)
@@ -736,9 +724,6 @@ Partial Public Class Form46
         End With
     End Sub
 
-    ''' <summary>
-    ''' Loads the charge pump and loop filter boxes from settings.
-    ''' </summary>
     Private Sub stuffLFParams()
         updateIcpDsgnBox(True)
         updateRzDsgnBox(True)

@@ -8,8 +8,6 @@ Partial Public Class Form46
     Private Function findN(ByRef Ftarg As Double, ByRef Fpfd As Double, ByRef O As Byte) As Integer
         Dim rtn As String
 
-        ' Adding 0.5 before Int rounds to the nearest N. Ftarg 1000 MHz, O 4 and Fpfd 10 MHz give
-        ' N = 400.
         findN = Int(Ftarg * O / Fpfd + 0.5)                 ' Nearest
         ' Test N
         If oobTest(findN, Val(My.Resources.Nmin), Val(My.Resources.Nmax)) Then
@@ -17,7 +15,6 @@ Partial Public Class Form46
             rtn = "Solution for N not found (N = " & Format(findN, "") & " not allowed)." & StrDup(2, vbNewLine) & _
                   "Try manually setting O or R."
             MsgBox(rtn)
-            ' -1 is returned only after the user has been told why.
             findN = -1
         End If
     End Function
@@ -53,7 +50,6 @@ Partial Public Class Form46
         BWstr &= "Specified Loop Bandwidth Goal = " & Format(settings.BWgoalKHz, "#####0.00 kHz") & vbCrLf & vbCrLf
         ' FpfdMHz·100 in kHz is one tenth of Fpfd, e.g. 10 MHz gives 1000 kHz.
         BWstr &= "Absolute Maximum Loop Bandwidth = " & Format(settings.CalcFpfdMHz * 100, "#####0.00 kHz") & vbCrLf & vbCrLf
-        ' A result of zero or below is reported as above 100 MHz.
         If NoiseBW > 0 Then
             BWstr &= "Approx. Noise Optimized Loop Bandwidth = " & Format(NoiseBW, "#####0.00 kHz")
         Else

@@ -98,8 +98,6 @@ Partial Public Class Form46
 
         If readPart Then updatePartBox(True)   'only update PART if desired
 
-        ' Select Case True runs the first Case whose expression is True; these two cases are exact
-        ' opposites, so exactly one runs.
         Select Case True
             Case Not is46
                 If isPic46 Then
@@ -118,10 +116,6 @@ Partial Public Class Form46
 
     End Sub
 
-    ''' <summary>
-    ''' Shows or hides the controls used only by the 46 parts. SuspendLayout and ResumeLayout group
-    ''' the eight visibility changes into one layout pass.
-    ''' </summary>
     Private Sub show46SystemTab(ByVal showBoxes As Boolean)
         Me.SuspendLayout()
         ALCGroupBox.Visible = showBoxes
@@ -152,8 +146,6 @@ Partial Public Class Form46
         If MainTabControl.SelectedTab IsNot SystemTabPage Then Exit Sub
         updateAllSysBoxes(True)     'read chip now
 
-        ' ActiveForm called through Form46 is the shared Form.ActiveForm; it is Nothing when no
-        ' form of this application has focus.
         If Form46.ActiveForm Is Nothing Then Me.Activate()  'make this form the active one, not Form1, a bug fix when loading from file
 
 
@@ -195,13 +187,6 @@ Partial Public Class Form46
 
     End Sub
 
-    ''' <summary>
-    ''' Valid for bit 0 to 7. The subtraction binds tighter than the shift, so this shifts left by 7
-    ''' - bit. A Byte shift keeps the Byte type and drops bits pushed past the top, which leaves
-    ''' only the wanted bit in position 7; shifting right by 7 then moves it to position 0. Example:
-    ''' srcByte 36 (00100100) and bit 2: 36 &lt;&lt; 5 keeps 10000000, &gt;&gt; 7 gives 1, so the
-    ''' result is True.
-    ''' </summary>
     Private Function getBit(ByVal srcByte As Byte, ByVal bit As Byte) As Boolean
         'return value of bit from srcByte at bit position given
         srcByte = srcByte << 7 - bit
@@ -256,9 +241,6 @@ Partial Public Class Form46
         updateEnCommMenu()
     End Sub
 
-    ''' <summary>
-    ''' The part can only change while communication is off; with it on, the click is ignored.
-    ''' </summary>
     Private Sub ToolStripPart45_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripPart45.Click
         If Not Regs6946.EnComm Then     'do not change part while comm is enabled
             Regs6946.PART = 0
@@ -364,8 +346,6 @@ Partial Public Class Form46
 
     Private Sub PrintOptionsMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintOptionsMenuItem.Click
 
-        ' PrintForm1 settings change only when the dialog returns OK; the printer, margins and
-        ' orientation are copied from PrintDocument1.
         If PageSetupDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             PrintForm1.PrinterSettings = PrintDocument1.PrinterSettings
             PrintForm1.PrinterSettings.DefaultPageSettings.Margins = PrintDocument1.DefaultPageSettings.Margins
@@ -465,8 +445,6 @@ Partial Public Class Form46
 
     Private Sub getLoopVals(ByRef Rval As Integer, ByRef Nval As Integer, ByRef Oval As Integer, ByRef Icp As Double, ByRef Rz As Double, ByRef Ci As Double, ByRef Cp As Double, ByRef Kvco As Double, ByRef Fpfd As Double, ByRef Fref As Double)
 
-        ' Val reads up to the first character it cannot parse and gives 0 for an empty box; Int
-        ' then drops the fraction, so "12.7" gives 12.
         Rval = Int(Val(Trim(RDsgnBox.Text)))
         Nval = Int(Val(Trim(NDsgnBox.Text)))
         Oval = Int(Val(Trim(ODsgnBox.Text)))
@@ -506,8 +484,6 @@ Partial Public Class Form46
 
         PlotChart.DataGrid.GetData(thisDataPoint, 1, thisDataX, dataCol)       '1 is the x-axis row
         PlotChart.DataGrid.GetData(thisDataPoint, thisSeries, thisDataY, dataCol)
-        ' Format "######0.0" gives one decimal, so 123.456 shows as 123.5; the final text is "(x,
-        ' y)" or "(x, y, phase)".
         valStr = "(" & Format(thisDataX, "######0.0") & ", " & Format(thisDataY, "######0.0")
 
         If thisSeries2 > 0 Then                                             'for Open Loop data
@@ -666,7 +642,6 @@ Partial Public Class Form46
                 BWval = settings.BWgoalKHz
             Else
                 BWval = parseDbl(Trim(.Text))
-                ' The bounds are MILLI and 100 times FpfdMax.
                 BWval = limit(BWval, MILLI, Val(My.Resources.FpfdMax) * 100)
             End If
             .Text = stringRound(BWval, 4, False, True)
@@ -743,7 +718,6 @@ Partial Public Class Form46
                 End If
             End If
 
-            ' Values below MILLI are passed to stringRound with 6 instead of 5.
             If Kval >= MILLI Then
                 .Text = stringRound(Kval, 5, False, True)
             Else

@@ -6,7 +6,6 @@ Partial Public Class Form46
     Inherits System.Windows.Forms.Form
 
     Private Sub updateRegBox(ByVal startReg As Byte, ByVal stopReg As Byte, ByVal readPart As Boolean)                                                       'This subroutine reads/updates the register boxes
-        ' status is only assigned when reading, but the comm box is refreshed either way.
         If readPart Then status = Regs6946.readRegs(startReg, stopReg, False, True)
         updateCommBox()
         For ind As Byte = startReg To stopReg
@@ -23,7 +22,6 @@ Partial Public Class Form46
     End Sub
 
     Private Sub updateBitBox(ByVal reg As Byte, ByVal byteVal As Byte)                                                                      'This subroutine updates all of the bit boxes related to the indicated register
-        ' Declares indices 0 to 8; only 0 to 7 are used.
         Dim rsvd(8) As Boolean
         Dim updateBox As TextBox
         Dim bitIndex As Integer
@@ -40,18 +38,13 @@ Partial Public Class Form46
                 Case 0, 1 : rsvd(4) = True : rsvd(3) = True
                 Case 2 : rsvd(2) = True : rsvd(5) = True
                 Case 3 : rsvd(7) = True : rsvd(6) = True : rsvd(5) = True : rsvd(4) = True
-                ' Bits 1 to 7 of register 7 are hidden and only bit 0 stays visible.
                 Case 7 : For bit As Byte = 1 To 7 : rsvd(bit) = True : Next : rsvd(0) = False                                                   'Register 7 is a special case when in OBDEREN-6945 mode
                 Case Else
             End Select
         End If
         For bit As Byte = 0 To 7
-            ' Bit boxes are laid out eight per register with bit 0 first, e.g. register 3 bit 2 is
-            ' box 26.
             bitIndex = 8 * reg + bit                                                                                                            'Find the bit box index
             updateBox = bitBoxes(bitIndex)                                                                                                      'Find the correct bit box based on bitIndex above
-            ' byteVal is shifted right once per pass while bitMask stays 1, so the And yields only
-            ' 0 or 1 and Case Else is never reached.
             Select Case byteVal And bitMask                                                                                                     'Find the 'and' of the register value and the bit mask
                 Case 1 : updateBox.BackColor = onColor                                                                                          'Set the bit box color based on the 'and' value
                 Case 0 : updateBox.BackColor = offColor
@@ -218,8 +211,6 @@ Partial Public Class Form46
             prevPart = .PART
             Call updateRegBox(11, 11, True) : Call RdButtonStatusText()
             Call updatePartBox(False) : .AutoRead = False
-            ' When the part number changed, registers 0 to 10 are redrawn from the values already
-            ' held, without reading them again.
             If .PART <> prevPart Then Call updateRegBox(0, 10, False)
         End With
     End Sub
@@ -251,15 +242,10 @@ Partial Public Class Form46
                     End Select
             End Select
         End If
-        ' Val stops at the first character it cannot parse and Int floors the Double. For example
-        ' "x1F" gives 31, while "1F" with isHex False gives 1.
         If isHex Then toDec = VB.Int(Val("&H" & Trim(hexval))) Else toDec = VB.Int(Val(Trim(hexval)))
     End Function
 
     Public Function parseInt(ByRef instr As String) As Integer
-        ' With Option Strict Off the String is converted implicitly. Text that cannot be
-        ' converted, including an empty string, throws and yields 0; parseDbl and parseDec behave
-        ' the same way.
         Try : parseInt = instr : Catch ex As Exception : parseInt = 0 : End Try
     End Function
 
@@ -290,15 +276,12 @@ Partial Public Class Form46
             ' and Math.Round throws.
             If absNumber < 10.0# Then preDigits = 0 : fracDigits = displayDigits - 1 Else preDigits = Math.Floor(Math.Log10(absNumber) + 1) : If preDigits >= displayDigits Then fracDigits = 0 Else fracDigits = displayDigits - preDigits
         End If
-        ' AwayFromZero rounds 2.5 to 3, not to the banker's 2.
         rounded = Math.Round(number, fracDigits, MidpointRounding.AwayFromZero)
         If returnNum Then number = rounded
-        ' fracDigits 3 builds the pattern "#0.000", so trailing zeros are always shown.
         If fracDigits > 0 Then Return Format(rounded, "#0." & StrDup(fracDigits, "0")) Else Return Format(rounded, "#0")
     End Function
 
     Public Function oobTest(ByVal number As Double, ByVal lowVal As Double, ByVal highVal As Double) As Boolean                                           'This function returns true if the value is out of band
-        ' Bounds are inclusive: a value equal to either limit is in band.
         oobTest = (number < lowVal) Or (number > highVal)
     End Function
 
@@ -450,14 +433,9 @@ Partial Public Class Form46
         ' Frequencies come from the box text, not the registers. The R, N and O boxes go through
         ' Val, so they rely on the text already being decimal.
         Fref = parseDbl(Trim(RefTextBox.Text)) : RDiv = Val(Trim(RTextBox.Text)) : NDiv = Val(Trim(NTextBox.Text)) : ODiv = Val(Trim(OTextBox.Text))
-        ' A zero R, N or O value gives 0 for that result instead of a division. For example Fref
-        ' 100, R 2, N 60 and O 4 give Fpfd 50, Ffb 3000 (shown in VCOTextBox) and Fvco 750 (shown
-        ' in RFTextBox).
         If RDiv = 0 Then Fpfd = 0.0# Else Fpfd = Fref / RDiv 'Calculate Fpfd
         If NDiv = 0 Then Ffb = 0.0# Else Ffb = Fpfd * NDiv 'Calculate Ffb
         If ODiv = 0 Then Fvco = 0.0# Else Fvco = Ffb / ODiv 'Calculate Fvco
-        ' PART is read from the held values with AutoRead off, and it indexes both VCOparams and
-        ' FBTARGETMHZ.
         Regs6946.AutoRead = False : PARTnum = Regs6946.PART
         With VCOTextBox
             ' stringRound takes its number ByRef and returnNum defaults to True, so Ffb is rounded
@@ -472,7 +450,6 @@ Partial Public Class Form46
         End With
         If is46 Then                                                                                                    'The following calculates the band select clock and time from the BD register value if in the OBDEREN-6946
             BD = Val(Trim(BDBox.Text))
-            ' For example Fpfd 50 and BD 100 give Ftabs 0.5 and Frf 14 / 0.5 = 28, shown as 28.00.
             If BD = 0 Or Fpfd <= 0.0# Then Ftabs = 0.0# : Frf = 0.0# : TabsTextBox.Text = "NA" Else Ftabs = Fpfd / BD : Frf = 14.0 / Ftabs : TabsTextBox.Text = stringRound(Frf, 4, False)
             FabsTextBox.Text = selectUnits(Ftabs, 4, unitString) : FabsLabel2.Text = unitString
             ' The limit is inclusive. With BD 0, Ftabs is 0, so the boxes stay black next to "NA".
@@ -490,7 +467,6 @@ Partial Public Class Form46
     End Sub
 
     Private Sub updateBSTBox(ByVal readPart As Boolean)
-        ' Negating a register value of 1 gives -1, which converts to True, and 0 gives False.
         Regs6946.AutoRead = readPart : BSTBox.Checked = -Regs6946.BST
     End Sub
 
@@ -523,7 +499,6 @@ Partial Public Class Form46
 
     Private Sub CPRSTBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles CPRSTBox.CheckedChanged
         If SuspendEvents Then Exit Sub
-        ' Unchecking clears this box's tooltip before the register changes.
         If Not CPRSTBox.Checked Then ToolTipCPActive.SetToolTip(CPRSTBox, "")
         Regs6946.AutoWrite = writePart : Regs6946.CPrst = -CPRSTBox.Checked : If writePart Then Call RefreshStatButton_Click(Nothing, Nothing, True)
     End Sub

@@ -11,10 +11,6 @@ Partial Public Class Form46
     Public partMenuBoxes As New List(Of ToolStripMenuItem)
     Public DC590MenuBoxes As New List(Of ToolStripMenuItem)
 
-    ''' <summary>
-    ''' Arrays are declared with one more slot than initVars fills. LKWINList and LKCTList use 0 to
-    ''' 3, and CPList and BDList use 0 to 11.
-    ''' </summary>
     Public LKWINList(4) As String
     Public LKCTList(4) As String
     Public CPList(12) As String
@@ -33,8 +29,6 @@ Partial Public Class Form46
     Public Sub initSettings(ByRef settings As settings.settingsClass)
         With settings
             With .VCOparams(0)
-                ' Val reads the leading number with a period as the decimal separator whatever the
-                ' culture, and text with no leading number gives 0.
                 .FreqMinMHz = Val(My.Resources.Fmin45)
                 .FreqMaxMHz = Val(My.Resources.Fmax45)
                 .KvcoMin = Val(My.Resources.KvcoMin45)
@@ -100,7 +94,6 @@ Partial Public Class Form46
             .REFparams.Freq1fKHz = Val(My.Resources.Ref1F)
 
             .FrefSysMHz = Val(My.Resources.FrefSys)
-            ' Int truncates toward negative infinity, so "2.7" gives 2 and "-2.5" gives -3.
             .R = Int(Val(My.Resources.R))
             .N = Int(Val(My.Resources.N))
             .O = Int(Val(My.Resources.O))
@@ -113,8 +106,6 @@ Partial Public Class Form46
             .ICPmA = Val(CPList(.CP))
             .FILT = Int(Val(My.Resources.FILT))
             .LKWIN = Int(Val(My.Resources.LKWIN))
-            ' A flag is True only when the resource text compares equal to "True". Any other text
-            ' gives False.
             .R_Lock = My.Resources.R_Lock = "True"
             .N_Lock = My.Resources.N_Lock = "True"
             .O_Lock = My.Resources.O_Lock = "True"
@@ -180,11 +171,8 @@ Partial Public Class Form46
         End If
 
         With Regs6946
-            ' The part prefix is checked only after a successful register read. A failed read
-            ' keeps its own code.
             If status = 0 Then
                 DC590str = .EE590(.addr590)
-                ' Left returns the whole string when it is shorter than 12 characters.
                 partPrefix = Microsoft.VisualBasic.Left(DC590str, Len("OBDEREN6945"))
                 If Not (partPrefix = "OBDEREN6945" Or partPrefix = "SOLTEDOR") Then
                     status = -3
@@ -302,7 +290,6 @@ Partial Public Class Form46
         LmNorm = Val(My.Resources.LmNorm)
         LmNorm1f = Val(My.Resources.LmNorm1f)
 
-        ' Entries 1 to 6 are used; index 0 is left at 0.
         LmOD(1) = Val(My.Resources.LmFloorOD1)
         LmOD(2) = Val(My.Resources.LmFloorOD2)
         LmOD(3) = Val(My.Resources.LmFloorOD3)
@@ -431,7 +418,6 @@ Partial Public Class Form46
         End With
         For ind As Integer = 8 To 87 : AddHandler bitBoxes(ind).Click, AddressOf bitBox_Click : Next
 
-        ' The page is taken off the tab control but the object remains and can be added back.
         MainTabControl.TabPages.Remove(HiddenTabPage)
 
         With partMenuBoxes

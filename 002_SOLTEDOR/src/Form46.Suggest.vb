@@ -22,14 +22,11 @@ Partial Public Class Form46
         Dim redFont As New System.Drawing.Font(FpfdCalcBox.Font,
                                                System.Drawing.FontStyle.Regular)
 
-        ' Layout is suspended while the boxes are rewritten and resumed at the end.
         Me.SuspendLayout()
 
         FpfdMHz = settings.CalcFpfdMHz
         With FpfdCalcBox
             .Text = selectUnits(FpfdMHz, 6, unitsStr)
-            ' A True result from oobTest marks a value red. Fpfd is checked against 0 and the
-            ' FpfdMax resource.
             If oobTest(FpfdMHz, 0, Val(My.Resources.FpfdMax)) Then
                 .Font = redFont
                 .ForeColor = Drawing.Color.Red
@@ -81,8 +78,6 @@ Partial Public Class Form46
             Else
                 FcalMHz = settings.CalcFcalMHz
                 .Text = stringRound(FcalMHz * KILO, 4)
-                ' Fcal is shown in kHz and marked red above the part's target frequency, which is
-                ' in MHz.
                 If FcalMHz > FBTARGETMHZ(part) Then
                     .Font = redFont
                     .ForeColor = Drawing.Color.Red
@@ -105,8 +100,6 @@ Partial Public Class Form46
     Private Function selectUnits(ByVal freqMHz As Decimal, ByVal displayDigits As Short,
                                  ByRef labelStr As String) As String
         Dim F As Decimal
-        ' Below 1 MHz the value is shown in kHz, so 0.25 MHz gives "250" with the label kHz.
-        ' labelStr returns the unit.
         If freqMHz < 1.0 Then
             labelStr = "kHz"
             F = KILO
@@ -128,7 +121,6 @@ Partial Public Class Form46
         BWkHz = settings.CalcBWkHz(part)
         Bstr = BWCalcBox.Text
         newStr = stringRound(BWkHz, 4, False, True)
-        ' The box is rewritten only when the rounded text differs.
         If Bstr <> newStr Then
             BWCalcBox.Text = newStr
         End If
@@ -142,9 +134,6 @@ Partial Public Class Form46
         Dim part As Short = Regs6946.PART
         BWkHz = settings.CalcBWkHz(part)
         FpfdKHz = settings.CalcFpfdMHz * KILO
-        ' Requires Fpfd to be at least 10.05 times the loop bandwidth. For example, Fpfd 100 MHz =
-        ' 100000 kHz with BW 10000 kHz gives a ratio of 10, which warns and suggests less than
-        ' 9950.25 kHz. A BW of 0 gives an infinite or NaN ratio, which passes.
         If FpfdKHz / BWkHz < 10.05 Then
             tempStr = "    Calculated Loop Bandwidth Too High!!!" & _
                             StrDup(2, vbCrLf) & "Lower Loop Bandwidth to less than " & _
@@ -173,10 +162,6 @@ Partial Public Class Form46
         updateStopGraphBox()
     End Sub
 
-    ''' <summary>
-    ''' With getSettings False, the box text is parsed, checked against Start and clamped. Either
-    ''' way the box is reformatted and settings.GraphStop rewritten.
-    ''' </summary>
     Private Sub updateStopGraphBox(Optional ByVal getSettings As Boolean = False)
         Dim dbl As Double
 
@@ -191,8 +176,6 @@ Partial Public Class Form46
                     MsgBox("Stop value must be greater than Start value")
                     dbl = settings.GraphStop
                 Else
-                    ' Only an accepted entry is clamped; a rejected one falls back to the stored
-                    ' Stop.
                     dbl = limit(dbl, MILLI, 999999.0)
                 End If
             End If
@@ -254,7 +237,6 @@ Partial Public Class Form46
             If getSettings Then
                 i = settings.GraphPoints
             Else
-                ' Val gives 0 for text without a leading number, which the limit lifts to 10.
                 i = Val(Trim(.Text))
                 i = Int(limit(i, 10, 999))
             End If
@@ -280,7 +262,6 @@ Partial Public Class Form46
                 XscaleGraphBox.SelectedIndex = 0
             End If
         Else
-            ' Index 1 is the log scale and index 0 is linear.
             settings.GraphLogX = (XscaleGraphBox.SelectedIndex = 1)
         End If
     End Sub
@@ -304,8 +285,6 @@ Partial Public Class Form46
                 settings.GraphYAuto = (YScaleGraphBox.SelectedIndex = 0)
             End If
         End With
-        ' The Y limit and division boxes are editable only with manual scaling. ReadOnly is
-        ' changed only when it differs.
         If settings.GraphYAuto Then 'selected index 0 and Y is auto scaled
             If YMaxGraphBox.ReadOnly = False Then
                 YMaxGraphBox.ReadOnly = True
@@ -412,7 +391,6 @@ Partial Public Class Form46
                 dbl = settings.GraphYDivisions
             Else
                 dbl = Val(Trim(.Text))
-                ' Non-numeric text gives 0 from Val and becomes 1.
                 dbl = Int(limit(dbl, 1, 16))
             End If
             .Text = Format(dbl, "#0")
@@ -426,10 +404,6 @@ Partial Public Class Form46
 
 #Region "Update UI and State"
 
-    ''' <summary>
-    ''' Copies the graph settings into their boxes. Passing True makes each update method read
-    ''' settings instead of parsing its box.
-    ''' </summary>
     Private Sub stuffGraphParams()
         updateStartGraphBox(True)
         updateStopGraphBox(True)
@@ -616,9 +590,6 @@ Partial Public Class Form46
             If settings.B_Lock Then
                 B = settings.B
             Else
-                ' This is the ratio of Fpfd to the part's target frequency, and the first BDList
-                ' count at or above it is used. For example, Fpfd 100 MHz with a 1 MHz target asks
-                ' for a count of at least 100.
                 Freq = Fpfd / FBTARGETMHZ(part)
                 For S = 0 To 11
                     If Val(BDList(S)) >= Freq Then Exit For
@@ -670,7 +641,6 @@ Partial Public Class Form46
         SuspendEvents = True
         stuffPartParams()
         updateCalcFreqs()
-        ' Passing doBW False lets a caller skip the loop bandwidth update and warning.
         If doBW Then
             updateBWFreq()
             checkBWFreq()
@@ -678,7 +648,6 @@ Partial Public Class Form46
 
         SuspendEvents = False
 
-        ' The bandwidth box is offered only after a complete solution.
         If Not solutionNotFound And settings.RecBW Then
             displayBWBox()
         End If
@@ -721,8 +690,6 @@ Partial Public Class Form46
             FminMHz = settings.VCOparams(p).FreqMinMHz
             tempStr = tempStr & vbCrLf & PARTID(p) & ":"
             For s = 1 To 6
-                ' Lists the VCO range divided by O for O = 1 to 6, clamped to the Frf limits. For
-                ' example, a VCO of 3000 to 4000 MHz with O = 2 gives 1500.0 MHz to 2000.0 MHz.
                 tempStr = tempStr & vbCrLf & "O = " & Format(s, "#") & ":  " &
                     Format(limit(FminMHz / s, FrfMinMHz, FrfMaxMHz), "###0.0' MHz to '") &
                      Format(limit(FmaxMHz / s, FrfMinMHz, FrfMaxMHz), "###0.0' MHz'")
@@ -772,9 +739,6 @@ Partial Public Class Form46
         If Fpfd = 0 Then
             RList = factors(O, False)
             For Each i In RList
-                ' Rounds to the nearest R. For example, Fref 100 MHz, Fstep 1 MHz and O 2 give
-                ' factors 2,1. With i = 2, R = 50 and lowF = 100/(50*2) = 1 MHz, so the error is
-                ' 0.
                 R = Int(Fref / Fstep / i + 0.5)
                 lowF = Fref / (R * i)
                 FstepErr = Abs(Fstep - lowF)
@@ -808,10 +772,6 @@ Partial Public Class Form46
         Return R
     End Function
 
-    ''' <summary>
-    ''' Returns the divisors of num, 1 included. For example, 6 gives 1,2,3,6 ascending or 6,3,2,1
-    ''' descending. A num of 1 or less gives only 1.
-    ''' </summary>
     Private Function factors(ByVal num As Integer, Optional ByVal ascending As Boolean = True) _
             As List(Of Integer)
         Dim count As Integer

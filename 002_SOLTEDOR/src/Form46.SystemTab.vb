@@ -30,8 +30,6 @@ Partial Public Class Form46
         ' AutoWrite is a flag shared by every handler and may have been left False, for example by
         ' CALBox. It is therefore set on each call before the register is assigned.
         Regs6946.AutoWrite = writePart
-        ' A checked box is True, which is -1 in VB, so negating gives 1 and unchecked gives 0. The
-        ' update routines reverse this with -x, where 1 gives True and 0 gives False.
         Regs6946.CPchi = -CPCHIBox.Checked
         If writePart Then RefreshStatButton_Click(Nothing, Nothing, True)
     End Sub
@@ -86,8 +84,6 @@ Partial Public Class Form46
         Regs6946.AutoWrite = writePart
         Dim lkw As String = LKWINBox.Text
         Dim i As Byte
-        ' The loop covers only LKWINList entries 0 to 3. The matching position becomes the
-        ' register value.
         For i = 0 To 3
             If LKWINList(i) = lkw Then Exit For
         Next
@@ -105,8 +101,6 @@ Partial Public Class Form46
         Regs6946.AutoWrite = writePart
         Dim lkc As String = LKCTBox.Text
         Dim i As Byte
-        ' The loop covers only LKCTList entries 0 to 3. The matching position becomes the register
-        ' value.
         For i = 0 To 3
             If LKCTList(i) = lkc Then Exit For
         Next
@@ -144,8 +138,6 @@ Partial Public Class Form46
         Regs6946.AutoWrite = writePart
         Regs6946.x(5) = -x5Box.Checked
         If writePart Then
-            ' Changing an x bit refreshes the status text from the cached registers (readPart
-            ' False) instead of reading status from the part.
             updateStatBox(False)
             updateCommBox()
         End If
@@ -305,9 +297,6 @@ Partial Public Class Form46
     Private Sub RFOBox_SelectedIndexChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles RFOBox.SelectedIndexChanged
         If SuspendEvents Then Exit Sub
         Regs6946.AutoWrite = writePart
-        ' Val takes the leading number and gives 0 for non-numeric text, and Int drops any
-        ' fraction, so "2.7" becomes 2. CByte throws OverflowException for results outside 0 to
-        ' 255.
         Regs6946.RFO = CByte(Int(Val(RFOBox.Text)))
         If writePart Then updateCommBox()
     End Sub
@@ -591,8 +580,6 @@ Partial Public Class Form46
         Dim device, index As Short
         Regs6946.AutoRead = readPart
         index = Regs6946.PART
-        ' The upper bound is inclusive, so MAXPART + 1 menu entries are walked. Val of the
-        ' resource text gives 0 if it is not numeric, which leaves only entry 0.
         For device = 0 To Int(Val(My.Resources.MAXPART))
             partMenuBoxes(device).Checked = (device = index)
         Next
@@ -660,14 +647,9 @@ Partial Public Class Form46
         Dim index As Short
         For index = 0 To 3
             With DC590MenuBoxes(index)
-                ' The second = is a comparison, so only the entry matching addr590 gets the check
-                ' mark.
                 .Checked = Regs6946.addr590 = index
                 If Regs6946.count590 > index Then
                     .Visible = True
-                    ' Str puts a leading space before positive numbers, and LSet pads or cuts the
-                    ' serial number to 8 characters. For index 0 the text starts " 1) ", followed
-                    ' by EE590(0) and the padded serial in parentheses.
                     .Text = Str(index + 1) & ") " & Regs6946.EE590(index) &
                                                     " (" & LSet(Regs6946.SN590(index), 8) & ")"
                 Else

@@ -89,20 +89,8 @@ Partial Public Class Form46
     Friend WithEvents TabsTextBox As System.Windows.Forms.TextBox
 #End Region
 
-    ''' <summary>
-    ''' Long is a 64-bit signed integer here, so bit tests with And on it work across 64 bits, not
-    ''' 32.
-    ''' </summary>
     Public status As Long
-    ''' <summary>
-    ''' Both flags start False, and each one is a separate value, so changing one leaves the other
-    ''' as it was.
-    ''' </summary>
     Public hexView, hiddenHexView As Boolean
-    ''' <summary>
-    ''' This field starts at 0 until assigned, so dividing by it before then gives Infinity or NaN
-    ''' for a Double, not an exception.
-    ''' </summary>
     Public FBTarget As Double
     ''' <summary>
     ''' A plain flag does not stop Windows Forms from raising events. Each handler must test it and
@@ -110,38 +98,16 @@ Partial Public Class Form46
     ''' </summary>
     Public SuspendEvents As Boolean
 
-    ''' <summary>
-    ''' Values below 1 such as 1.0E-09, 0.000001 and 0.001 have no exact binary Double form.
-    ''' Products like 3 * MILLI can differ from a typed 0.003 in the last bit, so scaled results
-    ''' should be compared with a tolerance rather than =.
-    ''' </summary>
     Public Const NANO As Double = 1.0E-09 '// One Nanosecond in Seconds
     Public Const MICRO As Double = 0.000001 '// One Microsecond in Seconds
     Public Const MILLI As Double = 0.001 '// One Millisecond in Seconds
-    ''' <summary>
-    ''' Scaling works both ways: 25 * MEGA gives 25000000 Hz, and 25000000 / MEGA gives back 25 for
-    ''' display. Mixing KILO and MEGA on one value puts it off by a factor of 1000.
-    ''' </summary>
     Public Const KILO As Double = 1000 '// One Kilohertz in Hertz
     Public Const MEGA As Double = 1000000 '// One Megahertz in Hertz
-    ''' <summary>
-    ''' Both flags start False until code sets them.
-    ''' </summary>
     Public is46, isPic46 As Boolean
 
-    ''' <summary>
-    ''' All three are Boolean under the shared As clause and start False.
-    ''' </summary>
     Public isBode, NBoxPress, RBoxPress As Boolean
-    ''' <summary>
-    ''' LmNorm and LmNorm1f are plain Double values that start at 0, while LmOD() is a Double array
-    ''' that is Nothing until assigned. Only the parentheses tell them apart.
-    ''' </summary>
     Public LmNorm As Double
     Public LmNorm1f As Double
-    ''' <summary>
-    ''' This flag starts False and changes only when code sets it.
-    ''' </summary>
     Public badDLL As Boolean
 
 

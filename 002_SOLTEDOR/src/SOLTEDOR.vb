@@ -20,9 +20,6 @@ Public Class SOLTEDOR
 #End Region
 
 #Region "temp variables"
-    ''' <summary>
-    ''' -1 until the first register assignment.
-    ''' </summary>
     Private pOldVal As Long = -1 'holds old value of register
 #End Region
 
@@ -270,8 +267,6 @@ Public Class SOLTEDOR
                     iWriteBytes = 0
                     Exit For
                 End If
-                ' The loop stops early once enough bytes are queued, so a fast reply does not wait
-                ' the full 25 polls.
                 If iWriteBytes >= recBytes Then
                     numBytes = iWriteBytes
                     Exit For
@@ -549,7 +544,6 @@ Public Class SOLTEDOR
         If ftHandle > 0 Then
             iStat = FT_Write(ftHandle, sendString, numBytes, iWriteBytes)
             If iStat <> FT_OK Then writeRegs = 1
-            ' A short write counts as a failure even when the driver reports FT_OK.
             If iWriteBytes <> numBytes Then writeRegs = 1 'error
             iRet = close590(ftHandle)       'close the port
             If writeRegs = 1 Then
@@ -725,10 +719,6 @@ Public Class SOLTEDOR
         buildRdString = buildRdString + 1
     End Function
 
-    ''' <summary>
-    ''' Gives two uppercase hex digits, clamped to 00..FF. Example: 10 gives "0A", 300 gives "FF",
-    ''' and -5 gives "00".
-    ''' </summary>
     Private Function formatHex(ByVal iByte As Integer) As String
         Dim strByte As String
 
@@ -789,8 +779,6 @@ Public Class SOLTEDOR
             Return pRegs(regAddr)
         End Get
         Set(ByVal Value As Byte)
-            ' The old value is captured before the assignment, because the comparison below needs
-            ' it.
             pOldVal = pRegs(regAddr)
             pRegs(regAddr) = Value
             ' writeRegs ignores addresses 12 to 31, so changes there stay local even with
@@ -1151,8 +1139,6 @@ Public Class SOLTEDOR
         End Get
         Set(ByVal Value As Byte)
             If Value >= 0 And Value <= 7 Then
-                ' This is the inverse of the getter. A value of 7 has bit 2 set, so it is stored
-                ' as &B011. A value of 2 has bit 2 clear, so it is stored as &B110.
                 pMsb = 1 - getBits(Value, 2, 2)
                 Value = 4L * pMsb + Value Mod 4
                 pRegs(37) = putBits(pRegs(37), Value, 2, 0)
@@ -1236,11 +1222,7 @@ Public Class SOLTEDOR
         End Get
         Set(ByVal Value As Long)
             If Value >= 0 And Value <= 65535 Then
-                ' The old value is taken before the registers change, so the calibration flag can
-                ' be cleared only when the value really changes.
                 pOldVal = pRegs(5) * 256L + pRegs(6)
-                ' Int floors the Double quotient. For a value of 1000 this gives reg5 = 3 and reg6
-                ' = 1000 Mod 256 = 232.
                 pRegs(5) = Int(Value / 256)
                 pRegs(6) = Value Mod 256
                 If pAutoWrite = True Then pStat = writeRegs(5, 6)
@@ -1277,7 +1259,6 @@ Public Class SOLTEDOR
         Get
             If pAutoRead = True Then pStat = readRegs(11, 11)
             pStat = getBits(pRegs(11), 4, 0)
-            ' A part field above the MAXPART resource value is reported as 0.
             If pStat > CInt(My.Resources.MAXPART) Then Return 0
             Return pStat
         End Get
@@ -1452,9 +1433,6 @@ Public Class SOLTEDOR
         End Set
     End Property
 
-    ''' <summary>
-    ''' bit selects one bit of register 1 (0 to 7).
-    ''' </summary>
     Public Property x(ByVal bit As Byte) As Byte
         Get
             If pAutoRead = True Then pStat = readRegs(1, 1)
@@ -1544,28 +1522,14 @@ Public Class SOLTEDOR
         End Get
     End Property
 
-    ''' <summary>
-    ''' Extracts bits msb..lsb, right-aligned. The left shift on a Byte drops every bit above msb,
-    ''' and the right shift then drops every bit below lsb. Example: &amp;B10110100 with msb 4 and
-    ''' lsb 3 becomes &amp;B10100000 after the shift by 3, then 2 after the shift by 6.
-    ''' </summary>
     Private Function getBits(ByVal srcByte As Byte, ByVal msb As Object, ByVal lsb As Object) As Byte
         srcByte = srcByte << (7 - msb)
         getBits = srcByte >> (7 - msb + lsb)
     End Function
 
-    ''' <summary>
-    ''' Replaces bits msb..lsb of destByte with the low bits of srcBits and leaves the other bits as
-    ''' they were. Example: destByte &amp;B11111111, srcBits 2, msb 4, lsb 3 gives the mask
-    ''' &amp;B11100111 and the result &amp;B11110111.
-    ''' </summary>
     Private Function putBits(ByVal destByte As Byte, ByVal srcBits As Byte, ByVal msb As Object, ByVal lsb As Object) As Byte
         Dim mask As Byte = 255
-        ' Builds a run of ones as wide as the field. A width of 2 gives Not(&B11111100) =
-        ' &B00000011.
         mask = Not (mask << (msb - lsb + 1))
-        ' Moves that run up to the field and inverts it. With lsb 3 this gives &B11100111, which
-        ' clears only the field in destByte.
         mask = Not (mask << lsb)
         destByte = destByte And mask
         ' This shift and the next keep only bits 0..msb of srcBits before it is moved into place.

@@ -278,7 +278,6 @@ Memset:
                 ' Fpfd = Fref / R, Fvco = Fpfd * N and Frf = Fvco / O. For example, Fref 100, R 2,
                 ' N 40 and O 4 give Fpfd 50, Fvco 2000 and Frf 500.
                 Fvco = Fref / RDval * NDval
-                ' The Fvco limits come from the per-part VCO parameters, indexed by PART.
                 part = .Regs6946.PART
 
                 'FREQ 3: test if Fvco in range. The code here could break into: 1) fail range test, 2) avoiding a divide by zero error.
@@ -313,8 +312,6 @@ Memset:
             msgStr(0, 4) = "VCO powered down. Clear PDVCO bit."
 
             .AutoRead = False
-            ' The bits are tested in priority order and only the first one set is reported. PDALL
-            ' outranks PDPLL, PDOUT and PDVCO.
             If .PDALL = 1 Then
                 errInd = 1
             ElseIf .PDPLL = 1 Then
@@ -352,8 +349,6 @@ Memset:
             msgStr(2, 2) = "INFO: Clear CPINV bit if not using inverting OPAMP loop filter."
 
             .AutoRead = False
-            ' Only the first set bit in each pair is reported: CPRST before CPMID, and CPUP before
-            ' CPDN.
             If .CPrst = 1 Then
                 fillText(msgStr, pllBoxes, 0, False, 1)
                 pllOK = False
@@ -404,7 +399,6 @@ Memset:
             If Not fillText(msgStr, rfBoxes, 0, .OMUTE = 0) Then
                 rfOK = False
             End If
-            ' Only an RFO value of exactly 3 passes.
             If Not fillText(msgStr, rfBoxes, 1, .RFO = 3) Then
                 rfOK = False
             End If
@@ -423,8 +417,6 @@ Memset:
         msgstr(1, 2) = "Unknown. Set LKEN bit."
         If Not fillText(msgstr, lockBoxes, 0, Form46.Regs6946.LKEN = 1) Then
             lockOK = False
-            ' With the lock detector off, LOK is not read and the lock box shows Unknown instead
-            ' of a pass or fail.
             fillText(msgstr, lockBoxes, 1, False, 2)
         ElseIf Not fillText(msgstr, lockBoxes, 1, Form46.Regs6946.LOK = 1) Then
             lockOK = False
@@ -449,7 +441,6 @@ Memset:
         End With
         'VCO Check is NA if PART is 6945
         If part = 0 Then
-            ' PART 0 fills all four boxes green with the NA text and returns True.
             For i As Int16 = 0 To 3
                 msgstr(i, 0) = "NA. OBDEREN6945 has no internal VCO."
                 fillText(msgstr, vcoBoxes, i, True, 1)

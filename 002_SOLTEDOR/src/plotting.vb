@@ -124,7 +124,6 @@ Public Module plotting
             ' For example, 0.01 rad at 1000 MHz is 0.01/(2π·1000·10⁻⁶) ≈ 1.59 ps.
             timeJit = VNsum / (2 * Math.PI * settings.CalcFrfMHz * MICRO)
         End If
-        ' When VNsum is zero or less, all three statistics stay at their default of 0.
         statStr = "DSB Noise:" & vbCrLf & Format(RefNormLm, "###0.00") & " dBc" & vbCrLf
         statStr = statStr & Format(phiN, "##0.00") & " deg" & vbCrLf
         statStr = statStr & Format(timeJit, "###0.000") & " ps"
@@ -145,8 +144,6 @@ Public Module plotting
         FpfdHz = settings.CalcFpfdMHz * MEGA
         LmNormVCO = My.Forms.Form46.LmNorm + funcs.dB10(FpfdHz)
         refDiv = funcs.dB10(settings.R)
-        ' For example, N = 100 gives 40 − 2.2 = 37.8 dB, added to the reference curve before the
-        ' comparison.
         phaseFlatness = funcs.dB20(settings.N) - 2.2
         Dim RefNormInterFlat As Double = funcs.sumPowDB(settings.REFparams.LmFloorDBc - refDiv, LmNormVCO) ' "inter-edge" floor, plus const slope flatten at correct offset.
 
@@ -197,7 +194,6 @@ Public Module plotting
                 ydpi = .DpiY
                 .Dispose()
             End With
-            ' Ratios against 96 DPI; at 120 DPI the factor is 0.8.
             widthConst = 96 / xDPI
             heightConst = 96 / ydpi
 
@@ -418,7 +414,6 @@ Public Module plotting
 
         ' Generate value of 1/N as a complex number
         Public Sub genNdivComplex(ByRef Nx As complex, ByVal Nval As Integer)
-            ' Nval of 0 gives an infinite real part rather than an error, since / works in Double.
             Nx.put(1 / Nval, 0)
         End Sub
 
@@ -567,9 +562,6 @@ Public Module plotting
             dB20 = 20 * Math.Log10(value)
         End Function
 
-        ''' <summary>
-        ''' Zero gives negative infinity, and negative values give NaN.
-        ''' </summary>
         Public Function dB10(ByVal value As Double) As Double
             dB10 = 10 * Math.Log10(value)
         End Function
@@ -583,8 +575,6 @@ Public Module plotting
         End Function
 
         Public Function sumPowDB(ByVal dB1 As Double, ByVal dB2 As Double) As Double
-            ' Adds two dB levels as powers. Two equal levels give 3.01 dB more, so −150 and −150
-            ' give about −147.
             sumPowDB = dB10(aLog10(dB1) + aLog10(dB2))
         End Function
     End Class
@@ -637,9 +627,6 @@ Public Module plotting
             End Get
         End Property
 
-        ''' <summary>
-        ''' Uses the same Atan folding as Degrees, so the result lies within −π/2..+π/2.
-        ''' </summary>
         Public ReadOnly Property Rads() As Double
             Get
                 Rads = Math.Atan(pImag / pReal)
@@ -648,8 +635,6 @@ Public Module plotting
 
         Public ReadOnly Property Degrees() As Double
             Get
-                ' Atan of Im/Re folds the angle into −90..+90 degrees. Re = 0 gives ±90, or NaN
-                ' when Im is also 0.
                 Degrees = (180 / Math.PI) * Math.Atan(pImag / pReal)
             End Get
         End Property
@@ -679,9 +664,6 @@ Public Module plotting
             pReal = Re
         End Sub
 
-        ''' <summary>
-        ''' A zero divisor gives NaN or infinite parts, not an exception.
-        ''' </summary>
         Public Sub divide(ByVal value As complex)
             Dim den As Double
             Dim Re As Double
@@ -691,9 +673,6 @@ Public Module plotting
             pReal = Re
         End Sub
 
-        ''' <summary>
-        ''' The reciprocal is the conjugate over |z|²; a zero value yields NaN.
-        ''' </summary>
         Public Sub invert()
             Dim den As Double
             den = Me.MagSquared

@@ -55,8 +55,6 @@ Public Module settings
 
         Public ReadOnly Property CalcFpfdMHz() As Double
             Get
-                ' With R at 0 this returns 0 rather than dividing by zero; for example FrefMHz 100
-                ' and R 4 give 25 MHz.
                 If R > 0 Then
                     Return FrefMHz / R
                 Else
@@ -67,7 +65,6 @@ Public Module settings
 
         Public ReadOnly Property CalcFvcoMHz() As Double
             Get
-                ' This is 0 whenever R is 0; for example N 100 at 25 MHz gives 2500 MHz.
                 Return N * CalcFpfdMHz()
             End Get
         End Property
@@ -105,11 +102,8 @@ Public Module settings
         Default Public ReadOnly Property CalcKvcoMHzV(ByVal part As Short) As Double
             Get
                 CalcKvcoMHzV = VCOparams(part).KvcoMin * VCOparams(part).KvcoMax
-                ' A negative product has no real square root, so a non-positive product yields 0.
                 If CalcKvcoMHzV > 0 Then
                     CalcKvcoMHzV = Math.Sqrt(CalcKvcoMHzV)
-                    ' Any nonzero part scales the geometric mean by Fvco/100, while part 0 keeps
-                    ' it unscaled; for example KvcoMin 20 and KvcoMax 80 give 40.
                     If part Then
                         CalcKvcoMHzV = CalcKvcoMHzV * CalcFvcoMHz() / 100.0
                     End If
@@ -183,14 +177,11 @@ Public Module settings
             Try
                 fs = form.OpenFile
                 If fs IsNot Nothing Then
-                    ' BinaryFormatter writes every field, so any new field type must itself be
-                    ' serializable or Serialize throws into the Catch below.
                     bf.Serialize(fs, settings)
                 End If
             Catch ex As Exception
                 MsgBox("Unable to open file for writing...")
             Finally
-                ' This runs whether or not Serialize failed, so the stream is closed either way.
                 If fs IsNot Nothing Then
                     fs.Close()
                 End If
