@@ -297,7 +297,7 @@ Partial Public Class Form46
     Private Sub RFOBox_SelectedIndexChanged(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles RFOBox.SelectedIndexChanged
         If SuspendEvents Then Exit Sub
         Regs6946.AutoWrite = writePart
-        Regs6946.RFO = CByte(Int(Val(RFOBox.Text)))
+        Regs6946.RFO = Int(Val(RFOBox.Text))
         If writePart Then updateCommBox()
     End Sub
 
