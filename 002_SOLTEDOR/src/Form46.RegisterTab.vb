@@ -224,6 +224,7 @@ Partial Public Class Form46
     Private Sub RdButtonStatusText()
         Dim StatusString As String
         If Regs6946.EnComm Then StatusString = "Part Read.  Values Updated..." Else StatusString = "Part not Read.  Communication Disabled..."
+        ToolStripStatusText.Text = StatusString
     End Sub
 
     Private Function toDec(ByRef hexval As String, Optional ByVal isHex As Boolean = True) As Integer                                                   'This function converts the indicated hex string to decimal.  Returns a long type integer by default (4 bytes)

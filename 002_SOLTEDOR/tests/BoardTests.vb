@@ -89,6 +89,7 @@ Public Class BoardTests
                 form.TBR9.Text = "0"
                 click(form.RdAllButton)
                 Assert.Equal({"4", "90", "255", "201", "1"}, {form.TBR0.Text, form.TBR3.Text, form.TBR5.Text, form.TBR9.Text, form.TBRB.Text})
+                Assert.Equal("Part Read.  Values Updated...", form.ToolStripStatusText.Text)
             End Sub)
     End Sub
 
